@@ -1,0 +1,335 @@
+Partial Public Class MenusSeleccion
+    Inherits System.Windows.Forms.UserControl
+
+    Dim R1gH5d80lJ As Object = Nothing
+
+    Private mPZHctDiGM As Object = "31054"
+    Private NF3HnEOKK6 As Object = "31130"
+    Private V0THP5KJhP As Object = "31178"
+    Private rllHicBDc8 As Object = "31222"
+    Private Ar4HI6CpxV As Object = "31298"
+
+    Private Ek6HxZ8l7l As ListViewItem = Nothing
+    Private kqLHWGsbqX As String = ""
+
+    Private eljHH39oh4 As String
+    Private jNBH2hqhp9() As String
+    Private W9cHAuSnUp As Form
+
+    Private tBXH1ULReV As New Idiomas
+
+    Public Sub New(ByVal formPadre As Form, Optional ByVal TipoControl As String = Nothing, Optional ByVal valorDefecto As Object = Nothing, Optional ByVal opciones() As String = Nothing)
+
+        ' El Diseñador de Windows Forms requiere esta llamada.
+        InitializeComponent()
+
+        ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
+        tBXH1ULReV.FuerzoClaveIdioma("31392", Nothing)
+        Me.Cursor = Cursors.WaitCursor
+        eljHH39oh4 = TipoControl
+        jNBH2hqhp9 = opciones
+        W9cHAuSnUp = formPadre
+
+        R1gH5d80lJ = valorDefecto
+
+        Dim TipoVentana As BarraSuperior.tipoForm
+        Dim NombreDialogo As String
+        Dim spb As Object
+        spb = 5
+
+        Dim Rw As New RegWin(True)
+        TipoVentana = BarraSuperior.tipoForm.NormalSinParametros
+        NombreDialogo = ""
+
+        If Not TipoControl Is Nothing Then
+
+            'Creamos las variables que voy a necesitar integrar en la venta
+
+            Dim ControlInsertadoEnVentana As Control = Nothing
+
+            Dim miTlPn1 As TableLayoutPanel
+            Dim Altopestas, AnchoLateral As Single
+
+            Select Case UCase(TipoControl)
+                Case tBXH1ULReV.msg(6, "ColorBase")
+                    ControlInsertadoEnVentana = wmmFWa3b23()
+                    NombreDialogo = tBXH1ULReV.msg(7, "DiálogoColoresBase")
+                    LaV6vfrxVh()
+                    Yic6hArSj3()
+                Case tBXH1ULReV.msg(8, "Material")
+                    ControlInsertadoEnVentana = mmSvWl8v1G()
+                    NombreDialogo = tBXH1ULReV.msg(9, "DiálogoSeleccionMateriales")
+                    avCxRfiZUw()
+                Case tBXH1ULReV.msg(10, "ColorMaterial")
+                    ControlInsertadoEnVentana = IPsvQjFuoY()
+                    NombreDialogo = tBXH1ULReV.msg(11, "DiálogoSeleccionColoresMaterial")
+                    Iiax61Jv7Q()
+                Case tBXH1ULReV.msg(12, "EstructuraMaterial")
+                    ControlInsertadoEnVentana = TsgvlT4H5S()
+                    NombreDialogo = tBXH1ULReV.msg(13, "DiálogoSeleccionEstructurasMaterial")
+                    ' When opciones is passed it needs at least one element, or this indexing
+                    ' fails.
+                    If opciones IsNot Nothing Then NombreDialogo += jNBH2hqhp9(0)
+                    aomx2g5efM()
+                Case tBXH1ULReV.msg(14, "Iluminación")
+                    NombreDialogo = tBXH1ULReV.msg(15, "DiálogoIluminaciones")
+                    ControlInsertadoEnVentana = kw01mur6Fm()
+                    Oc2xPSkHXl()
+                Case "Color"
+                    NombreDialogo = tBXH1ULReV.msg(16, "DiálogoColores")
+                    ControlInsertadoEnVentana = w5g1om3Yw4()
+                    H8Yx52TSpi()
+                Case "Varios"
+                    NombreDialogo = tBXH1ULReV.msg(17, "DiálogoVarios")
+                    ControlInsertadoEnVentana = cVm1K0Abdh()
+                    TipoVentana = BarraSuperior.tipoForm.Normal
+            End Select
+
+            miTlPn1 = New TableLayoutPanel
+            If Not ControlInsertadoEnVentana Is Nothing Then
+                With miTlPn1
+                    .Dock = DockStyle.Fill
+                    .Top = spb
+                    .Left = spb
+                    ' This control is the inserted control plus spb on each side. A 300 wide
+                    ' control gives 310.
+                    Me.Width = ControlInsertadoEnVentana.Width + (spb * 2)
+                    Me.Height = ControlInsertadoEnVentana.Height + (spb * 2)
+                    ' The panel goes into the parent form, not into this control.
+                    formPadre.Controls.Add(miTlPn1)
+                    .Visible = True
+                End With
+
+                With ControlInsertadoEnVentana
+                    .Parent = miTlPn1
+                    .Dock = DockStyle.Fill
+                    .Visible = True
+                End With
+
+                With formPadre
+                    ' The frame size is Size minus ClientSize, so the form minimum covers the
+                    ' control minimum plus the frame.
+                    AnchoLateral = .Size.Height - .ClientSize.Height
+                    Altopestas = .Size.Width - .ClientSize.Width
+                    With formPadre
+                        .MinimumSize = New System.Drawing.Size(CInt(ControlInsertadoEnVentana.MinimumSize.Width + Altopestas), CInt(ControlInsertadoEnVentana.MinimumSize.Height + AnchoLateral + Altopestas))
+                        .FormBorderStyle = Windows.Forms.FormBorderStyle.SizableToolWindow
+                    End With
+                End With
+            End If
+            ' The bar is built even when no control matched, and then it gets an empty title.
+            _BarraSuperior = New BarraSuperior(formPadre, NombreDialogo, TipoVentana, Nothing, True, False, Nothing)
+        End If
+        ' The wait cursor set at the start is restored here.
+        Me.Cursor = Cursors.Default
+    End Sub
+
+#Region "funciones internas"
+
+#Region "Colores"
+    Private Sub LaV6vfrxVh()
+        Dim miopciones As Object
+        ' Each returned item must expose a nombre member, since it is read late-bound.
+        miopciones = (New RegWin(True)).Leo_lista_valores(CStr(mPZHctDiGM), False, False, True, False)
+        If Not miopciones Is Nothing Then
+            For Each si As Object In miopciones
+                IKe1jBrJLo().Items.Add(si.nombre)
+            Next
+        End If
+    End Sub
+
+    Private Sub M5m6uwpqTH(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The selected name is copied into the text first, because the lookup below reads by
+        ' that text.
+        IKe1jBrJLo().Text = CStr(IKe1jBrJLo().SelectedItem)
+        Dim Vt As String
+        Vt = (New RegWin(True)).Leer_Valor(CStr(mPZHctDiGM), IKe1jBrJLo().Text, False, False)
+
+        ' The stored value must hold at least three comma-separated parts, or the indexing
+        ' below fails.
+        Dim Vecrgb As Object = Vt.Split(",")
+        te31QiWuSR().Value = Vecrgb(0)
+        oSUF3YPaR6().Value = Vecrgb(1)
+        w6BFTTjiQD().Value = Vecrgb(2)
+
+        Kdf6zPxLpW()
+    End Sub
+
+    Private Sub Yic6hArSj3()
+        ' With no default value the controls keep their designer state.
+        If R1gH5d80lJ Is Nothing Then Exit Sub
+        If CBool(R1gH5d80lJ.StartsWith("32070")) Then
+            t1NF5MVShN().TabIndex = 2
+            Dim vecRGB As Object = R1gH5d80lJ.Substring("1")
+            te31QiWuSR().Value = vecRGB(0)
+            oSUF3YPaR6().Value = vecRGB(1)
+            w6BFTTjiQD().Value = vecRGB(2)
+            Kdf6zPxLpW()
+            t1NF5MVShN().SelectedIndex = 1
+        Else
+            z391AfjVi4().Text = R1gH5d80lJ
+            t1NF5MVShN().SelectedIndex = 0
+        End If
+    End Sub
+
+
+    Private Sub syk6g8XV0H(ByVal e As BarraSuperior.BotonMarcado)
+        If e = BarraSuperior.BotonMarcado.Ok Then
+            ' DialogResult is set only for Ok; other buttons close the window without it.
+            W9cHAuSnUp.DialogResult = Windows.Forms.DialogResult.OK
+            Dim rWin As New RegWin(True)
+            ' Only on the tab with this name is a value saved, and only under a name not
+            ' already in the list, so existing entries are never overwritten.
+            If t1NF5MVShN().SelectedTab.Name.ToUpper = "32096" Then
+                If Not IKe1jBrJLo().Items.Contains(IKe1jBrJLo().Text) Then
+                    ' Refreshes the text from the three values before it is written.
+                    Kdf6zPxLpW()
+                    rWin.Escribir_Valor(CStr(mPZHctDiGM), IKe1jBrJLo().Text, z391AfjVi4().Text, False, False, True)
+                End If
+            End If
+        End If
+        _BarraSuperior.CerrarVentana(e, False, "")
+        Me.ParentForm.Close()
+    End Sub
+
+    Private Sub Bel6dcPs8d(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        TeY6pEMd5R(e, 24, 10, {sv8FVH4Orr().Width / 24, sv8FVH4Orr().Height / 10})
+    End Sub
+    Private Sub GTm64VbMFe(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        TeY6pEMd5R(e, 9, 1, {BxLFgG3orJ().Width / 9, BxLFgG3orJ().Height})
+
+    End Sub
+
+    Private Sub HOl6wR0uYB(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        TeY6pEMd5R(e, 6, 1, {OKlFPLBSq8().Width / 6, OKlFPLBSq8().Height})
+    End Sub
+
+
+    ''' <summary>
+    ''' Finds which cell of a grid of o columns by v rows holds the click; w holds cell width
+    ''' and height. Returns empty text when no cell matches.
+    ''' </summary>
+    Private Function TeY6pEMd5R(ByVal e As System.Windows.Forms.MouseEventArgs, ByVal o As Integer, ByVal v As Integer, ByVal w() As Double) As String
+        Dim y, t, x As Integer
+        Dim retorno As String = ""
+        Dim ft As New RegWin(True)
+        Dim Valoritem As Boolean
+        Dim pfila As String
+        pfila = "32124"
+
+        Valoritem = False
+
+        ' Only the first matching cell counts. Edges are inclusive, so a click on a shared
+        ' border goes to the earlier cell.
+        For i = 1 To v
+            If Not Valoritem Then
+                For j = 1 To o
+                    If Not Valoritem Then
+                        ' Cell bounds are stored as Integer, so fractional cell sizes are
+                        ' rounded here.
+                        y = w(0) * (j - 1)
+                        t = w(0) * j
+                        x = w(1) * (i - 1)
+                        ' In a 24 by 10 grid on a 240 by 100 box, cells are 10 by 10. A click
+                        ' at (35,12) matches column 4 and row 2.
+                        If e.X >= y And e.X <= t And e.Y >= x And e.Y <= CInt(w(1) * i) Then
+                            Dim at As Integer
+                            If o = 9 Then
+                                t = Val(j - 1)
+                                at = Val(ft.Leer_Valor(CStr(pfila), 11, False, False))
+                            ElseIf o = 6 Then
+                                t = Val(j - 1)
+                                at = Val(ft.Leer_Valor(CStr(pfila), 12, False, False))
+                            Else
+                                'Volvemos A transformar el valor recibido (0,1,2) en (pantalla 0,10,20)
+                                t = Val(j - 1) * 10
+                                at = Val(ft.Leer_Valor(CStr(pfila), CStr(i), False, False))
+                            End If
+
+                            ' With 9 or 6 columns the row key is fixed at 11 or 12 and the
+                            ' offset is just the column index. Val turns an empty stored value
+                            ' into 0.
+                            at = at + t
+                            retorno = CStr(at)
+                            z391AfjVi4().Text = CStr(at)
+                            Valoritem = True
+                        End If
+                    End If
+                Next
+            End If
+        Next
+        Return retorno
+    End Function
+
+    Private Sub IHf6EX6c9w(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Dispatches on the type name of the sender's Tag; the sender must expose HexV.
+        Select Case TypeName(sender.Tag)
+            Case "32222"
+                qvr1IXYm18().Text = sender.HexV
+            Case "32266"
+                DlA1Ld9hid().Text = sender.HexV
+            Case "32312"
+                C1p1pWxNYB().Text = sender.HexV
+        End Select
+        Kdf6zPxLpW()
+    End Sub
+    Private Sub HxT6Z0o3lh(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        z391AfjVi4().Text = "32356"
+    End Sub
+    Private Sub NM66ymlmWo(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        z391AfjVi4().Text = "32366"
+    End Sub
+
+    ''' <summary>
+    ''' Color.FromArgb throws unless each component is 0 to 255, so the three value controls
+    ''' must stay in that range.
+    ''' </summary>
+    Private Sub Kdf6zPxLpW()
+        Dim zc, zb, za As Integer
+        za = Val(te31QiWuSR().Value)
+        zb = Val(oSUF3YPaR6().Value)
+        zc = Val(w6BFTTjiQD().Value)
+        qvr1IXYm18().Text = te31QiWuSR().Value
+        DlA1Ld9hid().Text = oSUF3YPaR6().Value
+        C1p1pWxNYB().Text = w6BFTTjiQD().Value
+        jFw1C6E7aq().BackColor = Color.FromArgb(za, zb, zc)
+        z391AfjVi4().Text = za & "32372" & zb & "32378" & zc
+    End Sub
+#End Region
+
+    Private Sub H8Yx52TSpi()
+        Dim wclista As Propiedades
+        wclista = HHP13PuYC9()
+
+        ' Layout stays suspended until the ResumeLayout call after the rows are added.
+        wclista.SuspendLayout()
+        wclista.CheckBoxes = False
+        ' A zero-width first column keeps that column out of sight.
+        wclista.Columns.Add("", 0, HorizontalAlignment.Center)
+        wclista.Columns.Add(tBXH1ULReV.msg(1, "Número"), 30, HorizontalAlignment.Left)
+        wclista.Columns.Add(tBXH1ULReV.msg(2, "Nombre"), 200, HorizontalAlignment.Left)
+        wclista.Columns.Add(tBXH1ULReV.msg(3, "Tipo de piel"), 100, HorizontalAlignment.Left)
+        wclista.Columns.Add(tBXH1ULReV.msg(4, "Fichero .tga"), 100, HorizontalAlignment.Left)
+        wclista.Columns.Add(tBXH1ULReV.msg(5, "Embalse asociado"), 200, HorizontalAlignment.Left)
+        ' Only the local reference is cleared; the list itself stays in the control.
+        wclista = Nothing
+
+
+        Dim Rw As New RegWin(True)
+        Dim cl As Object
+        cl = Rw.Leo_lista_valores(CStr(V0THP5KJhP), False, False, False, True)
+        If Not cl Is Nothing Then
+            For Each sId As String In cl
+                de9xc0mRL0(sId)
+            Next
+        End If
+
+        HHP13PuYC9().ResumeLayout()
+
+    End Sub
+
+#End Region
+
+
+End Class
