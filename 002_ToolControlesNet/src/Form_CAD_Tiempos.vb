@@ -454,9 +454,9 @@ Public Class Form_CAD_Tiempos
 
             Dim _formTiempos As New Form_CAD_Tiempos_2
 
-            _formTiempos.NombreDocumento.Text = _itemxx.Text
+            _formTiempos.Archivo.Text = _itemxx.Text
 
-            With _formTiempos.ListView2
+            With _formTiempos.Listado
                 .Items.Clear()
                 .Columns.Clear()
 
@@ -518,7 +518,7 @@ Public Class Form_CAD_Tiempos
                 Next
             End With
             Dim _util As New Utilidades.Dialogos
-            _util.ResizeColumnas(_formTiempos.ListView2, Nothing)
+            _util.ResizeColumnas(_formTiempos.Listado, Nothing)
 
             _formTiempos.ShowDialog()
 

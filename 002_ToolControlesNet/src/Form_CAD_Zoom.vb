@@ -178,7 +178,7 @@ Public Class Form_CAD_Zoom
     Private Sub CerrarForm()
         Me.acadview1.ClearAll()
         barra.CambioParametro("Zoom", CStr(Me.zFactor))
-        barra.CambioParametro("Transparencia", CStr(Fix(Me.Transparencia.Value * 100)))
+        barra.CambioParametro("Transparencia", CStr(Me.Transparencia.Value))
         barra.CambioParametro("Cerrar", Me.TipoCerrar)
         barra.CerrarVentana(BarraSuperior.BotonMarcado.Cruz, False, "")
 

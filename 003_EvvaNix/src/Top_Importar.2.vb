@@ -1,29 +1,6 @@
 Partial Public Class Top_Importar
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents _attributesHeightBox As EvteTro.CasillaTexto
-    Friend WithEvents _attributesCodeBox As EvteTro.CasillaTexto
-    Friend WithEvents _detailGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents _label3 As System.Windows.Forms.Label
-    Friend WithEvents _groupBox7 As System.Windows.Forms.GroupBox
-    Friend WithEvents _label8 As System.Windows.Forms.Label
-    Friend WithEvents _precisionBox As EvteTro.CasillaTexto
-    Friend WithEvents _label7 As System.Windows.Forms.Label
-    Friend WithEvents _layerPointsBox As EvteTro.CasillaTexto
-    Friend WithEvents _contentList As System.Windows.Forms.ListBox
-    Friend WithEvents _headerLabel As System.Windows.Forms.Label
-    Friend WithEvents _importTab As System.Windows.Forms.TabPage
-    Friend WithEvents _groupBox8 As System.Windows.Forms.GroupBox
-    Friend WithEvents _zoomCheck As EvteTro.CtlCheckBox
-    Friend WithEvents _messageLabel As EvteTro.LabelMensaje
-    Friend WithEvents _label15 As System.Windows.Forms.Label
-    Friend WithEvents _lineCountBox As EvteTro.CasillaTexto
-    Friend WithEvents _languageSelector As EvteTro.Idiomas
-    Friend WithEvents _storageComponent As EvteTro.Almacen
-    Friend WithEvents _mainTabs As System.Windows.Forms.TabControl
-    Friend WithEvents _secondTab As System.Windows.Forms.TabPage
-    Friend WithEvents _lastTab As System.Windows.Forms.TabPage
-
     ''' <summary>
     ''' Builds the import dialog, giving the language selector, the toolbar and the record store the
     ''' same dialog path, then sets up both property lists.
@@ -39,13 +16,13 @@ Partial Public Class Top_Importar
         Dim TituloForm As String = "\Aplicacion\Framework\Tablas\Obretro\Tablas\Obretro\Importacion"
 
         ' This is set before any msg call below, so each column title is read under this path.
-        _languageSelector.CaminoDialogo = TituloForm
+        LanguageSelector.CaminoDialogo = TituloForm
 
         '______________________________________________________
         'Creamos la linea de comando contextual par a cada ventana
         '______________________________________________________
         BarraSuperior = New EvteTro.BarraSuperior(Me, TituloForm)
-        _storageComponent.BarraSuperior = BarraSuperior
+        StoreControl.BarraSuperior = BarraSuperior
 
         Dim objpropiedades As EvteTro.Propiedades
 
@@ -60,12 +37,12 @@ Partial Public Class Top_Importar
         ' The seven multipliers add up to 100, so the columns come close to the full width. The
         ' "Codigo" title is the only one not passed through msg.
         objpropiedades.Columns.Add("Codigo", elementospropiedades * 5)
-        objpropiedades.Columns.Add(_languageSelector.msg(18, "Descripcion"), elementospropiedades * 15)
-        objpropiedades.Columns.Add(_languageSelector.msg(19, "Campo TXT"), elementospropiedades * 15)
-        objpropiedades.Columns.Add(_languageSelector.msg(20, "Clase Origen"), elementospropiedades * 20)
-        objpropiedades.Columns.Add(_languageSelector.msg(21, "Capa Destino"), elementospropiedades * 15)
-        objpropiedades.Columns.Add(_languageSelector.msg(22, "Campo Capa"), elementospropiedades * 15)
-        objpropiedades.Columns.Add(_languageSelector.msg(23, "Validacion"), elementospropiedades * 15)
+        objpropiedades.Columns.Add(LanguageSelector.msg(18, "Descripcion"), elementospropiedades * 15)
+        objpropiedades.Columns.Add(LanguageSelector.msg(19, "Campo TXT"), elementospropiedades * 15)
+        objpropiedades.Columns.Add(LanguageSelector.msg(20, "Clase Origen"), elementospropiedades * 20)
+        objpropiedades.Columns.Add(LanguageSelector.msg(21, "Capa Destino"), elementospropiedades * 15)
+        objpropiedades.Columns.Add(LanguageSelector.msg(22, "Campo Capa"), elementospropiedades * 15)
+        objpropiedades.Columns.Add(LanguageSelector.msg(23, "Validacion"), elementospropiedades * 15)
         ' This only clears the local variable.
         objpropiedades = Nothing
 
@@ -77,10 +54,10 @@ Partial Public Class Top_Importar
         objpropiedades1.EliminarRegistro = False
         elementospropiedades1 = objpropiedades1.Width / 100
         ' Four columns of 25 each also add up to 100.
-        objpropiedades1.Columns.Add(_languageSelector.msg(24, "Nombre"), elementospropiedades1 * 25, HorizontalAlignment.Left)
-        objpropiedades1.Columns.Add(_languageSelector.msg(25, "Unidades"), elementospropiedades1 * 25, HorizontalAlignment.Center)
-        objpropiedades1.Columns.Add(_languageSelector.msg(26, "Tipo"), elementospropiedades1 * 25, HorizontalAlignment.Center)
-        objpropiedades1.Columns.Add(_languageSelector.msg(27, "Longitud"), elementospropiedades1 * 25, HorizontalAlignment.Center)
+        objpropiedades1.Columns.Add(LanguageSelector.msg(24, "Nombre"), elementospropiedades1 * 25, HorizontalAlignment.Left)
+        objpropiedades1.Columns.Add(LanguageSelector.msg(25, "Unidades"), elementospropiedades1 * 25, HorizontalAlignment.Center)
+        objpropiedades1.Columns.Add(LanguageSelector.msg(26, "Tipo"), elementospropiedades1 * 25, HorizontalAlignment.Center)
+        objpropiedades1.Columns.Add(LanguageSelector.msg(27, "Longitud"), elementospropiedades1 * 25, HorizontalAlignment.Center)
         objpropiedades1 = Nothing
     End Sub
 

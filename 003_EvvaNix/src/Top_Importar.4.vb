@@ -2,7 +2,7 @@ Partial Public Class Top_Importar
     Inherits Form
 
 
-    Private Sub HandleMarkedButton(ByVal e As EvteTro.BarraSuperior.BotonMarcado)
+    Private Sub HandleMarkedButton(ByVal e As EvteTro.BarraSuperior.BotonMarcado) Handles StatusBar.BotonPinchado
         If e = 1 Then
             '==========================================================
             'Control de Valores obligatorios
@@ -35,15 +35,15 @@ Partial Public Class Top_Importar
             '==========================================================
             'Carga de datos
             '==========================================================
-            SetInputsLocked(False, Nothing)
-            SetLoadButtonState(False, Nothing)
+            ActLV_REGEDIT(False, Nothing)
+            ActLV_REGEDIT_Table(False, Nothing)
         End If
         ' This runs for every button, and for button 1 only after both checks pass. A failed check
         ' exits first and leaves the window open.
         BarraSuperior.CerrarVentana(e, False, "")
     End Sub
 
-    Private Sub OnBrowseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnBrowseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton.Click
         Dim OpenFileDialog1 As New OpenFileDialog()
 
         '-------------------------------------------
@@ -108,29 +108,29 @@ Partial Public Class Top_Importar
         End Try
     End Sub
 
-    Private Sub OnFieldChangedReload(ByVal _Campo As String)
-        ReloadData()
+    Private Sub OnFieldChangedReload(ByVal _Campo As String) Handles SeptenaryOptionsPanel.OpcionMarcada
+        ActLook()
     End Sub
 
-    Private Sub OnReloadRequested(ByVal sender As Object, ByVal e As System.EventArgs)
-        ReloadData()
+    Private Sub OnReloadRequested(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ActLook()
     End Sub
 
-    Private Sub OnNameChangedReload(ByVal Texto As String)
-        ReloadData()
+    Private Sub OnNameChangedReload(ByVal Texto As String) Handles OptionsPanel.OpcionMarcada
+        ActLook()
     End Sub
 
-    Private Sub OnValueChangedReload(ByVal Texto As String)
-        ReloadData()
+    Private Sub OnValueChangedReload(ByVal Texto As String) Handles OctonaryOptionsPanel.OpcionMarcada
+        ActLook()
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SetInputsLocked(True, Nothing)
-        SetLoadButtonState(True, Nothing)
+    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ActLV_REGEDIT(True, Nothing)
+        ActLV_REGEDIT_Table(True, Nothing)
         LoadFileLines()
     End Sub
 
-    Private Sub AddNewItem(ByVal _Texto As Object)
+    Private Sub AddNewItem(ByVal _Texto As Object) Handles PropertiesStore.CrearNuevoRegistro
         ' The new number is the count plus one, so three items give "4".
         Dim Numero As String = GetPropertiesStore().Items.Count + 1
         Dim Nombre As String = "Carpeta"
@@ -139,22 +139,22 @@ Partial Public Class Top_Importar
     End Sub
 
 
-    Private Sub RemoveItem(ByVal sender As Object, ByVal ITEM As EvteTro.Propiedades.CadaItem)
+    Private Sub RemoveItem(ByVal sender As Object, ByVal ITEM As EvteTro.Propiedades.CadaItem) Handles PropertiesStore.EliminoUnRegistro
         ' A Nothing item is ignored.
         If Not ITEM Is Nothing Then
             GetPropertiesStore().Items.Remove(ITEM)
         End If
     End Sub
 
-    Private Sub ApplyValueFilter(ByVal Valor As String)
-        SetInputsLocked(False, Valor)
-        SetLoadButtonState(False, Valor)
+    Private Sub ApplyValueFilter(ByVal Valor As String) Handles StoreControl.ItemSalvado
+        ActLV_REGEDIT(False, Valor)
+        ActLV_REGEDIT_Table(False, Valor)
     End Sub
 
-    Private Sub ApplyValueAndReload(ByVal Valor As String)
-        SetInputsLocked(True, Valor)
-        SetLoadButtonState(True, Valor)
-        ReloadData()
+    Private Sub ApplyValueAndReload(ByVal Valor As String) Handles StoreControl.ItemSeleccionado
+        ActLV_REGEDIT(True, Valor)
+        ActLV_REGEDIT_Table(True, Valor)
+        ActLook()
     End Sub
 
 End Class

@@ -1,40 +1,62 @@
 Partial Public Class Top_Importar
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
+    ' The controls the code reaches by role, as InitializeComponent builds them.
+    Friend Function GetPropertiesStore() As EvteTro.Propiedades
+        Return PropertiesStore
+    End Function
 
-    Friend WithEvents points3DCheckBox As EvteTro.CtlCheckBox
-    Friend WithEvents pointColorSelector As EvteTro.SelColor
-    Friend WithEvents pointSizeBox As EvteTro.CasillaTexto
-    Friend WithEvents pointFormatPanel As EvteTro.PanelFijoOpciones
-    Friend WithEvents radioP2 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP4 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP3 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP1 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP36 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP35 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP34 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP32 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP33 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP0 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP100 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP99 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP98 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP96 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP97 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP68 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP67 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP66 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP64 As System.Windows.Forms.RadioButton
-    Friend WithEvents radioP65 As System.Windows.Forms.RadioButton
+    Friend Function GetSecondaryProperties() As EvteTro.Propiedades
+        Return SecondaryProperties
+    End Function
+
+    Friend Function GetOptionsPanel() As EvteTro.PanelOpciones
+        Return OptionsPanel
+    End Function
+
+    Friend Function GetSeptenaryOptionsPanel() As EvteTro.PanelOpciones
+        Return SeptenaryOptionsPanel
+    End Function
+
+    Friend Function GetOctonaryOptionsPanel() As EvteTro.PanelOpciones
+        Return OctonaryOptionsPanel
+    End Function
+
+    Friend Function GetContentList() As System.Windows.Forms.ListBox
+        Return ContentList
+    End Function
+
+    Friend Function GetLanguageSelector() As EvteTro.Idiomas
+        Return LanguageSelector
+    End Function
+
+    ' The "txtArchOrigen" box beside the browse button.
+    Friend Function GetFileNameBox() As EvteTro.CasillaTexto
+        Return InputBox
+    End Function
+
+    Friend Function GetLineCountBox() As EvteTro.CasillaTexto
+        Return LineCountBox
+    End Function
+
+    Friend Function GetContentPanel() As System.Windows.Forms.Panel
+        Return ContentPanel
+    End Function
+
+    Friend Function GetBottomPanel() As System.Windows.Forms.Panel
+        Return BottomPanel
+    End Function
+
+    Friend Function GetListPanel() As System.Windows.Forms.Panel
+        Return ListPanel
+    End Function
+
     ''' <summary>
-    ''' The dialog handles this list's add and delete events, and those of attributesProperties, so
-    ''' both fields must stay WithEvents.
+    ''' Adds an empty row to the keyed list: code Numero, description Nombre and the other five
+    ''' fields blank, as ActLV_REGEDIT saves and reloads them.
     ''' </summary>
-    Friend WithEvents symbolsProperties As EvteTro.Propiedades
-    Friend WithEvents attributesProperties As EvteTro.Propiedades
-    Friend WithEvents messageLabel2 As EvteTro.LabelMensaje
-    Friend WithEvents attributesPointBox As EvteTro.CasillaTexto
-#End Region
+    Private Sub CargarNuevoCampo(ByVal Numero As String, ByVal Nombre As String)
+        AddNewItems(Numero, Nombre & ",,,,,")
+    End Sub
 
 End Class

@@ -33,4 +33,35 @@ Partial Class Txt_Almacen
     Friend WithEvents FifthTextBox As EvteTro.CasillaTexto
     Friend WithEvents PropertyEditor As EvteTro.Propiedades
     Friend WithEvents FourthButton As System.Windows.Forms.Button
+    Friend WithEvents _ctlTexto As System.Windows.Forms.RichTextBox
+    Friend WithEvents _Tabs_Almacenes_Forms As System.Windows.Forms.TabControl
+    Friend WithEvents panelFuentes As EvteTro.PanelOpciones
+    Friend WithEvents _pesFonndoImagen As System.Windows.Forms.TabPage
+    Friend WithEvents Pro_Informacion As EvteTro.LabelMensaje
+    Friend WithEvents pro_Cargar As EvteTro.LabelMensaje
+    Friend WithEvents SplitContainer11 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents Menu_Seleccion As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents InvertirSelecinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MarkSeleccionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pro_MostrarSeleccion As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InvertirSeleccionToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListMessageLabel As EvteTro.LabelMensaje
+    Friend WithEvents pro_Lista As System.Windows.Forms.CheckedListBox
+    Friend WithEvents ClonarArchivos As System.Windows.Forms.Label
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents pro_ClonarEstructura As System.Windows.Forms.WebBrowser
+    Friend WithEvents pro_ArchivosDestino As System.Windows.Forms.CheckedListBox
+    Friend WithEvents pro_TxtDestino As System.Windows.Forms.TextBox
+    Friend WithEvents ClonarDestino As System.Windows.Forms.Label
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents Btn_AbrirArchivosDestino As System.Windows.Forms.Button
+    Friend WithEvents pro_ArchivosOrigen As System.Windows.Forms.CheckedListBox
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage15 As System.Windows.Forms.TabPage
+    Friend WithEvents NoticeLabel As EvteTro.LabelMensaje
 End Class

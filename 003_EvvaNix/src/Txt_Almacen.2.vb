@@ -7,7 +7,7 @@ Partial Public Class Txt_Almacen
     Inherits System.Windows.Forms.Form
 
    Friend WithEvents MenuSeparator As System.Windows.Forms.ToolStripSeparator
-   Friend WithEvents InvertSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+   Friend WithEvents InvertirSeleccionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
    Friend WithEvents CheckBoxSaveOnExit As EvteTro.CtlCheckBox
    Friend WithEvents CheckBoxCopyRecords As EvteTro.CtlCheckBox
    Friend WithEvents TitleLabel As System.Windows.Forms.Label
@@ -67,7 +67,15 @@ Partial Public Class Txt_Almacen
        End If
    End Sub
 
-   Private Sub SaveRecord(sender As Object, e As EventArgs)
+   ''' <summary>
+   ''' Brings the enabled state of the option boxes in line with their check boxes once the
+   ''' catalogue is loaded.
+   ''' </summary>
+   Private Sub InitializeStartup()
+       UpdateControlStates()
+   End Sub
+
+   Private Sub SaveRecord(sender As Object, e As EventArgs) Handles MessageLabel.Click
        Dim rows As DataRow()
        Dim keyPath, registryPath As String
        Dim registry As EvteTro.RegWin
@@ -87,7 +95,7 @@ Partial Public Class Txt_Almacen
        Try
            registryPath = _registryPath
            If CheckBoxSaveOnExit.Checked Then
-               SaveEntry(KeywordTextBox.Text, False)
+               SaveEntry(_ctlTexto.Text, False)
                ' Only the changed rows go to the adapter. Updating a copy leaves the table's own
                ' rows marked as changed, so AcceptChanges is needed or the same edits are sent
                ' again on the next save.
@@ -100,7 +108,7 @@ Partial Public Class Txt_Almacen
            keyPath = _registryPath & ""
            dialogs = New EvteTro.Utilidades.Dialogos()
            registry.Borro_lista_valores(keyPath, False)
-           entryName = KeywordTextBox.Text
+           entryName = _ctlTexto.Text
            ' Single quotes are doubled so the name can sit inside a quoted filter literal, e.g.
            ' O'Neil becomes O''Neil.
            rows = _dataTable.Select("" & entryName.Replace("'", "''") & "")
@@ -166,8 +174,8 @@ Partial Public Class Txt_Almacen
        End Try
        ' Runs even when the save failed, because exceptions above are swallowed. Selecting the
        ' whole text lets the next keystroke replace it.
-       KeywordTextBox.Select(0, KeywordTextBox.TextLength)
-       KeywordTextBox.Focus()
+       _ctlTexto.Select(0, _ctlTexto.TextLength)
+       _ctlTexto.Focus()
    End Sub
 
    Private Sub OnFocusTimerTick(sender As Object, e As EventArgs) Handles FocusTimer.Tick

@@ -5,6 +5,7 @@ Partial Public Class Txt_Almacen
     Inherits Form
 
     Dim _rutaDGV As String
+    Dim RutaSugerencias, Sufijo_Iconos, Sufijo_Extra As String
 
 
 #Region "Sugeridor ARK"
@@ -135,7 +136,7 @@ Partial Public Class Txt_Almacen
     End Function
 
 
-    Private Sub UpdateSuggestions(sender As Object, e As EventArgs)
+    Private Sub UpdateSuggestions(sender As Object, e As EventArgs) Handles _ctlTexto.TextChanged
         Dim filasEncontradas As DataRow()
         Dim longitudEncontrada As Integer
         Dim elMax As Integer = 0
@@ -156,11 +157,11 @@ Partial Public Class Txt_Almacen
             ' or auto-fill is offered until another key is pressed.
             If _isPlaced Then Exit Sub
 
-            If txtNombre.Text = "" Then Exit Sub
+            If _ctlTexto.Text = "" Then Exit Sub
 
 
             ''Cojo los elementos que cumplen la primera parte de la clave
-            valorProc = EscapeSearchText(txtNombre.Text)
+            valorProc = EscapeSearchText(_ctlTexto.Text)
             ' This is a prefix match and only decides CheckBoxSaveOnExit: it is checked when no
             ' stored key starts with the typed text.
             filasEncontradas = _dataTable.Select("Clave_Sugerencia Like '" & valorProc & "%'")
@@ -186,18 +187,18 @@ Partial Public Class Txt_Almacen
             ' selected. For example, typing "Tor" loads "Tornillo" and selects "nillo", so the
             ' next keystroke overwrites it.
             If filasEncontradas.Length = 1 And CheckBoxCopyRecords.Checked Then
-                longitud = txtNombre.TextLength
+                longitud = _ctlTexto.TextLength
                 LoadRecordIntoControls(filasEncontradas(0).Item("Clave_Sugerencia"))
                 ''seleccionamos hasta la parte oculta (para seguir escribiendo la siguiente
-                txtNombre.Select(longitud, txtNombre.TextLength)
-                txtNombre.Focus()
+                _ctlTexto.Select(longitud, _ctlTexto.TextLength)
+                _ctlTexto.Focus()
                 Exit Sub
             End If
 
             If filasEncontradas.Length > 0 Then
-                posicion = txtNombre.GetPositionFromCharIndex(txtNombre.TextLength)
+                posicion = _ctlTexto.GetPositionFromCharIndex(_ctlTexto.TextLength)
                 'transformamos a coordenadas de pantalla
-                posicion = txtNombre.PointToScreen(posicion)
+                posicion = _ctlTexto.PointToScreen(posicion)
                 'transformamos a coordenadas de cliente
                 posicion = Me.PointToClient(posicion)
                 ' The list opens 15 pixels below the caret.
@@ -207,7 +208,7 @@ Partial Public Class Txt_Almacen
                     .Location = posicion
                     ' The size comes from a rough 10 pixels per character and 20 pixels per row.
                     ' Three matches with a longest key of 12 characters give 120 by 60, which is
-                    ' then clipped to the form height and to txtNombre's width.
+                    ' then clipped to the form height and to _ctlTexto's width.
                     .Width = elMax * 10
                     .Height = cont * 20
 
@@ -216,8 +217,8 @@ Partial Public Class Txt_Almacen
                     If rect.Height > Me.Height - posicion.Y Then
                         .Height = Me.Height - posicion.Y - _bottomOffset
                     End If
-                    If rect.Width > txtNombre.Width - posicion.X Then
-                        .Width = txtNombre.Width - posicion.X - _rightOffset
+                    If rect.Width > _ctlTexto.Width - posicion.X Then
+                        .Width = _ctlTexto.Width - posicion.X - _rightOffset
                     End If
                     .BringToFront()
                     .Visible = CheckBoxCopyRecords.Checked
@@ -250,7 +251,7 @@ Partial Public Class Txt_Almacen
             If filasEncontradas.Length > 0 Then
                 filaBD = filasEncontradas(0)
                 NombreCtrl = filaBD.Item("Nombre_Mostrar_Sugerencia")
-                txtNombre.Text = NombreCtrl
+                _ctlTexto.Text = NombreCtrl
 
                 ValuesListBox.Visible = False
 
@@ -316,7 +317,7 @@ Partial Public Class Txt_Almacen
 
     End Sub
 
-    Private Sub OnSearchKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnSearchKeyDown(sender As Object, e As KeyEventArgs) Handles _ctlTexto.KeyDown
         ' Every key other than Backspace-with-selection clears _isPlaced, so suggestions resume on
         ' the next text change.
         _isPlaced = False
@@ -326,8 +327,8 @@ Partial Public Class Txt_Almacen
             LoadRecordIntoControls(valorProc)
         End If
         If e.KeyData = Keys.Back Then
-            If txtNombre.SelectedText <> "" Then
-                Dim texto As String = txtNombre.Text
+            If _ctlTexto.SelectedText <> "" Then
+                Dim texto As String = _ctlTexto.Text
                 Try
                     _isPlaced = True
                     ValuesListBox.Hide()
@@ -340,7 +341,7 @@ Partial Public Class Txt_Almacen
 
     End Sub
 
-    Private Sub StartSuggestionTimer(sender As Object, e As EventArgs)
+    Private Sub StartSuggestionTimer(sender As Object, e As EventArgs) Handles _ctlTexto.Leave
         If ValuesListBox.Visible Then
             RefreshTimer = New Timer
             Dim elTimer As Timer = RefreshTimer
@@ -384,28 +385,28 @@ Partial Public Class Txt_Almacen
         End Try
     End Function
 
-    Private Sub OnAddressKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnAddressKeyDown(sender As Object, e As KeyEventArgs) Handles pro_TxtDestino.KeyDown
         If e.KeyData = Keys.Enter Then
             FifthLabel.Text = LanguageSource.msg(3, "")
             Cursor.Current = Cursors.WaitCursor
-            dgvUserInfo.Navigate(txtDireccionWeb.Text)
+            pro_ClonarEstructura.Navigate(pro_TxtDestino.Text)
         End If
     End Sub
 
-    Private Sub OnGoButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnGoButtonClick(sender As Object, e As EventArgs) Handles PrimaryButton.Click
         FifthLabel.Text = LanguageSource.msg(4, "")
         Cursor.Current = Cursors.WaitCursor
-        dgvUserInfo.Navigate(txtDireccionWeb.Text)
+        pro_ClonarEstructura.Navigate(pro_TxtDestino.Text)
     End Sub
 
-    Private Sub OnDocumentNavigated(sender As Object, e As WebBrowserNavigatedEventArgs)
+    Private Sub OnDocumentNavigated(sender As Object, e As WebBrowserNavigatedEventArgs) Handles pro_ClonarEstructura.Navigated
         Cursor.Current = Cursors.Default
 
         Try
-            listWeb.Items.Clear()
+            pro_ArchivosDestino.Items.Clear()
             ' A parent element's innertext includes its children's text, so the same lines recur
-            ' across elements. The Contains check keeps listWeb free of repeats.
-            For Each linea In dgvUserInfo.Document.DomDocument.all
+            ' across elements. The Contains check keeps pro_ArchivosDestino free of repeats.
+            For Each linea In pro_ClonarEstructura.Document.DomDocument.all
 
                 Dim ValorWeb As String = linea.innertext
                 If ValorWeb Is Nothing Then Continue For
@@ -414,15 +415,15 @@ Partial Public Class Txt_Almacen
                 For Each valorBruto As String In ListaElementos
                     valorBruto = valorBruto.Trim()
                     If valorBruto <> "" Then
-                        If Not listWeb.Items.Contains(valorBruto) Then
-                            listWeb.Items.Add(valorBruto)
+                        If Not pro_ArchivosDestino.Items.Contains(valorBruto) Then
+                            pro_ArchivosDestino.Items.Add(valorBruto)
                         End If
                     End If
                 Next
 
             Next
             ' The label shows the number of distinct lines found.
-            FifthLabel.Text = listWeb.Items.Count & LanguageSource.msg(5, " - Informacion en el sitio web")
+            FifthLabel.Text = pro_ArchivosDestino.Items.Count & LanguageSource.msg(5, " - Informacion en el sitio web")
         Catch ex As Exception
 
         End Try

@@ -4,13 +4,11 @@ Imports System.Data.OleDb
 Partial Public Class Txt_Almacen
     Inherits System.Windows.Forms.Form
 
-    Dim NBaseDatos As String
-
-    Private Sub ContextMenuItemClicked(ByVal e As Object, ByVal o As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub ContextMenuItemClicked(ByVal e As Object, ByVal o As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles Menu_Seleccion.ItemClicked
 
         Try
 
-            Dim oContenido As Object = e.contentcontrol
+            Dim oContenido As Object = e.Tag
             Select Case o.ClickedItem.Name
 
                 Case "LVMenuSeleccionar", "LVMenuDeseleccionar"
@@ -94,7 +92,7 @@ Partial Public Class Txt_Almacen
                     Case "LVMenuLimpiarDatos", "LVMenuInvertirModo", "LVMenuLimpiarSeleccion"
 
                         Cursor.Current = Cursors.WaitCursor
-                        LVMenu.Hide()
+                        Menu_Seleccion.Hide()
 
                         Dim oBuilder As OleDbCommandBuilder = New OleDbCommandBuilder(_dataAdapter)
                         _dataAdapter.AcceptChangesDuringFill = True
@@ -125,7 +123,7 @@ Partial Public Class Txt_Almacen
                 dGe = New OleDb.OleDbDataAdapter("SELECT " & cRef & _
                 " FROM" & vbCrLf & "(" & cCmd & _
                 ") frKey",
-                                 "Provider= Microsoft.Jet.OLEDB.4.0; Data Source=" & NBaseDatos & "")
+                                 "Provider= Microsoft.Jet.OLEDB.4.0; Data Source=" & _databasePath & "")
 
                 Dim dTablaAlmacen As New DataSet
                 dGe.Fill(dTablaAlmacen, "tAlmacen")
@@ -139,7 +137,7 @@ Partial Public Class Txt_Almacen
 
     End Sub
 
-    Private Sub OnSubItemRefresh(ByVal e As Object, ByVal o As EvteTro.Propiedades.CadaItem.CadaSubItem)
+    Private Sub OnSubItemRefresh(ByVal e As Object, ByVal o As EvteTro.Propiedades.CadaItem.CadaSubItem) Handles PropertyEditor.ElementoEditado
 
         Try
             LoadItemData(o._CadaItem)
@@ -148,15 +146,15 @@ Partial Public Class Txt_Almacen
 
     End Sub
 
-    Private Sub SetRightClickTag(ByVal e As Object, ByVal o As MouseEventArgs)
+    Private Sub SetRightClickTag(ByVal e As Object, ByVal o As MouseEventArgs) Handles PropertiesPanel.MouseDown, pro_Lista.MouseDown, pro_ArchivosDestino.MouseDown, pro_ArchivosOrigen.MouseDown, PropertyEditor.MouseDown
 
         If o.Button = Windows.Forms.MouseButtons.Right Then
-            LVMenu.Tag = e
+            Menu_Seleccion.Tag = e
         End If
 
     End Sub
 
-    Private Sub SalvarAlmacen(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub SalvarAlmacen(ByVal e As Object, ByVal o As EventArgs) Handles pro_Cargar.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -166,7 +164,7 @@ Partial Public Class Txt_Almacen
             Dim cont As Integer = 0
             Dim LEliminado As Boolean = False
 
-            Select Case TCSBDatos.SelectedTab.Name.ToUpper
+            Select Case SplitContainer11.SelectedTab.Name
 
                 Case "TPDatos"
 
@@ -182,7 +180,7 @@ Partial Public Class Txt_Almacen
 
                 Case "TPDatosUnicoRegistro"
 
-                    LEliminado = SaveEntry(TxtCodigo.Text, False)
+                    LEliminado = SaveEntry(TextBox9.Text, False)
                     If LEliminado Then
                         LCambios = True
                         cont = 1
@@ -191,13 +189,13 @@ Partial Public Class Txt_Almacen
                 Case Else
 
                     Dim G5 As CheckedListBox
-                    Select Case TCSBDatos.SelectedTab.Name.ToUpper
+                    Select Case SplitContainer11.SelectedTab.Name
                         Case "TPDatosDGV"
-                            G5 = LVDGV
+                            G5 = pro_ArchivosOrigen
                         Case "TPDatosSeleccion"
-                            G5 = LVSeleccion
+                            G5 = pro_ArchivosDestino
                         Case "TPDatosTablas"
-                            G5 = LVTablas
+                            G5 = pro_Lista
                     End Select
 
                     For Each cod As String In G5.CheckedItems
@@ -236,7 +234,7 @@ Partial Public Class Txt_Almacen
 
     End Sub
 
-    Private Sub BrowseFile(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub BrowseFile(ByVal e As Object, ByVal o As EventArgs) Handles ListMessageLabel.Click
 
         Try
             FourthLabel.Text = ""
@@ -249,7 +247,7 @@ Partial Public Class Txt_Almacen
                 .AddExtension = True
                 .CheckFileExists = False
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                    txtNombreBD.Text = .FileName
+                    TextBox8.Text = .FileName
                     LoadFileLines()
                 End If
             End With
@@ -264,20 +262,20 @@ Partial Public Class Txt_Almacen
         Try
 
             Dim nombre As String
-            LVTablas.Items.Clear()
+            pro_Lista.Items.Clear()
             Dim infoFich As System.IO.FileInfo
 
-            infoFich = My.Computer.FileSystem.GetFileInfo(txtNombreBD.Text)
+            infoFich = My.Computer.FileSystem.GetFileInfo(TextBox8.Text)
 
             If infoFich.Exists Then
                 FileOpen(12, infoFich.FullName, OpenMode.Input)
                 Do While (Not EOF(12))
                     nombre = LineInput(12)
                     nombre = nombre.Trim
-                    If nombre <> "" Then LVTablas.Items.Add(nombre)
+                    If nombre <> "" Then pro_Lista.Items.Add(nombre)
                 Loop
                 FileClose(12)
-                FourthLabel.Text = LVTablas.Items.Count & LanguageSource.msg(14, " datos recuperados")
+                FourthLabel.Text = pro_Lista.Items.Count & LanguageSource.msg(14, " datos recuperados")
             End If
 
         Catch ex As Exception
@@ -286,17 +284,17 @@ Partial Public Class Txt_Almacen
 
     End Sub
 
-    Private Sub PasteFromClipboard(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub PasteFromClipboard(ByVal e As Object, ByVal o As System.EventArgs) Handles Btn_AbrirArchivosDestino.Click
 
         Cursor.Current = Cursors.WaitCursor
         SixthLabel.Text = LanguageSource.msg(15, "Reading data")
 
         Try
-            LVDGV.Items.Clear()
+            pro_ArchivosOrigen.Items.Clear()
             Dim cadena As String = Clipboard.GetText
             Dim lista As List(Of String) = SplitUniqueLines(cadena)
-            For Each i As String In lista : LVDGV.Items.Add(i) : Next
-            SixthLabel.Text = LVDGV.Items.Count & LanguageSource.msg(16, " datos recuperados")
+            For Each i As String In lista : pro_ArchivosOrigen.Items.Add(i) : Next
+            SixthLabel.Text = pro_ArchivosOrigen.Items.Count & LanguageSource.msg(16, " datos recuperados")
         Catch ex As Exception
         End Try
 
@@ -304,7 +302,7 @@ Partial Public Class Txt_Almacen
 
     End Sub
 
-    Private Sub OnSelectedItemChanged(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnSelectedItemChanged(ByVal e As Object, ByVal o As EventArgs) Handles ValuesListBox.SelectedIndexChanged
 
         Dim nombre As String = ValuesListBox.SelectedItem
         If nombre Is Nothing Then Exit Sub
@@ -312,9 +310,9 @@ Partial Public Class Txt_Almacen
 
     End Sub
 
-    Private Sub OnFocusLeave(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnFocusLeave(ByVal e As Object, ByVal o As EventArgs) Handles RefreshTimer.Tick
 
-        If TxtValor.Focused Or ValuesListBox.Focused Then Exit Sub
+        If _ctlTexto.Focused Or ValuesListBox.Focused Then Exit Sub
 
         ValuesListBox.Visible = False
 

@@ -6,14 +6,13 @@ Partial Public Class Txt_Almacen
     Inherits System.Windows.Forms.Form
 
     Private _databasePath As String
-    Private _registryKey As String
 
 #Region "Funciones comunes"
-    Private Sub RunAutoCadCommand(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RunAutoCadCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click, ThirdButton.Click
 
         Dim mode, previousValue As String
         'La clave
-        Dim key As String = _registryKey & "_1"
+        Dim key As String = _registryPath & "_1"
         Dim enabled As Boolean
         Dim registry As New RegWin(True)
         previousValue = CStr(registry.Borro_valor(key, "", False))
@@ -26,7 +25,7 @@ Partial Public Class Txt_Almacen
         ThirdLabel.Text = LanguageSource.msg(17, "")
         Dim util As New UtilObreTro
         mode = CStr(IIf(enabled, "", ""))
-        registry.Escribir_Valor(_registryKey, "", mode, False, False, True)
+        registry.Escribir_Valor(_registryPath, "", mode, False, False, True)
         util.EjecutoOrdenAutoCAD(Nothing, "", Me)
         ' LoadStoredItems turns this timer off only once its registry value exists; until then the
         ' wait cursor set above stays.
@@ -36,9 +35,9 @@ Partial Public Class Txt_Almacen
         End With
     End Sub
 
-    Private Sub LoadStoredItems(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadStoredItems(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartupTimer.Tick
         Dim value As String
-        Dim key As String = _registryKey & ""
+        Dim key As String = _registryPath & ""
         Dim registry As New RegWin(True)
         Dim names As List(Of String)
         Dim values, entry As Object
@@ -75,13 +74,13 @@ Partial Public Class Txt_Almacen
         End If
     End Sub
 
-    Private Sub CloseAndExit(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CloseAndExit(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
         BarraSuperior.CerrarVentana(EvteTro.BarraSuperior.BotonMarcado.Cerrar, False, "")
         End
     End Sub
 
     Private Sub UpdateControlStates()
-        FirstOptionControl.Enabled = FirstCheckBox.Checked
+        panelFuentes.Enabled = FirstCheckBox.Checked
         SecondTextBox.Enabled = SixthCheckBox.Checked
         FourthTextBox.Enabled = FourthCheckBox.Checked
         ThirdTextBox.Enabled = FifthCheckBox.Checked
@@ -89,16 +88,16 @@ Partial Public Class Txt_Almacen
         FirstTextBox.Enabled = ThirdCheckBox.Checked
         OptionsPanel.Enabled = SecondCheckBox.Checked
         ' The editor list is filled lazily, only on that tab and only while it is empty.
-        If MainTabControl.SelectedTab.Name.ToUpper = "" AndAlso PropertyEditor.Items.Count = 0 Then
+        If _Tabs_Almacenes_Forms.SelectedTab.Name.ToUpper = "" AndAlso PropertyEditor.Items.Count = 0 Then
             PopulateListView()
         End If
     End Sub
 
-    Private Sub OnSettingChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSettingChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstCheckBox.CheckedChanged, SecondCheckBox.CheckedChanged, ThirdCheckBox.CheckedChanged, FourthCheckBox.CheckedChanged, FifthCheckBox.CheckedChanged, SixthCheckBox.CheckedChanged, SeventhCheckBox.CheckedChanged
         UpdateControlStates()
     End Sub
 
-    Private Sub ResizeListsAndStyleCombo(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResizeListsAndStyleCombo(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         Dim dialogs As New Utilidades.Dialogos
         dialogs.ResizeColumnas(PropertiesPanel, Nothing)
         dialogs.ResizeColumnas(PropertyEditor, _columnHeaders)
@@ -109,11 +108,11 @@ Partial Public Class Txt_Almacen
         End With
     End Sub
 
-    Private Sub OnSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SplitContainer11.SelectedIndexChanged
         UpdateControlStates()
     End Sub
 
-    Private Sub DeleteCheckedEntries(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DeleteCheckedEntries(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusLabel.Click
         Dim toRemove As List(Of Propiedades.CadaItem)
         Dim anyChecked As Boolean
         Dim adapter As OleDbDataAdapter
@@ -162,7 +161,7 @@ Partial Public Class Txt_Almacen
         PropertyEditor.Items.clear()
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FourthButton.Click
         PopulateListView()
     End Sub
 
@@ -212,7 +211,7 @@ Partial Public Class Txt_Almacen
         End Try
     End Sub
 
-    Private Sub OnFormHidden(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormHidden(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         ' Hiding the form ends the program just like the close button.
         If Not Me.Visible Then
             BarraSuperior.CerrarVentana(EvteTro.BarraSuperior.BotonMarcado.Cerrar, False, "")
@@ -220,11 +219,11 @@ Partial Public Class Txt_Almacen
         End If
     End Sub
 
-    Private Sub OnTabChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlEventArgs)
+    Private Sub OnTabChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles _Tabs_Almacenes_Forms.Selected
         UpdateControlStates()
     End Sub
 
-    Private Sub FillComboFromRows(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillComboFromRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColorComboBox.DropDown
         Dim index As Integer
         Dim value As String
         ' With no rows the combo keeps its current items.
@@ -238,15 +237,15 @@ Partial Public Class Txt_Almacen
         End If
     End Sub
 
-    Private Sub SyncComboText(ByVal sender As Object, ByVal e As System.EventArgs)
-        ColorTextBox.Text = ColorComboBox.Text
+    Private Sub SyncComboText(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColorComboBox.SelectedIndexChanged
+        _ctlTexto.Text = ColorComboBox.Text
     End Sub
 
-    Private Sub DeleteEntry(ByVal entryName As String, ByRef handled As Boolean)
+    Private Sub DeleteEntry(ByVal entryName As String, ByRef handled As Boolean) Handles WarehouseControl.BeforeItemEliminado
         Dim storedName, folder As String
         Dim registry As New RegWin(True)
         Dim file As FileInfo
-        storedName = registry.Leer_Valor(_registryKey & "", "", False, False)
+        storedName = registry.Leer_Valor(_registryPath & "", "", False, False)
         folder = registry.Leer_Valor("", "", False, False)
         ' handled is set before validation, so it is True even when a name is refused with a
         ' message.
@@ -268,7 +267,7 @@ Partial Public Class Txt_Almacen
         End If
     End Sub
 
-    Private Sub CopyDatabaseFile(ByVal entryName As String, ByRef handled As Boolean)
+    Private Sub CopyDatabaseFile(ByVal entryName As String, ByRef handled As Boolean) Handles WarehouseControl.BeforeItemSalvado
         Dim folder, target As String
         Dim isNew As Boolean
         Dim existing As FileInfo
@@ -306,14 +305,14 @@ Partial Public Class Txt_Almacen
             copied = source.CopyTo(target)
             ' The new name is written only after CopyTo succeeds, so the registry never points at
             ' a file that wasn't copied.
-            registry.Escribir_Valor(_registryKey & "", "", WarehouseControl.text, False, False, True)
+            registry.Escribir_Valor(_registryPath & "", "", WarehouseControl.text, False, False, True)
             TryLoadDatabase()
         End If
     End Sub
 
-    Private Sub SaveValueAndRefresh(ByVal value As String)
+    Private Sub SaveValueAndRefresh(ByVal value As String) Handles WarehouseControl.ItemSeleccionado
         Dim registry As New RegWin(True)
-        registry.Escribir_Valor(_registryKey & "", "", WarehouseControl.text, False, False, True)
+        registry.Escribir_Valor(_registryPath & "", "", WarehouseControl.text, False, False, True)
         TryLoadDatabase()
     End Sub
 

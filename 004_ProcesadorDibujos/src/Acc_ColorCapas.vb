@@ -41,7 +41,7 @@ Public Class Acc_ColorCapas
                     End If
                 End With
             Else
-                LeerDelRegistro += ";claves"
+                LeerDelRegistro = EnWin
                 Dim cadenaleida As String = ""
                 If Not Reg.Existe_clave(LeerDelRegistro, False, False) Then
                     Reg.Creo_clave_registro(LeerDelRegistro, True, False)
@@ -60,6 +60,13 @@ Public Class Acc_ColorCapas
             End If
         Catch ex As Exception
         End Try
+    End Sub
+    ''' <summary>
+    ''' Al cargar la acción ("ACCIONACTUAL") lee la lista de capas y colores; al aceptar la guarda.
+    ''' </summary>
+    Public Overrides Sub ref_cambia_caminos_menu(ByVal camino As String)
+        If camino = "ACCIONACTUAL" Then camino = Modo._ARK_Path
+        GestionoPropiedades(camino)
     End Sub
     Private Sub AnadirLinea(ByVal ClaveColor As String, ByVal Valor As String)
         Dim Lst As EvteTro.Propiedades = Me.ListaCapas

@@ -73,7 +73,7 @@ Partial Class Acciones
         Me.ListaAcciones._ARK_Drag = False
         Me.ListaAcciones._ARK_Drop = False
         Me.ListaAcciones._ARK_DropSelf = False
-        Me.ListaAcciones._ARK_Origen = EvteTro.ArbolVista.ArbolVista.Origen.XML
+        Me.ListaAcciones._ARK_Origen = EvteTro.ArbolVista.ArbolVista.Origen.RegistroW
         Me.ListaAcciones._ARK_Path = "ProcesadorDibujos\Acciones"
         Me.ListaAcciones._ARK_soloPrimerNivel = True
         Me.ListaAcciones._ARK_TipoControl = EvteTro.ArbolVista.ArbolVista.TipoControl.NONE

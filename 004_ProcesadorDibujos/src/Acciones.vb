@@ -78,6 +78,7 @@ Public Class Acciones
         Almacen.BarraSuperior = BarraSuperior
     End Sub
     Private Sub Acciones_Load(sender As Object, e As EventArgs) Handles Me.Load
+        CargarDatosIniciales()
         ListaAcciones.Refresh()
     End Sub
 
@@ -130,9 +131,9 @@ Public Class Acciones
             End
         End If
         Dim dtextos As New EvteTro.Utilidades.Dialogos
-        Ventana = dtextos.BuscoControlByName("GROUPBOX1", ClaseActual)
+        Ventana = dtextos.BuscoControlByName("GRUPO", ClaseActual)
         If Ventana Is Nothing Then
-            MsgBox("La acción no llama al control groupbox1, hay que corregirlo")
+            MsgBox("La acción no llama al control grupo, hay que corregirlo")
             End
         End If
         Dim panel2 As SplitterPanel = PanelGeneral.Panel2

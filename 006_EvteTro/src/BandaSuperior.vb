@@ -319,12 +319,23 @@ Public Property MargenX() As Single
         BackwardDiagonal = 3
         None = 4
         HorizontalInversa = 5
+        ' Names the callers' designers use: topToBottom is the vertical gradient, and Default and
+        ' Inicial are the property's default (None).
+        topToBottom = Vertical
+        [Default] = None
+        Inicial = None
     End Enum
 
 
     Public Enum Orientado
         Horizontal = 0
         Vertical = 1
+        ' Names the callers' designers use; OnPaint draws any value other than Horizontal as
+        ' Vertical.
+        Both = 2
+        Derecha = 3
+        Hor_Pos_123 = 4
+        Left = 5
     End Enum
     ' Obtain the real curvature (as it cannot be greater than half the width or height in any case)
     Private ReadOnly Property InternalCurvatureSize() As Integer

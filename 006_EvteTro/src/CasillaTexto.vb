@@ -27,6 +27,38 @@ Public Class CasillaTexto
         Texto
         RealUniversal
         Angulo
+        ' Names the callers' designers use: another spelling or language of a member above takes its
+        ' value; the rest are types of their own, which the Text setter stores as given.
+        [Integer] = Entero
+        T_Entero = Entero
+        [Decimal] = Real
+        [Double] = Real
+        Float = Real
+        float_positivoNegativo = Real
+        Decimales = Real
+        ConDecimales = Real
+        NumeroDecimal = Real
+        Numerico_Decimales = Real
+        Numerico_Real = Real
+        Dato_numerico_real = Real
+        Números_Reales = Real
+        Cadena = Texto
+        [String] = Texto
+        TD_STRING = Texto
+        ARKString = Texto
+        TextoLibre = Texto
+        TextoNormal = Texto
+        Alfanumerico = Texto
+        Entero_positivo = 5
+        RealPositivo = 6
+        Decimal_positivo = RealPositivo
+        Numerico = 7
+        T_numerico = Numerico
+        Numero = 8
+        Numeros = Numero
+        Letras = 9
+        Fichero = 10
+        TD_STRING_UPPER = 11
     End Enum
 
     Private mVariasFuentes As Boolean = False

@@ -78,8 +78,8 @@ Public NotInheritable Class FormAyuda
 
         If ColocarSobreRaton Then
             'significa que se coloca al lado del raton
-            Dim punto As New Win32.Api.POINTAPI
-            Win32.Api.GetCursorPos(punto)
+            Dim punto As New Nativos.Win32Api.POINTAPI
+            Nativos.Win32Api.GetCursorPos(punto)
             Me.Top = punto.y
             Me.Left = punto.x - Me.Width / 2
         Else

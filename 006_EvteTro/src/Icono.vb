@@ -770,10 +770,15 @@ Public Class Icono
         MCArmarios = 52
         Degradados = 53
         Fotos = 54
+        ' Names the callers' designers use.
+        Bloque = 55
+        Linea = 56
     End Enum
     Public Enum tipoControl
         icono
         dibujar
+        ' Name the callers' designers use.
+        invisble = 2
     End Enum
 #End Region
 End Class

@@ -25,10 +25,106 @@ Public Class LabelMensaje
         selPorPuntos
         selContornos
         abrir
+        ' Names the callers' designers use: another spelling or language of a member above takes its
+        ' value; the rest are forms of their own, which keep the Image the designer gives them.
+        Ninguna = SinImagen
+        Ninguno = SinImagen
+        Errores = Errata
+        Ajustes = 19
+        arriba = 20
+        Avance_Automatico = 21
+        borde = 22
+        Borde_Flujo_Estrecho = 23
+        Boton = 24
+        Boton_Rectangular = 25
+        Buscar = 26
+        Casilla = 27
+        Circulo = 28
+        Circulo_Rectangulo = 29
+        Cuad_Linea_Inteligente = 30
+        Cuadrada = 31
+        Cuadrado = Cuadrada
+        Enlace = 32
+        Fecha = 33
+        flecha = 34
+        flecha2 = 35
+        flecha3 = 36
+        flecha8 = 37
+        Flecha9 = 38
+        FlechaDerecha = 39
+        Flecha_derecha = FlechaDerecha
+        Interjección = 40
+        InterrogacionCirculo = 41
+        Lateral = 42
+        MasculinoFemenino = 43
+        Negrita = 44
+        Normal = 45
+        Opcion = 46
+        Oval = 47
+        PadronGrupoDialogo = 48
+        Puntero = 49
+        Rectangulo = 50
+        Rectangular = Rectangulo
+        Rectangle = Rectangulo
+        rectangleRoundedSide2D = 51
+        Redonda = 52
+        Redondeada = 53
+        Redondeado = Redondeada
+        Rounded = Redondeada
+        RoundedRectangle = 54
+        Resaltes = 55
+        SinCuadrado = 56
+        Slider = 57
+        Sobresaliente = 58
+        subrayado = 59
+        Superior_izquierda = 60
+        T_Grupos = 61
+        TablaHorizontal = 62
+        Tag = 63
+        TEXTO_DEFECTO = 64
+        TextoMasImagenesAviso = 65
+        TextoMasImagenesDescripcion = 66
     End Enum
     Public Enum Tipo
         Boton = 0
         Mensaje = 1
+        ' Names the callers' designers use: Button is Boton, and a label (etiqueta) is a Mensaje;
+        ' the rest are types of their own.
+        Button = Boton
+        Etiqueta = Mensaje
+        Label = Mensaje
+        Adelante = 2
+        Alerta = 3
+        AreaTexto = 4
+        Aviso = 5
+        Borde_Telvovik = 6
+        Elemento = 7
+        ExtraLocal = 8
+        Gradient = 9
+        IconoActivacion = 10
+        Imagen = 11
+        Info = 12
+        Informacion = 13
+        Label2 = 14
+        LabelTelefono = 15
+        Local = 16
+        Mensaje_Informacion = 17
+        Modificar = 18
+        Normal = 19
+        Pares = 20
+        Peligro = 21
+        Pregunta = 22
+        RadioButton = 23
+        reset = 24
+        SI = 25
+        Solo_Imagen = 26
+        Subtitulo = 27
+        T_Interruptor = 28
+        Texto = 29
+        TextoGeneral = 30
+        Tip_Fondo_Luz_y_Titulo = 31
+        ToolStripGradientBegin = 32
+        Valor = 33
     End Enum
 
     'devuelve y define la imagen del control

@@ -40,9 +40,15 @@ Partial Public Class MenusSeleccion
     Friend WithEvents TxCmb11 As EvteTro.LabelMensaje
     Friend WithEvents btBtCmb01_1 As EvteTro.BarraEstado
     Friend WithEvents TxCmb12 As EvteTro.LabelMensaje
-    Friend WithEvents seleccion As EvteTro.BandaSuperior
+    Friend WithEvents seleccion As System.Windows.Forms.ListBox
     Friend WithEvents BottomSuperior1 As EvteTro.BandaSuperior
     Friend WithEvents BottomSuperior2 As EvteTro.BandaSuperior
     Friend WithEvents btBtCmb01_4 As EvteTro.BarraEstado
     Friend WithEvents Arquitectura As EvteTro.BandaSuperior
+    Friend WithEvents Nombres As EvteTro.Propiedades
+    Friend WithEvents CheckCasillas As EvteTro.Propiedades
+    Friend WithEvents Comstr As System.Windows.Forms.ComboBox
+    Friend WithEvents txtstr As System.Windows.Forms.TextBox
+    Friend WithEvents picFuente As System.Windows.Forms.PictureBox
+    Friend WithEvents Lbltooltip As System.Windows.Forms.Label
 End Class

@@ -331,5 +331,88 @@ Partial Public Class MenusSeleccion
 
 #End Region
 
+#Region "Controles de cada tipo"
+    ' Under these names the code reaches the colour table's controls, the panel each TipoControl
+    ' puts into the window and the loader that fills it. The panels and the colour table are
+    ' declared, but nothing in the files creates them.
+    Private Function IKe1jBrJLo() As ComboBox
+        Return nombres_colores
+    End Function
+    Private Function te31QiWuSR() As TrackBar
+        Return trackbar_rojo
+    End Function
+    Private Function oSUF3YPaR6() As TrackBar
+        Return trackbar_verde
+    End Function
+    Private Function w6BFTTjiQD() As TrackBar
+        Return trackbar_azul
+    End Function
+    Private Function t1NF5MVShN() As TabControl
+        Return TablaColores3
+    End Function
+    Private Function z391AfjVi4() As EvteTro.CasillaTexto
+        Return color_seleccionado
+    End Function
+    Private Function sv8FVH4Orr() As PictureBox
+        Return Colores
+    End Function
+    Private Function BxLFgG3orJ() As PictureBox
+        Return ColoresNormales
+    End Function
+    Private Function OKlFPLBSq8() As PictureBox
+        Return ColoresGrises
+    End Function
+    Private Function qvr1IXYm18() As Label
+        Return lbl_rojo
+    End Function
+    Private Function DlA1Ld9hid() As Label
+        Return lbl_verde
+    End Function
+    Private Function C1p1pWxNYB() As Label
+        Return lbl_azul
+    End Function
+    Private Function jFw1C6E7aq() As PictureBox
+        Return visor_color
+    End Function
+    Private Function HHP13PuYC9() As Propiedades
+        Return Nombres
+    End Function
+    Private Function wmmFWa3b23() As Panel
+        Return TablaColores
+    End Function
+    Private Function mmSvWl8v1G() As Panel
+        Return pnMenu
+    End Function
+    Private Function IPsvQjFuoY() As Panel
+        Return pnSeleccion
+    End Function
+    Private Function TsgvlT4H5S() As Panel
+        Return pnPropiedadesBloques
+    End Function
+    Private Function kw01mur6Fm() As Panel
+        Return FuentesTexto
+    End Function
+    Private Function w5g1om3Yw4() As Panel
+        Return pnPropiedades
+    End Function
+    Private Function cVm1K0Abdh() As Panel
+        Return MenuOpciones
+    End Function
+    Private Sub avCxRfiZUw()
+        IniciarMenus()
+    End Sub
+    Private Sub Iiax61Jv7Q()
+        CargarArchivoLIN()
+    End Sub
+    Private Sub aomx2g5efM()
+        visor_archivos()
+    End Sub
+    Private Sub Oc2xPSkHXl()
+        listadomapa()
+    End Sub
+    Private Sub de9xc0mRL0(ByVal sId As String)
+        AgregarServidor(sId)
+    End Sub
+#End Region
 
 End Class

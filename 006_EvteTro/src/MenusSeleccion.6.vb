@@ -160,6 +160,18 @@ Partial Public Class MenusSeleccion
 
 #End Region
 
+    ' The file list and folder tree of the viewer (the two halves of SplitContainer1).
+    Private ReadOnly Property vn_Lista() As EvteTro.ListaVista.ListaVista
+        Get
+            Return ListViewBloques
+        End Get
+    End Property
+    Private ReadOnly Property vn_Arbol() As EvteTro.ArbolVista.ArbolVista
+        Get
+            Return TreeViewBloques
+        End Get
+    End Property
+
     ' Funcion que lee el registro windows para luego a traves del split cargar los distintos niveles del arbol
     Private Sub visor_archivos()
         Dim vn_arch As RegWin = New RegWin(True)
@@ -213,7 +225,7 @@ Partial Public Class MenusSeleccion
                     ' below because strReg is set.
                     _path = vn_arch.Leer_Valor(._ARK_Config_Path, "Rutas", False, False)
                     With vn_Arbol
-                        ._ARK_Origen = ArbolVista.ArbolVista.Origen.RegistroW
+                        ._ARK_Origen = EvteTro.ArbolVista.ArbolVista.Origen.RegistroW
                         ._ARK_Path = "HKEY_CURRENT_USER\Software\PkDlg\ACKNOWLEDGE"
                         ._ARK_Valor = _path
                         .Refresh()
@@ -235,7 +247,7 @@ Partial Public Class MenusSeleccion
                     Dim Registro As String = vn_arch.Leer_Valor(._ARK_Config_Path, "Rutas", False, False)
 
                     With vn_Arbol
-                        ._ARK_Origen = ArbolVista.ArbolVista.Origen.Archivos
+                        ._ARK_Origen = EvteTro.ArbolVista.ArbolVista.Origen.Archivos
                         ._ARK_Path = jNBH2hqhp9(1)
                         ._ARK_Valor = Registro
                         ._ARK_Titulo = jNBH2hqhp9(2)

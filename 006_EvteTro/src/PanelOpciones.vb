@@ -185,6 +185,34 @@ Public Class PanelOpciones
         XML = 0
         Archivos = 1
         RegistroW = 2
+        ' Names the callers' designers use: another word for a member above takes its value; the
+        ' rest are origins of their own, which load no options.
+        Archivo = Archivos
+        Fichero = Archivos
+        File = Archivos
+        ArchivoXML = XML
+        caldatoXML = XML
+        Path_Registro = RegistroW
+        RegEditor = RegistroW
+        __ArrayList = 3
+        ArchivoGrupoPath = 4
+        Automatico = 5
+        Blocs = 6
+        Codigo = 7
+        Construccion = 8
+        cuadro_lista_util = 9
+        Disco = 10
+        Errores = 11
+        FuteDatosCSV = 12
+        Ini = 13
+        Interno = 14
+        Internos = Interno
+        ListaAutoCAD = 15
+        MANUAL = 16
+        Objetos = 17
+        Path = 18
+        SitiosMaterialesIfc = 19
+        Texto = 20
     End Enum
     <DefaultValueAttribute(GetType(Origen), "1")> _
     <CategoryAttribute("_ZalmeTro")> _
@@ -213,6 +241,30 @@ Public Class PanelOpciones
         Image_Label_SingleSelect = 10
         ComboBox = 11
         ListBox = 12
+        ' Names the callers' designers use: Lista is the ListBox; the rest are types of their own,
+        ' which build no option controls.
+        Lista = ListBox
+        Alineacion = 13
+        Configuracion = 14
+        cuadrado = 15
+        Formatos = 16
+        Imagenes_y_zoom = 17
+        Importaciones = 18
+        Lista_Fuentes = 19
+        Lista_Sencilla = 20
+        ListaCompatibleAlmacenPalabras = 21
+        listaMultiple = 22
+        NoFijo = 23
+        Opciones = 24
+        Pictures = 25
+        Separadores = 26
+        simple = 27
+        SoloUno = 28
+        T_Payload = 29
+        Text = 30
+        Texto = Text
+        TextoIni = 31
+        Tree = 32
     End Enum
     <DefaultValueAttribute(GetType(TiposLista), "0")> _
     <DescriptionAttribute("Tipo de control a usar para hacer la lista.")> _

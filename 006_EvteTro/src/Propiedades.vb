@@ -1612,6 +1612,15 @@ Public Class Propiedades
                 delTexto = 1
                 RegistroW = 2
                 INI = 3
+                ' Names the callers use: Registro is the Windows registry; the rest are origins of
+                ' their own.
+                Registro = RegistroW
+                Directo = 4
+                Directorio = 5
+                Grafico = 6
+                Interno = 7
+                Ninguno = 8
+                Objetos = 9
             End Enum
 
             Public Enum TipoItem
@@ -1635,6 +1644,20 @@ Public Class Propiedades
                 Icono = 18
                 CapitulosMediciones = 20
                 Personalizable = 99
+                ' Names the callers use: another word for a member above takes its value; the rest
+                ' are items of their own.
+                Texto = Text
+                CajaTexto = Text
+                Etiqueta = Label
+                SiNo = CheckBox
+                Botone = 21
+                Columna = 22
+                Imagen = 23
+                Lista = 24
+                Lista_de_Cursos = 25
+                Lista_Valores = 26
+                Texto_BotonPopUp = 27
+                Texto_Label = 28
             End Enum
 
             Public Structure datos

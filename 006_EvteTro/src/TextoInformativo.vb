@@ -157,9 +157,9 @@ Public Class TextoInformativo 'Clase para componer textos de ayuda para los dial
                     ' Text starting with "{" is treated as RTF. An empty Text throws here and the
                     ' catch ends the paint.
                     If datos.Substring(0, 1) = "{" Then
-                        .TextoAyuda.RTF = datos
+                        .Mensaje.RTF = datos
                     Else
-                        .TextoAyuda.Text = datos
+                        .Mensaje.Text = datos
                         ' Plain text gets 50 px more height than the measured text; RTF does not.
                         offset = 50
                     End If

@@ -147,4 +147,24 @@ Partial Public Class Formulario
 
     End Sub
 
+    ''' <summary>
+    ''' Ok takes the offset typed in X, Y and Z as the final vector; any other button leaves it at zero.
+    ''' </summary>
+    Private Sub BarraEstado1_BotonPinchado(ByVal boton As EvteTro.BarraSuperior.BotonMarcado)
+        If boton = EvteTro.BarraSuperior.BotonMarcado.Ok Then
+            VectorFinal = New Vector3d(x.GetSingle, y.GetSingle, z.GetSingle)
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        Else
+            VectorFinal = New Vector3d
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        End If
+    End Sub
+
+    Private Sub z_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        ' Enter in the last box accepts the offset, as Ok does.
+        If e.KeyCode = Keys.Enter Then
+            BarraEstado1_BotonPinchado(EvteTro.BarraSuperior.BotonMarcado.Ok)
+        End If
+    End Sub
+
 End Class

@@ -2,10 +2,10 @@ Imports Autodesk.AutoCAD.Runtime
 Imports Autodesk.AutoCAD.DatabaseServices
 Imports Autodesk.AutoCAD.ApplicationServices
 Imports Autodesk.AutoCAD.EditorInput
-Imports AutoCAD = UtilidadesNET.AutoCAD
+Imports AutoCAD = StartDialog.UtilidadesNET.AutoCAD
 Imports Autodesk.AutoCAD.Colors
 Imports EvteTro
-Imports Utiles = UtilidadesNET
+Imports Utiles = StartDialog.UtilidadesNET
 Imports App = Autodesk.AutoCAD.ApplicationServices.Application
 
 Partial Public Class Tramas
@@ -87,8 +87,8 @@ Partial Public Class Tramas
             _isUpdating = True
 
             ' The current control values are kept before the hatch values replace them.
-            _scaleValue = EscalaActual.GetSingle
-            _angleValue = AnguloActual.GetSingle
+            _scaleValue = ChB02Alt.GetSingle
+            _angleValue = txbDecRadio.GetSingle
 
             Dim maestoaux As Single = CType(_currentHatch.PatternScale, Single)
             ' PatternAngle is in radians and is shown in degrees, for example 0.7854 becomes 45.
@@ -99,7 +99,7 @@ Partial Public Class Tramas
 
             Dim utilAcad As New Utiles.AutoCAD
             Dim colorHatch As String = utilAcad.ColorToString(_currentHatch.Color)
-            CapaSombreado.Text = _currentHatch.Layer
+            cbDir.Text = _currentHatch.Layer
 
             Select Case _currentHatch.PatternType
 
@@ -107,10 +107,10 @@ Partial Public Class Tramas
 
                     If _currentHatch.IsGradient Then
 
-                        Estilo_Sombreado._ARK_Valor = "_gradient"
+                        panelOpciones._ARK_Valor = "_gradient"
 
                         Dim ageoradian As Utiles.Geometria = New Utiles.Geometria
-                        Angulo_degradado.Text = ageoradian.RadiansToDegrees(_currentHatch.GradientAngle)
+                        tbD4Radio.Text = ageoradian.RadiansToDegrees(_currentHatch.GradientAngle)
 
                         Dim colores As Object = _currentHatch.GetGradientColors
 
@@ -118,22 +118,22 @@ Partial Public Class Tramas
 
                         ' The gradient colour at index 1 goes to the first colour control, and
                         ' index 0 goes to the second.
-                        color1degradado._ARK_Valor = utilAcadDeg.ColorToString(colores(1))
-                        color2degradado._ARK_Valor = utilAcadDeg.ColorToString(colores(0))
+                        ColorSlted._ARK_Valor = utilAcadDeg.ColorToString(colores(1))
+                        LbE2Color._ARK_Valor = utilAcadDeg.ColorToString(colores(0))
                         ' The box is checked for two-colour mode, the inverse of
                         ' GradientOneColorMode. The second colour panel is visible only in that
                         ' mode.
-                        DegradadoUnColor.Checked = Not _currentHatch.GradientOneColorMode
-                        PanelSegundoColor.Visible = DegradadoUnColor.Checked
+                        LbB1Local.Checked = Not _currentHatch.GradientOneColorMode
+                        clrPnl.Visible = LbB1Local.Checked
                         ' A shift of exactly zero counts as centred; any other value does not.
                         If _currentHatch.GradientShift = 0 Then
-                            DegradadoCentrado.Checked = True
+                            chxC4Rotate.Checked = True
                         Else
-                            DegradadoCentrado.Checked = False
+                            chxC4Rotate.Checked = False
                         End If
 
-                        Variante._ARK_Valor = Me._currentHatch.GradientName
-                        Variante.Refresh()
+                        seleccionBlock._ARK_Valor = Me._currentHatch.GradientName
+                        seleccionBlock.Refresh()
 
 
                     Else
@@ -149,29 +149,29 @@ Partial Public Class Tramas
                                 ' Both SOLID and GRAVEL are shown as solid fills, with the hatch
                                 ' colour in the fill colour control.
                                 Case "SOLID", "GRAVEL"
-                                    colorSuelo._ARK_Valor = colorHatch
-                                    Estilo_Sombreado._ARK_Valor = "_solid"
+                                    ColorSlted1._ARK_Valor = colorHatch
+                                    panelOpciones._ARK_Valor = "_solid"
                                 Case Else
-                                    Trama._ARK_Valor = nombrePatron
-                                    Trama.Refresh()
-                                    Estilo_Sombreado._ARK_Valor = "_non-solid"
-                                    colorSoloTrama._ARK_Valor = colorHatch
+                                    btSelBlock._ARK_Valor = nombrePatron
+                                    btSelBlock.Refresh()
+                                    panelOpciones._ARK_Valor = "_non-solid"
+                                    L1Color1._ARK_Valor = colorHatch
                             End Select
                         End If
                     End If
 
                 Case HatchPatternType.UserDefined
-                    Estilo_Sombreado._ARK_Valor = "_non-solid"
+                    panelOpciones._ARK_Valor = "_non-solid"
                     ' For user-defined hatches the scale field shows the line spacing instead of
                     ' PatternScale.
                     maestoaux = CType(_currentHatch.PatternSpace, Single)
-                    doble.Checked = _currentHatch.PatternDouble
-                    colorSoloTrama._ARK_Valor = colorHatch
+                    txbInvocacion.Checked = _currentHatch.PatternDouble
+                    L1Color1._ARK_Valor = colorHatch
             End Select
 
-            EscalaSombreado.Text = maestoaux
-            angulosombreado.Text = angulomaestoaux
-            Estilo_Sombreado.refresh()
+            ChB02Alt.Text = maestoaux
+            txbDecRadio.Text = angulomaestoaux
+            panelOpciones.refresh()
 
             ' When called from PickHatchEntity the tab layout and sliders are left unchanged.
             If asombreado Then
@@ -273,32 +273,32 @@ Partial Public Class Tramas
     REM esta función gestiona los hab-deshab de los combos
     Private Sub ShowPanelForPatternType(s As String)
         Try
-            colorSoloTrama.Enabled = True
-            OpcionesTrama.Enabled = True
-            doble.Enabled = False
-            Trama.Visible = False
-            colorSuelo.Visible = False
-            LtSuelo.Visible = False
-            OpcionesRelleno.Enabled = False
-            OpcionesDegradado.Visible = False
+            L1Color1.Enabled = True
+            PnlTema.Enabled = True
+            txbInvocacion.Enabled = False
+            btSelBlock.Visible = False
+            ColorSlted1.Visible = False
+            PicBoxSeccion.Visible = False
+            PnlOpciones.Enabled = False
+            Pctb2rr.Visible = False
             Dim SeleccionActivada As Control = Nothing
             ' Matching ignores case. "_GRADIENT" and "GRADIENT" are handled as different cases,
             ' and any unlisted value leaves only the defaults set above.
             Select Case s.ToUpper
                 Case "SOLID"
-                    SeleccionActivada = Trama
-                    OpcionesRelleno.Enabled = True
+                    SeleccionActivada = btSelBlock
+                    PnlOpciones.Enabled = True
                 Case "_GRADIENT"
-                    SeleccionActivada = colorSuelo
-                    colorSoloTrama.Enabled = False
-                    OpcionesTrama.Enabled = False
+                    SeleccionActivada = ColorSlted1
+                    L1Color1.Enabled = False
+                    PnlTema.Enabled = False
                 Case "_NON-SOLID"
-                    doble.Enabled = True
-                    SeleccionActivada = LtSuelo
-                    OpcionesRelleno.Enabled = True
+                    txbInvocacion.Enabled = True
+                    SeleccionActivada = PicBoxSeccion
+                    PnlOpciones.Enabled = True
                 Case "GRADIENT"
-                    OpcionesDegradado.Visible = True
-                    OpcionesDegradado.Enabled = True
+                    Pctb2rr.Visible = True
+                    Pctb2rr.Enabled = True
             End Select
             If Not SeleccionActivada Is Nothing Then
                 SeleccionActivada.Visible = True
@@ -316,8 +316,8 @@ Partial Public Class Tramas
             ' tramacompleta must hold at least two comma-separated parts, for example "2,45" sets
             ' scale 2 and angle 45.
             Dim auxsecuencia As Object = tramacompleta.Split(",")
-            EscalaSombreado.Text = auxsecuencia(0)
-            angulosombreado.Text = auxsecuencia(1)
+            ChB02Alt.Text = auxsecuencia(0)
+            txbDecRadio.Text = auxsecuencia(1)
             ApplyControlsToHatch()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
             Exit Try
@@ -391,23 +391,23 @@ Partial Public Class Tramas
     End Sub
 
     ''' <summary>
-    ''' True turns the sliders on, selects TabFONT and removes the Muros and Tuberias tabs. False
+    ''' True turns the sliders on, selects TabPage3 and removes the Muros and Tuberias tabs. False
     ''' puts those tabs back at the end of the tab list. The Contains checks stop a tab from being
     ''' removed or added twice.
     ''' </summary>
     Private Sub SetDetailTabsVisible(ocultar As Boolean)
 
         Try
-            EscalaSombreado._ARK_Slider = ocultar
-            angulosombreado._ARK_Slider = ocultar
-            Angulo_degradado._ARK_Slider = ocultar
+            ChB02Alt._ARK_Slider = ocultar
+            txbDecRadio._ARK_Slider = ocultar
+            tbD4Radio._ARK_Slider = ocultar
             If ocultar = True Then
-                TabControl1.SelectedTab = TabFONT
-                If TabControl1.TabPages.Contains(TabMuros) Then TabControl1.TabPages.Remove(TabMuros)
-                If TabControl1.TabPages.Contains(TabTuberias) Then TabControl1.TabPages.Remove(TabTuberias)
+                TabControl1.SelectedTab = TabPage3
+                If TabControl1.TabPages.Contains(TabPage2) Then TabControl1.TabPages.Remove(TabPage2)
+                If TabControl1.TabPages.Contains(TabPage4) Then TabControl1.TabPages.Remove(TabPage4)
             Else
-                If Not TabControl1.TabPages.Contains(TabMuros) Then TabControl1.TabPages.Add(TabMuros)
-                If Not TabControl1.TabPages.Contains(TabTuberias) Then TabControl1.TabPages.Add(TabTuberias)
+                If Not TabControl1.TabPages.Contains(TabPage2) Then TabControl1.TabPages.Add(TabPage2)
+                If Not TabControl1.TabPages.Contains(TabPage4) Then TabControl1.TabPages.Add(TabPage4)
             End If
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
             Exit Try

@@ -11,56 +11,56 @@ Partial Public Class Tramas
     ''' through them. Assigning another control to a field moves those handlers to the new control,
     ''' and assigning Nothing detaches them.
     ''' </summary>
-    Friend WithEvents RotationLabel As System.Windows.Forms.Label
-    Friend WithEvents Rotacion As EvteTro.CasillaTexto
-    Friend WithEvents ScaleLabel As System.Windows.Forms.Label
-    Friend WithEvents ScaleBox As EvteTro.CasillaTexto
-    Friend WithEvents StartXBox As EvteTro.CasillaTexto
-    Friend WithEvents StartPointLabel As System.Windows.Forms.Label
-    Friend WithEvents PickStartPointMessage As EvteTro.LabelMensaje
-    Friend WithEvents OptionTabs As System.Windows.Forms.TabControl
-    Friend WithEvents TabDiseño As System.Windows.Forms.TabPage
-    Friend WithEvents ZonesTab As System.Windows.Forms.TabPage
-    Friend WithEvents EntitiesTab As System.Windows.Forms.TabPage
-    Friend WithEvents MarcarPorPuntos As EvteTro.LabelMensaje
-    Friend WithEvents MarkByContoursMessage As EvteTro.LabelMensaje
-    Friend WithEvents MarkInteriorPointMessage As EvteTro.LabelMensaje
-    Friend WithEvents MessageLabel As EvteTro.LabelMensaje
-    Friend WithEvents RemoveEntitiesPanel As EvteTro.PanelOpciones
-    Friend WithEvents TitleLabel As System.Windows.Forms.Label
-    Friend WithEvents LayerLabel As System.Windows.Forms.Label
-    Friend WithEvents ClassPanel As EvteTro.PanelOpciones
-    Friend WithEvents FrameStore As EvteTro.Almacen
-    Friend WithEvents PatternLabel As System.Windows.Forms.Label
-    Friend WithEvents SpacingLabel As System.Windows.Forms.Label
-    Friend WithEvents UndoMessage As EvteTro.LabelMensaje
-    Friend WithEvents TakeShadedMessage As EvteTro.LabelMensaje
-    Friend WithEvents RalladoDoble As EvteTro.CtlCheckBox
-    Friend WithEvents OtherOptionsMessage As EvteTro.LabelMensaje
-    Friend WithEvents LayerComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents HatchIcon As EvteTro.Icono
-    Friend WithEvents DesignColorSelector As EvteTro.SelColor
-    Friend WithEvents FeaturesPanel As System.Windows.Forms.Panel
-    Friend WithEvents UserDesignPictureBox As System.Windows.Forms.PictureBox
-    Friend WithEvents PreviewLabel As System.Windows.Forms.Label
-    Friend WithEvents StartYBox As EvteTro.CasillaTexto
-    Friend WithEvents Entidades As EvteTro.PanelOpciones
-    Friend WithEvents RemoveAllMessage As EvteTro.LabelMensaje
-    Friend WithEvents MarkAllMessage As EvteTro.LabelMensaje
-    Friend WithEvents SelectionMessage As EvteTro.LabelMensaje
-    Friend WithEvents ColorPicker As EvteTro.SelColor
-    Friend WithEvents ColorPanel As System.Windows.Forms.Panel
-    Friend WithEvents GradientsPanel As System.Windows.Forms.Panel
-    Friend WithEvents GradientRotationBox As EvteTro.CasillaTexto
-    Friend WithEvents GradientLabel As System.Windows.Forms.Label
-    Friend WithEvents ColorsPanel As System.Windows.Forms.Panel
-    Friend WithEvents Color2Label As System.Windows.Forms.Label
-    Friend WithEvents GradientColor2Selector As EvteTro.SelColor
-    Friend WithEvents Color1Label As System.Windows.Forms.Label
-    Friend WithEvents GradientColor1Selector As EvteTro.SelColor
-    Friend WithEvents TwoColorGradientCheckBox As EvteTro.CtlCheckBox
-    Friend WithEvents GradientIcon As EvteTro.Icono
-    Friend WithEvents CenteredGradientCheckBox As EvteTro.CtlCheckBox
+    Friend WithEvents LbB1Desc As System.Windows.Forms.Label
+    Friend WithEvents txbDecRadio As EvteTro.CasillaTexto
+    Friend WithEvents Lb1Inve As System.Windows.Forms.Label
+    Friend WithEvents ChB02Alt As EvteTro.CasillaTexto
+    Friend WithEvents TbA1NoMover As EvteTro.CasillaTexto
+    Friend WithEvents LbC1Local As System.Windows.Forms.Label
+    Friend WithEvents btImg4 As EvteTro.LabelMensaje
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents lblMensajeCapa As EvteTro.LabelMensaje
+    Friend WithEvents lbForjado As EvteTro.LabelMensaje
+    Friend WithEvents lblMensajePlanos As EvteTro.LabelMensaje
+    Friend WithEvents SeccionIcono As EvteTro.LabelMensaje
+    Friend WithEvents PnlAlternativas As EvteTro.PanelOpciones
+    Friend WithEvents LblT4Usuario As System.Windows.Forms.Label
+    Friend WithEvents LbB42Usuario As System.Windows.Forms.Label
+    Friend WithEvents panelOpciones As EvteTro.PanelOpciones
+    Friend WithEvents AlmacenReves As EvteTro.Almacen
+    Friend WithEvents LbD08Img As System.Windows.Forms.Label
+    Friend WithEvents TbC1Altura As System.Windows.Forms.Label
+    Friend WithEvents lblOrden As EvteTro.LabelMensaje
+    Friend WithEvents BtnCrtSeccion As EvteTro.LabelMensaje
+    Friend WithEvents txbInvocacion As EvteTro.CtlCheckBox
+    Friend WithEvents PnlDim5 As EvteTro.LabelMensaje
+    Friend WithEvents cbDir As System.Windows.Forms.ComboBox
+    Friend WithEvents btSelBlock As EvteTro.Icono
+    Friend WithEvents ColorSlted1 As EvteTro.SelColor
+    Friend WithEvents PnlOpciones As System.Windows.Forms.Panel
+    Friend WithEvents PicBoxSeccion As System.Windows.Forms.PictureBox
+    Friend WithEvents LbD08Img5 As System.Windows.Forms.Label
+    Friend WithEvents TbC4Ancho As EvteTro.CasillaTexto
+    Friend WithEvents PanelForjados As EvteTro.PanelOpciones
+    Friend WithEvents LbEnlaceVigas As EvteTro.LabelMensaje
+    Friend WithEvents LbEnlaceSolera As EvteTro.LabelMensaje
+    Friend WithEvents SelColor1 As EvteTro.LabelMensaje
+    Friend WithEvents L1Color1 As EvteTro.SelColor
+    Friend WithEvents PnlTema As System.Windows.Forms.Panel
+    Friend WithEvents Pctb2rr As System.Windows.Forms.Panel
+    Friend WithEvents tbD4Radio As EvteTro.CasillaTexto
+    Friend WithEvents LbA1Req As System.Windows.Forms.Label
+    Friend WithEvents clrPnl As System.Windows.Forms.Panel
+    Friend WithEvents TbE2Color As System.Windows.Forms.Label
+    Friend WithEvents LbE2Color As EvteTro.SelColor
+    Friend WithEvents TbA1Complet As System.Windows.Forms.Label
+    Friend WithEvents ColorSlted As EvteTro.SelColor
+    Friend WithEvents LbB1Local As EvteTro.CtlCheckBox
+    Friend WithEvents seleccionBlock As EvteTro.Icono
+    Friend WithEvents chxC4Rotate As EvteTro.CtlCheckBox
 
     ' Para Tamaño y Posición del Dialog
     Private TopBar As BarraSuperior
@@ -105,5 +105,185 @@ Partial Public Class Tramas
             MyBase.Dispose(disposing)
         End Try
     End Sub
+
+    Public Sub New()
+        InitializeComponent()
+
+        ' TopBar lee y guarda los valores del panel; BottomBar sólo los guarda mientras un
+        ' sombreado seleccionado ocupa los controles.
+        Dim camino As String = "StartDialog\Tramas"
+        TopBar = New BarraSuperior(Me, camino)
+        BottomBar = New BarraSuperior(Me, camino, BarraSuperior.tipoForm.Normal, Nothing, True, False, Nothing)
+
+        Try
+            cbDir.Items.AddRange((New UtilidadesNET.AutoCAD).GetLayers.ToArray)
+        Catch ex As Autodesk.AutoCAD.Runtime.Exception
+        End Try
+
+        For Each casilla As EvteTro.CasillaTexto In New EvteTro.CasillaTexto() {ChB02Alt, txbDecRadio, TbA1NoMover, TbC4Ancho, tbD4Radio}
+            AddHandler casilla.KeyDown, AddressOf SubmitOnEnterKey
+        Next
+        AddHandler ChB02Alt.SliderCambiado, AddressOf ApplyScaleChange
+        AddHandler txbDecRadio.SliderCambiado, AddressOf ApplyOffsetChange
+        AddHandler tbD4Radio.SliderCambiado, AddressOf ApplyOffsetChange
+        AddHandler panelOpciones.OpcionMarcada, AddressOf ShowPanelForPatternType
+        AddHandler btSelBlock.ValorCambiado, AddressOf SetScaleAndAngleFields
+        AddHandler seleccionBlock.ValorCambiado, AddressOf ApplyTextChange
+        AddHandler AlmacenReves.ItemSeleccionado, AddressOf RefreshPreviews
+        AddHandler LbB1Local.CheckedChanged, AddressOf SyncVisibilityWithCheckBox
+        AddHandler txbInvocacion.CheckedChanged, AddressOf ApplyOnValueChanged
+        AddHandler chxC4Rotate.CheckedChanged, AddressOf ApplyOnValueChanged
+        AddHandler cbDir.SelectedIndexChanged, AddressOf ApplyOnValueChanged
+        AddHandler ColorSlted.Click, AddressOf ChooseColorThenApply
+        AddHandler LbE2Color.Click, AddressOf ChooseAlternateColor
+        AddHandler ColorSlted1.Click, AddressOf ShowColorDialogFor
+        AddHandler L1Color1.Click, AddressOf ShowColorDialogFor
+        AddHandler btImg4.Click, AddressOf PickPointToFields
+        AddHandler BtnCrtSeccion.Click, AddressOf PickHatchEntity
+        AddHandler lblMensajeCapa.Click, AddressOf OnFirstCommandClick
+        AddHandler lbForjado.Click, AddressOf OnSecondCommandClick
+        AddHandler lblMensajePlanos.Click, AddressOf OnThirdCommandClick
+        AddHandler SelColor1.Click, AddressOf StartHatchCommand
+        AddHandler LbEnlaceSolera.Click, AddressOf LoadRegistryList
+        AddHandler LbEnlaceVigas.Click, AddressOf ResetValue
+        AddHandler lblOrden.Click, AddressOf ApplyOnClick
+        AddHandler PnlDim5.Click, AddressOf OpenShadingOptions
+        AddHandler Me.MouseEnter, AddressOf RefocusInput
+
+        Dim doc As Autodesk.AutoCAD.ApplicationServices.Document = Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument
+        If Not doc Is Nothing Then AddHandler doc.Editor.SelectionAdded, AddressOf OnSelectionAdded
+    End Sub
+
+#Region "Controles del panel"
+    Private Function umSdj9O201() As EvteTro.SelColor
+        Return ColorSlted
+    End Function
+
+    Private Function aXndQlTnmW() As EvteTro.SelColor
+        Return LbE2Color
+    End Function
+
+    Private Function mdJYzi8DJ2() As EvteTro.PanelOpciones
+        Return PanelForjados
+    End Function
+
+    Private Function mK5YVQ8TQs() As EvteTro.CasillaTexto
+        Return TbA1NoMover
+    End Function
+
+    Private Function MnedXLju7k() As EvteTro.CasillaTexto
+        Return TbC4Ancho
+    End Function
+
+    Private Function NIWdZ4bBJl() As System.Windows.Forms.Panel
+        Return clrPnl
+    End Function
+
+    Private Function RmwdP3UQlx() As EvteTro.CtlCheckBox
+        Return LbB1Local
+    End Function
+
+    Private Function thsdp3D46u() As EvteTro.Icono
+        Return btSelBlock
+    End Function
+
+    Private Function rjpdmYn6N5() As EvteTro.Icono
+        Return seleccionBlock
+    End Function
+
+    Private Function cR1dwtr06q() As EvteTro.CasillaTexto
+        Return ChB02Alt
+    End Function
+
+    Private Function EyfduFKoI8() As EvteTro.LabelMensaje
+        Return PnlDim5
+    End Function
+
+    ' El panel recoge el foco al pasar el cursor sobre él.
+    Private Sub jCpYwmr2io()
+        SetFocus(Me.Handle)
+    End Sub
+
+    Private Sub XsNYROZiMf()
+        ApplyControlsToHatch()
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' Aplica los valores del panel (tipo, trama, escala, ángulo, degradado, colores y capa) a los
+    ''' sombreados elegidos. No hace nada mientras los controles se cargan desde un sombreado.
+    ''' </summary>
+    Private Sub ApplyControlsToHatch()
+        If _isUpdating OrElse _selectedIds Is Nothing OrElse _selectedIds.Count = 0 Then Exit Sub
+        Dim doc As Autodesk.AutoCAD.ApplicationServices.Document = Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument
+        Dim geo As New UtilidadesNET.Geometria
+        Try
+            Using bloqueo As Autodesk.AutoCAD.ApplicationServices.DocumentLock = doc.LockDocument()
+                Using tr As Autodesk.AutoCAD.DatabaseServices.Transaction = doc.TransactionManager.StartTransaction()
+                    For Each id As Autodesk.AutoCAD.DatabaseServices.ObjectId In _selectedIds
+                        Dim h As Autodesk.AutoCAD.DatabaseServices.Hatch = tr.GetObject(id, Autodesk.AutoCAD.DatabaseServices.OpenMode.ForWrite)
+                        If cbDir.Text <> "" Then h.Layer = cbDir.Text
+                        Select Case CStr(panelOpciones._ARK_Valor).ToLower
+                            Case "_gradient"
+                                Dim nombre As String = seleccionBlock._ARK_Valor
+                                If nombre = "" Then nombre = h.GradientName
+                                h.SetGradient(Autodesk.AutoCAD.DatabaseServices.GradientPatternType.PreDefinedGradient, nombre)
+                                h.GradientAngle = geo.DegreesToRadians(tbD4Radio.GetSingle)
+                                h.GradientOneColorMode = Not LbB1Local.Checked
+                                If chxC4Rotate.Checked Then
+                                    h.GradientShift = 0
+                                ElseIf h.GradientShift = 0 Then
+                                    h.GradientShift = 0.25
+                                End If
+                                Dim colores As Autodesk.AutoCAD.DatabaseServices.GradientColor() = h.GetGradientColors
+                                Dim color1 As Autodesk.AutoCAD.Colors.Color = ColorDeValor(ColorSlted._ARK_Valor)
+                                Dim color2 As Autodesk.AutoCAD.Colors.Color = ColorDeValor(LbE2Color._ARK_Valor)
+                                If color1 Is Nothing AndAlso colores.Length > 1 Then color1 = colores(1).Color
+                                If color2 Is Nothing AndAlso colores.Length > 0 Then color2 = colores(0).Color
+                                ' Como al leerlos: el primer color del panel es el índice 1 del degradado.
+                                If Not color1 Is Nothing AndAlso Not color2 Is Nothing Then
+                                    h.SetGradientColors(New Autodesk.AutoCAD.DatabaseServices.GradientColor() {
+                                        New Autodesk.AutoCAD.DatabaseServices.GradientColor(color2, 0),
+                                        New Autodesk.AutoCAD.DatabaseServices.GradientColor(color1, 1)})
+                                End If
+                            Case "_solid"
+                                h.SetHatchPattern(Autodesk.AutoCAD.DatabaseServices.HatchPatternType.PreDefined, "SOLID")
+                                Dim relleno As Autodesk.AutoCAD.Colors.Color = ColorDeValor(ColorSlted1._ARK_Valor)
+                                If Not relleno Is Nothing Then h.Color = relleno
+                            Case "_non-solid"
+                                Dim escala As Single = ChB02Alt.GetSingle
+                                h.PatternAngle = geo.DegreesToRadians(txbDecRadio.GetSingle)
+                                If h.PatternType = Autodesk.AutoCAD.DatabaseServices.HatchPatternType.UserDefined Then
+                                    ' En los sombreados de usuario la escala es la separación de líneas.
+                                    If escala > 0 Then h.PatternSpace = escala
+                                    h.PatternDouble = txbInvocacion.Checked
+                                    h.SetHatchPattern(Autodesk.AutoCAD.DatabaseServices.HatchPatternType.UserDefined, h.PatternName)
+                                Else
+                                    If escala > 0 Then h.PatternScale = escala
+                                    Dim patron As String = btSelBlock._ARK_Valor
+                                    If patron = "" Then patron = h.PatternName
+                                    h.SetHatchPattern(Autodesk.AutoCAD.DatabaseServices.HatchPatternType.PreDefined, patron)
+                                End If
+                                Dim linea As Autodesk.AutoCAD.Colors.Color = ColorDeValor(L1Color1._ARK_Valor)
+                                If Not linea Is Nothing Then h.Color = linea
+                        End Select
+                        h.EvaluateHatch(True)
+                    Next
+                    tr.Commit()
+                End Using
+            End Using
+        Catch ex As Autodesk.AutoCAD.Runtime.Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' El color de un selector ("R,G,B" o índice); Nothing si el selector no da un color.
+    ''' </summary>
+    Private Function ColorDeValor(ByVal valor As String) As Autodesk.AutoCAD.Colors.Color
+        Dim indice As Integer
+        If valor Is Nothing OrElse valor = "" Then Return Nothing
+        If valor.Split(","c).Length <> 3 AndAlso Not Integer.TryParse(valor, indice) Then Return Nothing
+        Return (New UtilidadesNET.AutoCAD).TraduzcoColor(valor)
+    End Function
 
 End Class

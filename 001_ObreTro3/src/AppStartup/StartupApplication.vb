@@ -10,6 +10,12 @@ Partial Friend Class StartupApplication
 	''' </summary>
 	Dim mDecimal As String
 
+	<Global.System.STAThread()> _
+	Friend Shared Sub Main(ByVal e As String())
+		Application.SetCompatibleTextRenderingDefault(UseCompatibleTextRendering)
+		Call New StartupApplication().Run(e)
+	End Sub
+
 	Public Sub New()
 		MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
 		Me.IsSingleInstance = False
@@ -72,7 +78,6 @@ Partial Friend Class StartupApplication
 		End Select
 		
         If bPrueba = False Then
-            mDecimal = num.DecimalSeparator
             num.DecimalSeparator = "."
         End If
         If frmPantalla IsNot Nothing Then

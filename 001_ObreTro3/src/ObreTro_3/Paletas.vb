@@ -1,4 +1,5 @@
 Imports EvteTro
+Imports Xml = System.Xml
 
 Namespace ObreTro_3
 

@@ -54,19 +54,19 @@ Public Class CountMenu
             'Create menu items with corresponding eventhandlers
             ReDim item_menu(5)
             item_menu(0) = New MenuItem("-")
-            item_menu(1) = New MenuItem("Solid " & msg.msg(1))
+            item_menu(1) = New MenuItem("Solid " & msg.msg(1, "Longitud"))
             AddHandler item_menu(1).Click, AddressOf item_click
             menuExt.MenuItems.Add(item_menu(1))
 
-            item_menu(2) = New MenuItem("Solid " & msg.msg(2))
+            item_menu(2) = New MenuItem("Solid " & msg.msg(2, "Cálculo"))
             AddHandler item_menu(2).Click, AddressOf item_click
             menuExt.MenuItems.Add(item_menu(2))
 
-            item_menu(3) = New MenuItem("Solid " & msg.msg(3))
+            item_menu(3) = New MenuItem("Solid " & msg.msg(3, "Tipo"))
             AddHandler item_menu(3).Click, AddressOf item_click
             menuExt.MenuItems.Add(item_menu(3))
 
-            item_menu(4) = New MenuItem("Solid " & msg.msg(4))
+            item_menu(4) = New MenuItem("Solid " & msg.msg(4, "Z"))
             AddHandler item_menu(4).Click, AddressOf item_click
             menuExt.MenuItems.Add(item_menu(4))
 

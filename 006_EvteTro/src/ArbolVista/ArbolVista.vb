@@ -63,6 +63,8 @@ Public Class ArbolVista
         VisorArchivos
         VisorSimbolos
         VisorOpciones
+        ' Name the callers' designers use.
+        NONE = 3
     End Enum
 
     ''' <summary>

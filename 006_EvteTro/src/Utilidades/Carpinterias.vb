@@ -111,7 +111,7 @@ Public Class Carpinterias
         Dim i As Integer
         Dim datos
         Dim listaAlzados As SortedDictionary(Of String, DatosAlzado) = New SortedDictionary(Of String, DatosAlzado)
-        Dim alzadosADO As RegWin = New Utilidades.RegWin(True)
+        Dim alzadosADO As RegWin = New RegWin(True)
         Dim almacen As Object = NombreAlmacen(tipo)
         Dim bd As New Archivos(False)
 

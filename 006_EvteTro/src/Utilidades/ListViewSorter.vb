@@ -49,18 +49,10 @@ Public Class ListViewSorter
             Dim y_dbl As Double = CDbl(string_y)
 
             If m_SortOrder = SortOrder.Ascending Then
-                If x_dbl > y_dbl Then
-                    Return -1
-                Else
-                    Return 1
-                End If
+                Return x_dbl.CompareTo(y_dbl)
             Else
                 ' Return the results of the comparison.
-                If y_dbl > x_dbl Then
-                    Return -1
-                Else
-                    Return 1
-                End If
+                Return y_dbl.CompareTo(x_dbl)
             End If
         Else
             ' Return the results of the comparison.

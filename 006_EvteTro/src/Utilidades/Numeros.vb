@@ -26,7 +26,7 @@ Public Class Numeros
             Dim Res As Integer
             Lcid = GetUserDefaultLCID()
             ' A zero-length call returns the size including the terminating null, hence the -1.
-            Res = GetLocaleInfo(Lcid, LOCALE_SDECIMAL, Nothing, 0) - 1
+            Res = GetLocaleInfo(Lcid, LOCALE_SDECIMAL, "", 0) - 1 ' "" rather than Nothing: Mono's marshalling of a Declare string throws on Nothing.
             s = Space(Res)
             GetLocaleInfo(Lcid, LOCALE_SDECIMAL, s, Res + 1)
             DecimalSeparator = s
@@ -81,9 +81,8 @@ Public Class Numeros
 
             Dim DblNum As Single = CSng(value)
 
-            ' This gives precision+1 integer digits and no decimals. Example: 12 with precision 2
-            ' gives "012".
-            Dim strForma As String = "0"
+            ' One zero per decimal: precision 2 gives "0.00", so 12.345 gives "12.35".
+            Dim strForma As String = "0."
             For i = 1 To precision
                 strForma = strForma & "0"
             Next

@@ -1,0 +1,74 @@
+Imports Microsoft.Win32
+Imports EvteTro
+
+' The licence check (ProteccionPlus) behind the machine-licence stand-in: no key is ever accepted,
+' the trial runs are counted. The modal MensajeRegistro dialog is driven by a Timer.
+Public Class ProteccionTests
+
+    Private Const Protect As String = "SOFTWARE\Sie-arkitectura\Protect\"
+
+    ' Runs the check while a Timer answers the MensajeRegistro dialog: Demo when it is enabled,
+    ' otherwise the window is closed. Each dialog seen adds whether Demo was enabled.
+    Private Shared Function Chequeo(ByVal p As ProteccionPlus, ByVal programa As String, ByVal ejecuciones As Integer, ByVal vistos As List(Of Boolean)) As Boolean
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms
+                    If TypeOf f Is MensajeRegistro AndAlso f.Visible Then
+                        reloj.Stop()
+                        Dim demo As Button = CType(f.Controls.Find("Demo", True)(0), Button)
+                        vistos.Add(demo.Enabled)
+                        If demo.Enabled Then demo.PerformClick() Else f.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        reloj.Start()
+        Try
+            Return p.ChequeoProteccion(programa, Nothing, ejecuciones)
+        Finally
+            reloj.Dispose()
+        End Try
+    End Function
+
+    Private Shared Sub BorroRegistro(ByVal p As ProteccionPlus, ByVal programa As String)
+        Registry.CurrentUser.DeleteSubKeyTree(Protect & programa, False)
+        If p.IdentificadorVersionDemo IsNot Nothing Then Registry.CurrentUser.DeleteSubKeyTree("Software\MachineProtect\" & p.IdentificadorVersionDemo, False)
+    End Sub
+
+    <Fact>
+    Public Sub SinRegistroCuentaLasEjecucionesYNiegaAlAgotarlas()
+        Dim programa As String = "Prueba-" & Guid.NewGuid.ToString("N")
+        Dim p As New ProteccionPlus
+        Dim vistos As New List(Of Boolean)
+        Try
+            Assert.True(Chequeo(p, programa, 2, vistos))
+            Assert.True(p.isDemostracion)
+            Assert.True(Chequeo(p, programa, 2, vistos))
+            Assert.False(Chequeo(p, programa, 2, vistos))
+            Assert.False(p.isDemostracion)
+            Assert.Equal(New Boolean() {True, True, False}, vistos.ToArray)
+            Assert.False(String.IsNullOrEmpty(p.IdentificadorVersionDemo))
+        Finally
+            BorroRegistro(p, programa)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnRegistroEscritoEnProtectSigueSinValer()
+        Dim programa As String = "Prueba-" & Guid.NewGuid.ToString("N")
+        Dim p As New ProteccionPlus
+        Dim vistos As New List(Of Boolean)
+        Try
+            Using k As RegistryKey = Registry.CurrentUser.CreateSubKey(Protect & programa)
+                k.SetValue("Comentario", "A1B2-C3D4-E5F6")
+            End Using
+            ' Not registered: the trial notice comes up, and with no trial runs the check refuses.
+            Assert.False(Chequeo(p, programa, 0, vistos))
+            Assert.Equal(New Boolean() {False}, vistos.ToArray)
+        Finally
+            BorroRegistro(p, programa)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,136 @@
+Imports EvvaNix
+
+''' <summary>
+''' The rules the dialogs rest on, each through its form built as the start builds it (New) and
+''' shown, with the registry keys the form reads and writes.
+''' </summary>
+<Collection("Registro")>
+Public Class DialogosTests
+    Implements IDisposable
+
+    Private ReadOnly Archivo As String = IO.Path.GetTempFileName()
+    Private ReadOnly Formularios As New List(Of Form)
+
+    Private Function Abro(Of T As {Form, New})() As T
+        Dim frm As New T()
+        Formularios.Add(frm)
+        Muestro(frm)
+        Return frm
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm As Form In Formularios
+            frm.Dispose()
+        Next
+        IO.File.Delete(Archivo)
+        Borro("Variables", "COMPLEMENTOS", "Aplicacion", "bls-Localización parcelas", "LAY_O", "GENERAL_LAY_O", "#10770", "PLANTA_LAY_O", "Listado",
+              "Informes", "listaDefiniciones", "Est_Contabilizar", "DATOS.mdb")
+    End Sub
+
+    <Theory>
+    <InlineData("x;y;z", True)>
+    <InlineData("x;y", False)>
+    Public Sub TopImportarDetectaElSeparadorYPideTresCampos(ByVal primera As String, ByVal cierra As Boolean)
+        Escribo("Variables", "|", "|", ";", ";")
+        IO.File.WriteAllLines(Archivo, {primera, "1;2;3"})
+        Dim frm As New Top_Importar()
+        Formularios.Add(frm)
+        frm.InputBox.Text = Archivo
+        Muestro(frm)
+        Assert.Equal(";", frm.OptionsPanel._ARK_Valor)
+        Assert.Equal({primera, "1;2;3"}, frm.ContentList.Items.Cast(Of String)().ToArray())
+        Assert.Equal("2", frm.LineCountBox.Text)
+
+        Dim avisos = Contesto(Sub() Pulso(frm, True))
+        Assert.Equal(cierra, Not frm.Visible)
+        Assert.Equal(If(cierra, New String() {}, {"Formato de datos"}), avisos.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub TopLocParcelasGuardaLasParcelasDelArchivo()
+        IO.File.WriteAllLines(Archivo, {"P-1", "P-2"})
+        Dim frm = Abro(Of Top_LocParcelas)()
+        frm.FilePathTextBox.Text = Archivo
+        Assert.Equal({"P-1", "P-2"}, frm.ParcelsListBox.Items.Cast(Of String)().ToArray())
+        frm.NameTextBox.Text = "P-3"
+        frm.AddParcelButton.PerformClick()
+        Pulso(frm, True)
+        Assert.Equal({"P-1=P-1", "P-2=P-2", "P-3=P-3"}, Valores("bls-Localización parcelas").OrderBy(Function(v) v).ToArray())
+
+        IO.File.Delete(Archivo)
+        Dim otra = Abro(Of Top_LocParcelas)()
+        Assert.Equal({"P-1", "P-2", "P-3"}, otra.ParcelsListBox.Items.Cast(Of String)().OrderBy(Function(v) v).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub LayOrdenarPoneDelanteLasCapasDeLaPlantillaYGuardaElOrden()
+        Escribo("LAY_O", "MUROS", "CAPA,+7", "COTAS", "ANOTACION,3", "EJES", "CAPA,Z")
+        Escribo("GENERAL_LAY_O", "1", "EJES", "2", "MUROS", "3", "COTAS", "4", "SIN_TIPO")
+        Escribo("PLANTA_LAY_O", "1", "COTAS")
+        Dim frm = Abro(Of Lay_Ordenar)()
+        Dim filas = frm.ItemList.Items.Cast(Of ListViewItem)().OrderBy(Function(f) f.Name).ToArray()
+        Assert.Equal({"COTAS|CAPA 0|ANOTACION", "EJES|CAPA 3|CAPA", "MUROS|CAPA 1|CAPA"},
+                     filas.Select(Function(f) f.Name & "|" & f.ImageKey & "|" & CType(f, EvteTro.Propiedades.CadaItem).SubItems(0).Text).ToArray())
+        Assert.Equal({Color.Gray, Color.Gray, frm.ItemList.ForeColor}, filas.Select(Function(f) f.ForeColor).ToArray())
+
+        ' Picking the stored preset "PLANTA" puts its layers first, then the general order.
+        Disparo(frm.Store, "ItemSeleccionado", "PLANTA")
+        Dim orden = frm.ItemList.Items.Cast(Of ListViewItem)().Select(Function(f) f.Name).ToArray()
+        Assert.Equal("COTAS", orden(0))
+        Pulso(frm, True)
+        Assert.Equal(orden.OrderBy(Function(v) v).Select(Function(v) v & "=" & v).ToArray(), Valores("GENERAL_LAY_O").OrderBy(Function(v) v).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub BloListadoLeeTextoYMarcaYGuardaLasMarcadas()
+        Escribo("Listado", "Planta baja", "Plantas;1", "Alzados", "Fachadas;0", "Cubierta", "Sin")
+        Dim frm = Abro(Of Blo_Listado)()
+        Dim filas = frm.ItemList.Items.Cast(Of EvteTro.Propiedades.CadaItem)().ToArray()
+        Assert.Equal({"Alzados|Fachadas|No", "Cubierta|Sin|No", "Planta baja|Plantas|Si"},
+                     filas.Select(Function(f) f.Name & "|" & f.SubItems(0).Text & "|" & f.SubItems(1).Text).OrderBy(Function(v) v).ToArray())
+
+        frm.UsedOnlyCheckBox.Checked = True
+        Espero()
+        Assert.Equal({"Alzados", "Planta baja"}, frm.ItemList.Items.Cast(Of ListViewItem)().Select(Function(f) f.Name).OrderBy(Function(v) v).ToArray())
+
+        frm.FilterBox.Text = "planta"
+        frm.FilterButton.PerformClick()
+        Pulso(frm, True)
+        Assert.Equal({"Planta baja=Plantas"}, Valores("Listado").ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub EstContabilizarEditaLaListaDePesos()
+        Escribo("Informes\Configuraciones\PreCalculo\Contabilizar", "A1", "Hormigon", "B2", "Acero")
+        Dim frm = Abro(Of Est_Contabilizar)()
+        Dim pesos = frm.Pesos
+        Assert.Equal({"A1|Hormigon", "B2|Acero"}, Filas(pesos))
+
+        ' A repeated code is refused with a notice; a new one gets the default definition.
+        Dim avisos = Contesto(Sub() Disparo(pesos, "CrearNuevoRegistro", pesos), "A1")
+        Assert.Equal(2, avisos.Count)
+        Assert.Equal({"A1|Hormigon", "B2|Acero"}, Filas(pesos))
+        Contesto(Sub() Disparo(pesos, "CrearNuevoRegistro", pesos), "C3")
+        Assert.Equal({"A1|Hormigon", "B2|Acero", "C3|Comentario añadido"}, Filas(pesos))
+
+        Disparo(pesos, "EliminoUnRegistro", pesos, pesos.Items.Cast(Of EvteTro.Propiedades.CadaItem)().First(Function(f) f.Text = "B2"))
+        Pulso(frm, True)
+        Assert.Equal({"A1=Hormigon", "C3=Comentario añadido"}, Valores("Informes\Configuraciones\PreCalculo\Contabilizar").OrderBy(Function(v) v).ToArray())
+    End Sub
+
+    Private Shared Function Filas(ByVal lista As EvteTro.Propiedades) As String()
+        Return lista.Items.Cast(Of EvteTro.Propiedades.CadaItem)().Select(Function(f) f.SubItems(0).Text & "|" & f.SubItems(1).Text).OrderBy(Function(v) v).ToArray()
+    End Function
+
+    <Theory>
+    <InlineData("m3", 2.5)>
+    <InlineData("Litros", 2500)>
+    <InlineData("Botellas", 3.98)>
+    Public Sub TopAreaPasaElVolumenALaUnidad(ByVal unidad As String, ByVal esperado As Double)
+        Escribo("DATOS.mdb", "VOLUMENGRASA", "2500")
+        Dim frm = Abro(Of top_area)()
+        frm.Unidades._ARK_Valor = unidad
+        Disparo(frm.Unidades, "OpcionMarcada", unidad)
+        Assert.Equal(esperado, CDbl(frm.Area.Text), 2)
+    End Sub
+End Class

@@ -1,0 +1,116 @@
+Imports Microsoft.Win32
+Imports ProcesadorDibujos
+
+''' <summary>
+''' La ventana Acciones tal como la abre el arranque (AccionAEjecutar = primer argumento), con los
+''' datos del primer arranque que ella misma carga.
+''' </summary>
+Public Class AccionesTests
+    Implements IClassFixture(Of RegistroDePrueba)
+
+    <Fact>
+    Public Sub ElArranqueConUnNombreAbreEsaAccion()
+        Dim ventana = Abro("Purgar")
+        Try
+            Assert.IsType(Of Acc_Purgar)(ventana.ClaseActual)
+            Assert.Equal("Purgar", ventana.NombreAccionActual)
+            Dim grupo As Control = ventana.Controls.Find("GRUPO", True).Single()
+            Assert.Same(ventana, grupo.FindForm())
+        Finally
+            ventana.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnNombreDesconocidoNoAbreNingunaAccionYAceptarNoCierra()
+        Dim ventana = Abro("NoHayTalAccion")
+        Assert.Null(ventana.ClaseActual)
+        Pulso(ventana, True)
+        Assert.False(ventana.IsDisposed)
+        Assert.Null(Registry.CurrentUser.OpenSubKey("AccionVidial2007._ACCIONACTUAL_NoHayTalAccion"))
+        Pulso(ventana, False)
+        Assert.True(ventana.IsDisposed)
+    End Sub
+
+    Public Shared ReadOnly Property LasAcciones As IEnumerable(Of Object())
+        Get
+            Return From n In {"BorrarCapa", "BuscarTextos", "CambiarLtScale", "CambiarVariable", "CambiarVista",
+                              "CambioUnidades", "CatalogoBloques", "ColorCapas", "ExportarDibujo", "Guion", "HacerFoto",
+                              "MedirSumar", "ModificarPuntos", "PaqueteXREF", "Plot", "Purgar", "Recover", "RenombrarDWG",
+                              "RenombrarTablas", "RenumerarBloques", "Sombreados", "SustituirBloque", "VersionDibujo"}
+                   Select New Object() {n}
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Cambia el primer control guardado que sabe cambiar (una casilla, un texto, una lista, un
+    ''' panel de opciones), acepta, y al volver a elegir la acción el control tiene ese valor. El
+    ''' resumen de la acción queda en PARAMETROS\VALOR_SALVADO.
+    ''' </summary>
+    <Theory>
+    <MemberData(NameOf(LasAcciones))>
+    Public Sub LosValoresSeGuardanAlAceptarYVuelven(ByVal accion As String)
+        Dim ventana = Abro(accion)
+        Assert.Equal("Acc_" & accion, ventana.ClaseActual.GetType().Name)
+        Dim nombre As String = Nothing, valor As String = Nothing
+        For Each datos In ventana.BarraSuperior.TodosControles.Values
+            valor = Cambio(datos.ptControl)
+            If valor IsNot Nothing Then nombre = datos.Nombre : Exit For
+        Next
+        Dim accionAceptada As Object = ventana.ClaseActual
+        Pulso(ventana, True)
+        Assert.True(ventana.IsDisposed)
+        Using k = Registry.CurrentUser.OpenSubKey("AccionVidial2007._ACCIONACTUAL_" & accion & "\PARAMETROS")
+            Assert.Equal(CStr(accionAceptada.Text), CStr(k.GetValue("VALOR_SALVADO")))
+        End Using
+
+        ventana = Abro(accion)
+        Try
+            If nombre IsNot Nothing Then Assert.Equal(valor, Leo(ventana.BarraSuperior.TodosControles(nombre).ptControl))
+        Finally
+            ventana.Close()
+        End Try
+    End Sub
+
+    Private Function Cambio(ByVal control As Control) As String
+        If TypeOf control Is CheckBox Then
+            CType(control, CheckBox).Checked = Not CType(control, CheckBox).Checked
+        ElseIf TypeOf control Is TextBoxBase Then
+            control.Text = "7"
+        ElseIf TypeOf control Is ListBox AndAlso CType(control, ListBox).Items.Count > 1 Then
+            CType(control, ListBox).SelectedIndex = CType(control, ListBox).Items.Count - 1
+        ElseIf TypeOf control Is EvteTro.PanelOpciones AndAlso control.Controls.Count > 1 Then
+            CType(control, EvteTro.PanelOpciones)._ARK_Valor = control.Controls(control.Controls.Count - 1).Name
+        Else
+            Return Nothing
+        End If
+        Espero()
+        Return Leo(control)
+    End Function
+
+    Private Function Leo(ByVal control As Control) As String
+        If TypeOf control Is CheckBox Then Return CType(control, CheckBox).Checked.ToString()
+        If TypeOf control Is ListBox Then Return CStr(CType(control, ListBox).SelectedItem)
+        If TypeOf control Is EvteTro.PanelOpciones Then Return CType(control, EvteTro.PanelOpciones)._ARK_Valor
+        Return control.Text
+    End Function
+
+    ''' <summary>
+    ''' Elegir un juego del almacén pone sus valores en los controles y la acción se rehace con
+    ''' ellos (AlmacenOk).
+    ''' </summary>
+    <Fact>
+    Public Sub UnJuegoDelAlmacenSeAplicaALaAccion()
+        Using k = Registry.CurrentUser.CreateSubKey(RegistroDePrueba.Almacen & "\ALMACEN_DE_ACCIONES\BorrarCapa\Prueba")
+            k.SetValue("CAPAS", "CAPA_DEL_ALMACEN")
+        End Using
+        Dim ventana = Abro("BorrarCapa")
+        Try
+            Dim lista As ComboBox = CType(ventana.Controls.Find("Almacen", True).Single().Controls.Find("Lista", True).Single(), ComboBox)
+            Contesto(Sub() lista.SelectedItem = "Prueba")
+            Assert.StartsWith("Borrar capa CAPA_DEL_ALMACEN", CStr(ventana.ClaseActual.Text))
+        Finally
+            ventana.Close()
+        End Try
+    End Sub
+End Class

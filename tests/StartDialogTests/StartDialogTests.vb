@@ -1,0 +1,203 @@
+Imports System.IO
+Imports Microsoft.Win32
+Imports Autodesk.AutoCAD.ApplicationServices
+Imports Autodesk.AutoCAD.DatabaseServices
+Imports Autodesk.AutoCAD.Geometry
+Imports AutoCADStandIn
+Imports StartDialog
+
+' The jobs of 010 StartDialog through its LISP / command entry points, on the CAD host stand-in.
+' Modal windows (MsgBox, Formulario) are answered by a Timer.
+Public Class StartDialogTests
+
+    Private Shared Function Dibujo(ByVal ParamArray registros As String()) As Document
+        Dim ruta As String = Path.Combine(Path.GetTempPath(), "startdialog-" & Guid.NewGuid.ToString("N") & ".dwg")
+        File.WriteAllLines(ruta, registros)
+        Return Anfitrion.AbrirDocumento(ruta)
+    End Function
+
+    Private Shared Function Lisp(ByVal ParamArray valores As Object()) As ResultBuffer
+        Dim rb As New ResultBuffer
+        For Each v As Object In valores
+            rb.Add(New TypedValue(If(TypeOf v Is String, 5005, If(TypeOf v Is Autodesk.AutoCAD.EditorInput.SelectionSet, 5007, 5003)), v))
+        Next
+        Return rb
+    End Function
+
+    Private Shared Function Codigo(ByVal resultado As Object) As Integer
+        Return CType(resultado, ResultBuffer).AsArray()(0).TypeCode
+    End Function
+
+    ' While accion runs, a Timer hands the first visible window of type T to responder.
+    Private Shared Function ConVentana(Of T As Form)(ByVal responder As Action(Of T), ByVal accion As Func(Of Object)) As Object
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick,
+            Sub()
+                For Each f As Form In System.Windows.Forms.Application.OpenForms
+                    If TypeOf f Is T AndAlso f.Visible Then
+                        reloj.Stop()
+                        responder(CType(f, T))
+                        Exit For
+                    End If
+                Next
+            End Sub
+        reloj.Start()
+        Try
+            Return accion()
+        Finally
+            reloj.Dispose()
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub ShowDialogoEsperaAlProgramaYGuardaLaVentanaPadre()
+        Dibujo("LAYER" & vbTab & "name=0")
+        Dim ar As New ARClass
+        Try
+            Dim reloj As Stopwatch = Stopwatch.StartNew()
+            Assert.Equal(5021, Codigo(ar.StartDialogo(Lisp("/bin/sh", "-c ""sleep 1"""))))
+            Assert.True(reloj.ElapsedMilliseconds >= 900)
+            Assert.Equal(Application.MainWindow.Handle.ToInt32().ToString(), New EvteTro.RegWin(True).Leer_Valor("StartDialog", "ventanaPadre"))
+
+            ' Exe_Lisp_Esperar: back at once, the program still running.
+            reloj.Restart()
+            Assert.Equal(5021, Codigo(ar.StartDialogo(Lisp("/bin/sh", "-c ""sleep 2"" Exe_Lisp_Esperar"))))
+            Assert.True(reloj.ElapsedMilliseconds < 1500)
+        Finally
+            Using k As RegistryKey = Registry.CurrentUser.OpenSubKey("StartDialog", True)
+                If k IsNot Nothing Then k.DeleteValue("ventanaPadre", False)
+            End Using
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ShowDialogoSinProgramaDevuelveNil()
+        Dim ar As New ARClass
+        Dim r As Object = ConVentana(Of Form)(Sub(f) f.Close(), Function() ar.StartDialogo(Lisp("/no/existe/dialogo.exe", "/Traduce")))
+        Assert.Equal(5019, Codigo(r))
+    End Sub
+
+    <Fact>
+    Public Sub BorrarClaveRegistroBorraElArbolYDaNilSiNoExiste()
+        Dim clave As String = "Software\StartDialogTests-" & Guid.NewGuid.ToString("N")
+        Registry.CurrentUser.CreateSubKey(clave & "\Hija").SetValue("v", "1")
+        Dim ar As New ARClass
+        Assert.Equal(5021, Codigo(ar.BorrarClaveRegistro(Lisp(clave))))
+        Assert.Null(Registry.CurrentUser.OpenSubKey(clave))
+        Assert.Equal(5019, Codigo(ar.BorrarClaveRegistro(Lisp(clave))))
+    End Sub
+
+    <Fact>
+    Public Sub BarraProgresoAcadArrancaAvanzaYParaSegunLosArgumentos()
+        Dim ar As New ARClass
+        Dim salida As New StringWriter
+        Dim antes As TextWriter = Console.Out
+        Console.SetOut(salida)
+        Try
+            ar.BarraProgresoAcad(Lisp("Leyendo", 3))
+            ar.BarraProgresoAcad(Nothing)
+            ar.BarraProgresoAcad(Nothing)
+            ar.BarraProgresoAcad(Lisp("a", "b", "c"))
+            ar.BarraProgresoAcad(Lisp(1))
+            ar.BarraProgresoAcad(Nothing)
+        Finally
+            Console.SetOut(antes)
+        End Try
+        Dim lineas As String() = salida.ToString.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal(New String() {"[progreso] Leyendo", "[progreso] Leyendo 1/3", "[progreso] Leyendo 2/3", "[progreso] Leyendo fin"}, lineas)
+    End Sub
+
+    <Fact>
+    Public Sub ConvertirDegradadoAplicaLosAjustesDelPanel()
+        Dim valores As New Dictionary(Of String, String) From {
+            {"#8498", "_gradient"}, {"#8774", "CYLINDER"}, {"#9028", "90"}, {"#8950", "True"}, {"#8546", "True"},
+            {"#8650", "255,0,0"}, {"#8880", "0,0,255"}, {"#11110", "Sombras"}}
+        Using k As RegistryKey = Registry.CurrentUser.CreateSubKey("StartDialog\Tramas")
+            For Each kv In valores
+                k.SetValue(kv.Key.ToUpper, kv.Value)
+            Next
+        End Using
+        Try
+            Dim doc As Document = Dibujo("LAYER" & vbTab & "name=Sombras",
+                                         "HATCH" & vbTab & "boundary=0,0;10,0;10,10;0,10" & vbTab & "pattern=ANSI31",
+                                         "LINE" & vbTab & "start=0,0" & vbTab & "end=5,5",
+                                         "HATCH" & vbTab & "boundary=20,0;30,0;30,10" & vbTab & "pattern=SOLID")
+            Dim ar As New ARClass
+            ar.Sombreados()
+            Assert.True(ar.myPaletteTramas.Visible)
+
+            Anfitrion.Preseleccionar(doc, Anfitrion.Entidades(doc))
+            Assert.Equal(5021, Codigo(ar.Convertir_Degradado(Lisp(doc.Editor.SelectImplied().Value))))
+
+            Using tr As Transaction = doc.TransactionManager.StartTransaction()
+                Dim sombreados As Integer = 0
+                For Each h As Long In Anfitrion.Entidades(doc)
+                    Dim ent As Entity = tr.GetObject(Anfitrion.Entidad(doc, h), OpenMode.ForRead)
+                    If TypeOf ent Is Line Then
+                        Assert.Equal("0", ent.Layer)
+                        Continue For
+                    End If
+                    Dim s As Hatch = CType(ent, Hatch)
+                    sombreados += 1
+                    Assert.True(s.IsGradient)
+                    Assert.Equal("CYLINDER", s.GradientName)
+                    Assert.Equal(Math.PI / 2, s.GradientAngle, 6)
+                    Assert.False(s.GradientOneColorMode)
+                    Assert.Equal(0.0F, s.GradientShift)
+                    Assert.Equal("Sombras", s.Layer)
+                    Dim colores As GradientColor() = s.GetGradientColors
+                    Assert.Equal(System.Drawing.Color.FromArgb(0, 0, 255).ToArgb, colores(0).Color.ColorValue.ToArgb)
+                    Assert.Equal(System.Drawing.Color.FromArgb(255, 0, 0).ToArgb, colores(1).Color.ColorValue.ToArgb)
+                Next
+                Assert.Equal(2, sombreados)
+            End Using
+        Finally
+            Registry.CurrentUser.DeleteSubKeyTree("StartDialog\Tramas", False)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CRelEnviaElPuntoDesplazadoDesdeElUltimoPunto()
+        Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0")
+        Anfitrion.Variables("LASTPOINT") = New Point3d(10, 20, 0)
+        Anfitrion.AgregarRespuesta("")
+        Dim p As New PrecisionesZalmeTro
+        ConVentana(Of Formulario)(
+            Sub(f)
+                CType(f.Controls.Find("x", True)(0), EvteTro.CasillaTexto).Text = "2"
+                CType(f.Controls.Find("y", True)(0), EvteTro.CasillaTexto).Text = "-3"
+                CType(f.Controls.Find("z", True)(0), EvteTro.CasillaTexto).Text = "4"
+                Dim barra As StatusStrip = CType(f.Controls.Find("Barra", True)(0), StatusStrip)
+                barra.Items("Aceptar").PerformClick()
+            End Sub,
+            Function()
+                p.precision_fijo()
+                Return Nothing
+            End Function)
+        Assert.Equal("12,17,4" & vbLf, Anfitrion.Ordenes(doc).Last)
+    End Sub
+
+    <Fact>
+    Public Sub CRelCanceladoNoEnviaNada()
+        Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0")
+        Anfitrion.AgregarRespuesta("4,5,6")
+        Dim p As New PrecisionesZalmeTro
+        ConVentana(Of Formulario)(Sub(f) f.Close(), Function()
+                                                        p.precision_fijo()
+                                                        Return Nothing
+                                                    End Function)
+        Assert.Empty(Anfitrion.Ordenes(doc))
+    End Sub
+
+    <Fact>
+    Public Sub ReactorPuntoEnciendeApagaYDiceSuEstado()
+        Dibujo("LAYER" & vbTab & "name=0")
+        Dim r As New RepresentarDistancia2
+        Assert.Equal(5021, CType(r.CmdReactorPuntoON(Nothing), ResultBuffer).AsArray.Last.TypeCode)
+        Assert.True(r.reactorOn)
+        Assert.Equal(5021, CType(r.CmdReactorPuntosActive(Nothing), ResultBuffer).AsArray.Last.TypeCode)
+        Assert.Equal(False, r.CmdReactorPuntoOFF(Nothing))
+        Assert.Equal(5019, CType(r.CmdReactorPuntosActive(Nothing), ResultBuffer).AsArray.Last.TypeCode)
+    End Sub
+
+End Class

@@ -1,0 +1,60 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Autodesk.AutoCAD.DatabaseServices
+Imports Tool_ControlesNet
+Imports Anf = AutoCADStandIn.Anfitrion
+
+''' <summary>CAD-Times (the report of the drawings' time properties) and Activar-CAD-Times (the timer adding time).</summary>
+Public Class CADTimesTests
+    Implements IDisposable
+    Private Const Camino As String = "Software\CALDATO_Soft\CadCalendar"
+    Private ReadOnly obra As String = Path.Combine(Carpeta, "obra")
+
+    <Fact>
+    Public Sub Informe_SumaLosTiemposDeCadaDibujoDeLaCarpeta()
+        ReiniciarPrueba("CAD-Times")
+        Directory.CreateDirectory(obra)
+        File.WriteAllLines(Path.Combine(obra, "Plano.dwg"), {"PROPERTY" & vbTab & "name=REGISTRO_DIBUJO.15.3.2024" & vbTab & "value=90:30:Tiempo de ficha",
+                                                           "PROPERTY" & vbTab & "name=REGISTRO_DIBUJO.16.3.2024" & vbTab & "value=1500:45:Tiempo de ficha",
+                                                           "PROPERTY" & vbTab & "name=Autor" & vbTab & "value=X"})
+        File.WriteAllLines(Path.Combine(obra, "Vacio.dwg"), {"LINE" & vbTab & "start=0,0,0" & vbTab & "end=1,1,0"})
+        Using k As Microsoft.Win32.RegistryKey = Clave(Camino)
+            k.SetValue("DIRECTORIO", obra)
+        End Using
+        Anf.CerrarDocumentos()
+        Dim filas As List(Of String) = Nothing
+        Using u As New Usuario
+            u.Cuando(Of EvteTro.MensajeRegistro)(AddressOf AceptarPrueba)
+            u.Cuando(Of Form_CAD_Tiempos)(Sub(f)
+                                              filas = Miembro(Of ListView)(f, "ListView1").Items.Cast(Of ListViewItem).
+                                                  Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).OrderBy(Function(s) s).ToList()
+                                              Pulsar(f, True)
+                                          End Sub)
+            Assert.Equal("5021 False", Valores(New CAD_Times().Inf_Tiempos(Nothing)))
+        End Using
+        Assert.Equal({"Plano.dwg|0d 1h 15min|1d 2h 30min", "Vacio.dwg|--/--|--/--"}, filas)
+    End Sub
+
+    ''' <summary>Each 10-second tick adds 10 to the day's and user's property of every open drawing.</summary>
+    <Fact>
+    Public Sub Activar_AnadeTiempoACadaDibujoAbierto()
+        Dim a = Abrir(Dibujo("T1.dwg", "LINE|start=0,0,0|end=1,1,0"), Dibujo("T2.dwg", "LINE|start=0,0,0|end=1,1,0"))
+        Dim clave As String = ("clave" & Now.Day & "abcdef" & Now.Month & "hijklmn" & Now.Year & "opqrstu" & Environment.UserName).ToLower
+        Dim tiempos As New CAD_Times
+        Assert.Equal("5021 True", Valores(tiempos.Act_Inf_Tiempos(Nothing)))
+        Dim valor = Function(d As Autodesk.AutoCAD.ApplicationServices.Document) As Object
+                        Dim p As New DatabaseSummaryInfoBuilder(d.Database.SummaryInfo)
+                        Return If(p.CustomProperties.ContainsKey(clave), p.CustomProperties(clave), Nothing)
+                    End Function
+        Dim docs = Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.Cast(Of Autodesk.AutoCAD.ApplicationServices.Document).ToList()
+        Bombear(12, Function() docs.All(Function(d) valor(d) IsNot Nothing))
+        Assert.Equal("5021 True", Valores(tiempos.Act_Inf_Tiempos(New ResultBuffer(New TypedValue(5005, "parar")))))
+        Assert.Equal({"10:0", "10:0"}, docs.Select(Function(d) valor(d)))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Borrar(Camino)
+        ReiniciarPrueba("CAD-Times")
+        Anf.CerrarDocumentos()
+    End Sub
+End Class
