@@ -81,11 +81,11 @@ Public Class TraduceGoogle
         PalabrasSinTraduccion.Add("Class", "Class")
         PalabrasSinTraduccion.Add("Value", "Value")
         PalabrasSinTraduccion.Add("Name", "Name")
-        PalabrasSinTraduccion.Add(Me.nt_cad_inicio_termino, "¨")
+        If Not PalabrasSinTraduccion.ContainsKey(Me.nt_cad_inicio_termino) Then PalabrasSinTraduccion.Add(Me.nt_cad_inicio_termino, "¨")
         PalabrasSinTraduccion.Add("Volumes", "Volumes")
 
-        PalabrasSinTraduccion.Add(Me.cad_inicio_termino, "¨")
-        PalabrasSinTraduccion.Add(cad_inicio_termino_parte, "¨")
+        If Not PalabrasSinTraduccion.ContainsKey(Me.cad_inicio_termino) Then PalabrasSinTraduccion.Add(Me.cad_inicio_termino, "¨")
+        If Not PalabrasSinTraduccion.ContainsKey(cad_inicio_termino_parte) Then PalabrasSinTraduccion.Add(cad_inicio_termino_parte, "¨")
 
     End Sub
     ''' <summary>

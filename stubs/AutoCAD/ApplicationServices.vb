@@ -216,6 +216,15 @@ Namespace AutoCADStandIn
             Next
         End Sub
 
+        ''' <summary>The user picks objects of a document (SelectionAdded; pickfirst when picked with no command running).</summary>
+        Public Sub Seleccionar(doc As Autodesk.AutoCAD.ApplicationServices.Document, manejadores As IEnumerable(Of Long), pickfirst As Boolean)
+            Dim ids As New List(Of Autodesk.AutoCAD.DatabaseServices.ObjectId)
+            For Each h As Long In manejadores
+                ids.Add(Entidad(doc, h))
+            Next
+            doc.Editor.Seleccionar(ids, If(pickfirst, Autodesk.AutoCAD.EditorInput.SelectionFlags.PickfirstSet, Autodesk.AutoCAD.EditorInput.SelectionFlags.Normal))
+        End Sub
+
         Public Function Ordenes(doc As Autodesk.AutoCAD.ApplicationServices.Document) As List(Of String)
             Return doc.Ordenes
         End Function

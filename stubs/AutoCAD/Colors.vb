@@ -124,6 +124,17 @@ Namespace Autodesk.AutoCAD.GraphicsInterface
         ImageBasedLightingBackground = 12
     End Enum
 
+    ''' <summary>Transient graphics drawn over the view (nothing is shown here; Draw takes the object).</summary>
+    Public Class ViewportGeometry
+        Public Function Draw(value As Drawable) As Boolean
+            Return value IsNot Nothing
+        End Function
+    End Class
+
+    Public Class ViewportDraw
+        Public ReadOnly Property Geometry As New ViewportGeometry
+    End Class
+
     Public MustInherit Class Drawable
         Inherits Runtime.RXObject
         Public Overridable ReadOnly Property DrawableType As DrawableType

@@ -425,6 +425,11 @@ Namespace Autodesk.AutoCAD.DatabaseServices
         CustomDefined = 2
     End Enum
 
+    Public Enum GradientPatternType
+        PreDefinedGradient = 0
+        UserDefinedGradient = 1
+    End Enum
+
     Public Structure GradientColor
         Public ReadOnly Property Color As Colors.Color
         Public ReadOnly Property Value As Single
@@ -452,8 +457,11 @@ Namespace Autodesk.AutoCAD.DatabaseServices
         Public Sub SetHatchPattern(patType As HatchPatternType, name As String)
             PatternType = patType : PatternName = name : IsGradient = False
         End Sub
-        Public Sub SetGradient(gradientType As Integer, name As String)
+        Public Sub SetGradient(gradientType As GradientPatternType, name As String)
             GradientName = name : IsGradient = True
+        End Sub
+        ''' <summary>Works out the hatch lines from the boundary: here the boundary is the hatch, nothing to compute.</summary>
+        Public Sub EvaluateHatch(underEstimateNumLines As Boolean)
         End Sub
         Public Sub SetGradientColors(gradientColors As GradientColor())
             colores = gradientColors

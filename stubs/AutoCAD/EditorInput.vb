@@ -129,8 +129,23 @@ Namespace Autodesk.AutoCAD.EditorInput
     End Class
     Public Delegate Sub SelectionAddedEventHandler(sender As Object, e As SelectionAddedEventArgs)
 
+    ''' <summary>Where the cursor is while a point is asked, and what may be drawn there.</summary>
+    Public Class InputPointContext
+        Public ReadOnly Property ComputedPoint As Point3d
+        Public ReadOnly Property RawPoint As Point3d
+        Public ReadOnly Property DrawContext As New GraphicsInterface.ViewportDraw
+        Friend Sub New(p As Point3d)
+            ComputedPoint = p : RawPoint = p
+        End Sub
+    End Class
+
+    ''' <summary>Raised when a point answer is taken (the cursor rests there).</summary>
     Public Class PointMonitorEventArgs
         Inherits EventArgs
+        Public ReadOnly Property Context As InputPointContext
+        Friend Sub New(p As Point3d)
+            Context = New InputPointContext(p)
+        End Sub
     End Class
     Public Delegate Sub PointMonitorEventHandler(sender As Object, e As PointMonitorEventArgs)
 
@@ -142,6 +157,11 @@ Namespace Autodesk.AutoCAD.EditorInput
 
         Friend Sub New(doc As Document)
             Document = doc
+        End Sub
+
+        ''' <summary>The user adds objects to a selection (raises SelectionAdded).</summary>
+        Friend Sub Seleccionar(ids As IEnumerable(Of ObjectId), flags As SelectionFlags)
+            RaiseEvent SelectionAdded(Me, New SelectionAddedEventArgs(New SelectionSet(ids), flags))
         End Sub
 
         Public Sub WriteMessage(message As String, ParamArray parameter As Object())
@@ -191,6 +211,7 @@ Namespace Autodesk.AutoCAD.EditorInput
             If r Is Nothing OrElse r = "*cancel*" Then Return New PromptPointResult(PromptStatus.Cancel, Nothing)
             If r = "" Then Return New PromptPointResult(If(options.AllowNone, PromptStatus.None, PromptStatus.Error), Nothing)
             Dim p As Point3d = AutoCADStandIn.Anfitrion.Punto(r)
+            RaiseEvent PointMonitor(Me, New PointMonitorEventArgs(p))
             AutoCADStandIn.Anfitrion.Variables("LASTPOINT") = p
             Return New PromptPointResult(PromptStatus.OK, p)
         End Function

@@ -71,4 +71,49 @@ Public Class ProteccionTests
         End Try
     End Sub
 
+    ' Registro in the trial notice opens RegistroAplicaciones; the code typed there is refused
+    ' (message), nothing is stored, and the notice comes back until it is closed.
+    <Fact>
+    Public Sub ElCodigoDelRegistroNoSeAceptaYNoSeGuarda()
+        Dim programa As String = "Prueba-" & Guid.NewGuid.ToString("N")
+        Dim p As New ProteccionPlus
+        Dim avisos, mensajes As Integer
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick,
+            Sub()
+                Dim arriba As Form = Nothing
+                For Each f As Form In Application.OpenForms
+                    If f.Visible Then arriba = f
+                Next
+                If arriba Is Nothing Then Exit Sub
+                If TypeOf arriba Is MensajeRegistro Then
+                    avisos += 1
+                    If avisos = 1 Then CType(arriba.Controls.Find("Registro", True)(0), Button).PerformClick() Else arriba.Close()
+                ElseIf TypeOf arriba Is RegistroAplicaciones Then
+                    Dim barra As StatusStrip = CType(arriba.Controls.Find("Barra", True)(0), StatusStrip)
+                    If mensajes = 0 Then
+                        arriba.Controls.Find("Programa", True)(0).Text = programa
+                        arriba.Controls.Find("Codigo", True)(0).Text = "A1B2-C3D4-E5F6"
+                        ' After this Tick returns: the refusal message is modal.
+                        arriba.BeginInvoke(New Action(Sub() barra.Items("Aceptar").PerformClick()))
+                    Else
+                        barra.Items("Cancelar").PerformClick()
+                    End If
+                Else
+                    mensajes += 1
+                    arriba.Close()
+                End If
+            End Sub
+        reloj.Start()
+        Try
+            Assert.False(p.ChequeoProteccion(programa, Nothing, 5))
+            Assert.Equal(2, avisos)
+            Assert.Equal(1, mensajes)
+            Assert.Null(Registry.CurrentUser.OpenSubKey(Protect & programa))
+        Finally
+            reloj.Dispose()
+            BorroRegistro(p, programa)
+        End Try
+    End Sub
+
 End Class

@@ -36,11 +36,34 @@ Module Ayudas
         Espero()
     End Sub
 
+    Private ReadOnly Fallos As New List(Of Exception)
+    Private Enganchado As Boolean
+
+    ''' <summary>
+    ''' Lets the form's events run. An exception in one of its handlers fails the test here (instead
+    ''' of Mono's modal exception dialog, which nothing would close).
+    ''' </summary>
     Sub Espero()
+        If Not Enganchado Then
+            Enganchado = True
+            AddHandler Application.ThreadException,
+                Sub(s, e)
+                    SyncLock Fallos
+                        Fallos.Add(e.Exception)
+                    End SyncLock
+                End Sub
+        End If
         For i As Integer = 1 To 10
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Next
+        SyncLock Fallos
+            If Fallos.Count > 0 Then
+                Dim fallo As Exception = Fallos(0)
+                Fallos.Clear()
+                Throw New InvalidOperationException("an event handler of the form failed", fallo)
+            End If
+        End SyncLock
     End Sub
 
     ''' <summary>

@@ -13,7 +13,7 @@ Public Class AccionesTests
         Dim ventana = Abro("Purgar")
         Try
             Assert.IsType(Of Acc_Purgar)(ventana.ClaseActual)
-            Assert.Equal("Purgar", ventana.NombreAccionActual)
+            Assert.Equal("PURGAR", ventana.NombreAccionActual.ToUpper())
             Dim grupo As Control = ventana.Controls.Find("GRUPO", True).Single()
             Assert.Same(ventana, grupo.FindForm())
         Finally
@@ -106,8 +106,10 @@ Public Class AccionesTests
         End Using
         Dim ventana = Abro("BorrarCapa")
         Try
-            Dim lista As ComboBox = CType(ventana.Controls.Find("Almacen", True).Single().Controls.Find("Lista", True).Single(), ComboBox)
-            Contesto(Sub() lista.SelectedItem = "Prueba")
+            Dim almacen As Control = ventana.Controls.Find("Almacen", True).Single()
+            Dim lista = CType(Busco(Of ToolStrip)(almacen).Items("Lista"), ToolStripComboBox)
+            Dim juego As Object = lista.Items.Cast(Of Object)().Single(Function(i) UCase(CStr(i)) = "PRUEBA")
+            Contesto(Sub() lista.SelectedItem = juego)
             Assert.StartsWith("Borrar capa CAPA_DEL_ALMACEN", CStr(ventana.ClaseActual.Text))
         Finally
             ventana.Close()

@@ -51,9 +51,9 @@ Module Ayudas
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If Not f.Modal OrElse Not f.Visible Then Continue For
-                    Dim boton As IButtonControl = Nothing
+                    Dim boton As IButtonControl = f.AcceptButton
                     For Each b As Button In Busco2(f)
-                        If b.DialogResult = DialogResult.Yes OrElse b.DialogResult = DialogResult.OK Then boton = b
+                        If b.DialogResult = DialogResult.Yes OrElse b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "") = "Yes" Then boton = b
                     Next
                     If boton IsNot Nothing Then boton.PerformClick() Else f.Close()
                 Next

@@ -23,17 +23,32 @@ Public Class CADTimesTests
         End Using
         Anf.CerrarDocumentos()
         Dim filas As List(Of String) = Nothing
+        Dim detalle As String = Nothing
         Using u As New Usuario
             u.Cuando(Of EvteTro.MensajeRegistro)(AddressOf AceptarPrueba)
             u.Cuando(Of Form_CAD_Tiempos)(Sub(f)
-                                              filas = Miembro(Of ListView)(f, "ListView1").Items.Cast(Of ListViewItem).
-                                                  Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).OrderBy(Function(s) s).ToList()
-                                              Pulsar(f, True)
+                                              Dim lista As ListView = Miembro(Of ListView)(f, "ListView1")
+                                              filas = LeerFilas(lista)
+                                              ' The user clicks the drawing's row: its detail opens (Form_CAD_Tiempos_2).
+                                              Dim fila As ListViewItem = lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Plano.dwg")
+                                              Dim clic As New MouseEventArgs(MouseButtons.Left, 1, fila.Bounds.X + 5, fila.Bounds.Y + 3, 0)
+                                              f.BeginInvoke(New Action(Sub() GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lista, {clic})))
                                           End Sub)
+            u.Cuando(Of Form_CAD_Tiempos_2)(Sub(f)
+                                                detalle = Miembro(Of Label)(f, "Archivo").Text & "|" & String.Join("/", LeerFilas(Miembro(Of ListView)(f, "Listado")))
+                                                Pulsar(f, True)
+                                            End Sub)
+            u.Cuando(Of Form_CAD_Tiempos)(Sub(f) Pulsar(f, True))
             Assert.Equal("5021 False", Valores(New CAD_Times().Inf_Tiempos(Nothing)))
         End Using
         Assert.Equal({"Plano.dwg|0d 1h 15min|1d 2h 30min", "Vacio.dwg|--/--|--/--"}, filas)
+        Dim u2 As String = Environment.UserName
+        Assert.Equal("Plano.dwg|15/03/24|0d 0h 30min|0d 1h 30min|" & u2 & "/16/03/24|0d 0h 45min|1d 1h 0min|" & u2, detalle)
     End Sub
+
+    Private Shared Function LeerFilas(lista As ListView) As List(Of String)
+        Return lista.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).OrderBy(Function(s) s).ToList()
+    End Function
 
     ''' <summary>Each 10-second tick adds 10 to the day's and user's property of every open drawing.</summary>
     <Fact>
