@@ -139,7 +139,7 @@ Public Class BarraSuperior
     End Function
 
     ''' <summary>
-    ''' The value of a control as text: _ARK_Valor for the library's controls, Checked for check
+    ''' The value of a control as text: _ARK_Valor for the library's controls, "1"/"0" for check
     ''' boxes and option buttons, Value for number boxes and track bars, Text for text and combo
     ''' boxes, the selected entries' texts joined by ";" for list boxes. False for a control that
     ''' holds no value.
@@ -149,9 +149,9 @@ Public Class BarraSuperior
         If p IsNot Nothing Then
             valor = CStr(p.GetValue(c, Nothing))
         ElseIf TypeOf c Is CheckBox Then
-            valor = CType(c, CheckBox).Checked.ToString
+            valor = CStr(IIf(CType(c, CheckBox).Checked, "1", "0"))
         ElseIf TypeOf c Is RadioButton Then
-            valor = CType(c, RadioButton).Checked.ToString
+            valor = CStr(IIf(CType(c, RadioButton).Checked, "1", "0"))
         ElseIf TypeOf c Is NumericUpDown Then
             valor = CType(c, NumericUpDown).Value.ToString(CultureInfo.InvariantCulture)
         ElseIf TypeOf c Is TrackBar Then
@@ -177,9 +177,9 @@ Public Class BarraSuperior
             If p IsNot Nothing Then
                 If p.CanWrite Then p.SetValue(c, Convert.ChangeType(valor, p.PropertyType, CultureInfo.InvariantCulture), Nothing)
             ElseIf TypeOf c Is CheckBox Then
-                CType(c, CheckBox).Checked = Boolean.Parse(valor)
+                CType(c, CheckBox).Checked = Marcado(valor)
             ElseIf TypeOf c Is RadioButton Then
-                CType(c, RadioButton).Checked = Boolean.Parse(valor)
+                CType(c, RadioButton).Checked = Marcado(valor)
             ElseIf TypeOf c Is NumericUpDown Then
                 CType(c, NumericUpDown).Value = Decimal.Parse(valor, CultureInfo.InvariantCulture)
             ElseIf TypeOf c Is TrackBar Then
@@ -201,6 +201,13 @@ Public Class BarraSuperior
             Debug.Print(c.Name & ": " & ex.Message)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A check box is kept as "1" or "0" (callers read it as a number); "True" is read too.
+    ''' </summary>
+    Private Shared Function Marcado(ByVal valor As String) As Boolean
+        Return valor = "1" OrElse String.Compare(valor, "True", True) = 0
+    End Function
 
     Private Shared Function PropiedadValor(ByVal c As Control) As Reflection.PropertyInfo
         For Each p As Reflection.PropertyInfo In c.GetType.GetProperties()

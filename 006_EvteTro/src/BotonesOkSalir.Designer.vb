@@ -51,6 +51,7 @@ Partial Class BotonesOkSalir
         Me.Ayuda.Name = "Ayuda"
         Me.Ayuda.Size = New System.Drawing.Size(67, 28)
         Me.Ayuda.TabIndex = 5
+        Me.Ayuda.Tag = "Ayu"
         Me.Ayuda.Text = "&Ayuda"
         Me.Ayuda.UseVisualStyleBackColor = True
         '
@@ -66,6 +67,7 @@ Partial Class BotonesOkSalir
         Me.Salir.Name = "Salir"
         Me.Salir.Size = New System.Drawing.Size(77, 28)
         Me.Salir.TabIndex = 4
+        Me.Salir.Tag = "Sal"
         Me.Salir.Text = "S&alir"
         Me.Salir.UseVisualStyleBackColor = True
         '
@@ -81,6 +83,7 @@ Partial Class BotonesOkSalir
         Me.OK.Name = "OK"
         Me.OK.Size = New System.Drawing.Size(72, 28)
         Me.OK.TabIndex = 3
+        Me.OK.Tag = "Ok"
         Me.OK.Text = "&OK"
         Me.OK.UseVisualStyleBackColor = True
         '

@@ -4,7 +4,8 @@ Imports Microsoft.Win32
 ''' Registry access for every part. A key path is taken from HKEY_CURRENT_USER (New(True)) or
 ''' HKEY_LOCAL_MACHINE (New(False)) unless it starts with a hive name such as
 ''' "HKEY_LOCAL_MACHINE\...". Backslashes and slashes both separate key names, and empty or "."
-''' names are skipped, so "A\\B\" and "A/B" are the same key as "A\B". Values are written as text.
+''' names are skipped, so "A\\B\" and "A/B" are the same key as "A\B"; a Nothing path is no key.
+''' Values are written as text.
 ''' The extra Boolean flags of the methods are taken as the callers pass them; nothing in the
 ''' callers tells what they select, so they change nothing.
 ''' </summary>
@@ -82,6 +83,7 @@ Public Class RegWin
     ''' Nothing when the key does not exist.
     ''' </summary>
     Private Function Abro(ByVal clave As String, Optional ByVal escribir As Boolean = False) As RegistryKey
+        If clave Is Nothing Then Return Nothing
         Dim camino As String = Nothing
         Dim laRaiz As RegistryKey = Raiz(clave, camino)
         If camino = "" Then Return laRaiz
@@ -130,6 +132,7 @@ Public Class RegWin
     ''' Writes the value as text, creating the key when it is missing.
     ''' </summary>
     Public Sub Escribir_Valor(ByVal clave As String, ByVal nombre As String, ByVal valor As Object, Optional ByVal b1 As Boolean = False, Optional ByVal b2 As Boolean = False, Optional ByVal b3 As Boolean = True)
+        If clave Is Nothing Then Exit Sub
         Dim k As RegistryKey = Creo(clave)
         If nombre Is Nothing Then nombre = ""
         Dim n As String = NombreValor(k, nombre)
@@ -139,18 +142,17 @@ Public Class RegWin
 
     ''' <summary>
     ''' Lists the values of the key (claves False) or its subkeys (claves True): as
-    ''' ElementoRegistro items when elementos is True, else as their names. Nothing when the key
-    ''' does not exist; existe tells the same.
+    ''' ElementoRegistro items when elementos is True, else as their names. A key that does not
+    ''' exist gives an empty list, and existe tells it.
     ''' </summary>
     Public Function Leo_lista_valores(ByVal clave As String, Optional ByVal b1 As Boolean = False, Optional ByRef existe As Boolean = False, Optional ByVal elementos As Boolean = True, Optional ByVal claves As Boolean = False) As Object
         Dim k As RegistryKey = Abro(clave)
         existe = k IsNot Nothing
-        If k Is Nothing Then Return Nothing
-        Dim nombres() As String
-        If claves Then
+        Dim nombres() As String = New String() {}
+        If k IsNot Nothing AndAlso claves Then
             nombres = k.GetSubKeyNames()
             Array.Sort(nombres, StringComparer.OrdinalIgnoreCase)
-        Else
+        ElseIf k IsNot Nothing Then
             nombres = k.GetValueNames()
         End If
         If Not elementos Then Return nombres
@@ -169,7 +171,7 @@ Public Class RegWin
     End Function
 
     Public Sub Creo_clave_registro(ByVal clave As String, Optional ByVal b1 As Boolean = True, Optional ByVal b2 As Boolean = False)
-        Creo(clave)
+        If clave IsNot Nothing Then Creo(clave)
     End Sub
 
     Public Function Existe_clave(ByVal clave As String, Optional ByVal b1 As Boolean = False, Optional ByVal b2 As Boolean = False) As Boolean
@@ -213,7 +215,7 @@ Public Class RegWin
     ''' </summary>
     Public Function Copiar_clave(ByVal origen As String, ByVal destino As String, Optional ByVal b1 As Boolean = False, Optional ByVal b2 As Boolean = False) As Boolean
         Dim k As RegistryKey = Abro(origen)
-        If k Is Nothing Then Return False
+        If k Is Nothing OrElse destino Is Nothing Then Return False
         CopioClave(k, Creo(destino))
         Return True
     End Function

@@ -11,7 +11,7 @@ Namespace Autodesk.AutoCAD.Windows
             Get
                 If nativa Is Nothing Then
                     nativa = New System.Windows.Forms.NativeWindow
-                    nativa.CreateHandle(New System.Windows.Forms.CreateParams)
+                    nativa.CreateHandle(New System.Windows.Forms.CreateParams With {.Caption = ""})
                 End If
                 Return nativa.Handle
             End Get

@@ -41,6 +41,9 @@ Public Class RegWinTests
 
         reg.Borro_lista_claves(Raiz & "\Lista", Nothing, False)
         Assert.False(reg.Existe_clave(Raiz & "\Lista", False, False))
-        Assert.Null(reg.Leo_lista_valores(Raiz & "\Lista", False, False, True, False))
+        ' A missing key lists nothing, so callers can loop over it.
+        Dim existe As Boolean = True
+        Assert.Empty(reg.Leo_lista_valores(Raiz & "\Lista", False, existe, True, False))
+        Assert.False(existe)
     End Sub
 End Class

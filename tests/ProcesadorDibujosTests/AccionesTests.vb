@@ -38,7 +38,7 @@ Public Class AccionesTests
                               "CambioUnidades", "CatalogoBloques", "ColorCapas", "ExportarDibujo", "Guion", "HacerFoto",
                               "MedirSumar", "ModificarPuntos", "PaqueteXREF", "Plot", "Purgar", "Recover", "RenombrarDWG",
                               "RenombrarTablas", "RenumerarBloques", "Sombreados", "SustituirBloque", "VersionDibujo"}
-                   Select New Object() {n}
+                   Where Environment.GetEnvironmentVariable("ACCION_PRUEBA") Is Nothing OrElse n = Environment.GetEnvironmentVariable("ACCION_PRUEBA") Select New Object() {n}
         End Get
     End Property
 
