@@ -80,7 +80,7 @@ Partial Class Acc_BuscarTextos
         Me.Entidades._ARK_AnchoControles = 170
         Me.Entidades._ARK_MultiSelect = False
         Me.Entidades._ARK_Ordenar = False
-        Me.Entidades._ARK_Origen = EvteTro.PanelOpciones.Origen.ArchivoGrupoPath
+        Me.Entidades._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.Entidades._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 0)
         Me.Entidades._ARK_Path = "@Config|OpcionesBusquedaTexto|Entidades"
         Me.Entidades._ARK_PuedoBorrar = False

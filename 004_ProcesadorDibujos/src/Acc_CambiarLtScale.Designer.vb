@@ -60,7 +60,7 @@ Partial Class Acc_CambiarLtScale
 		Me.Sistema._ARK_AnchoControles = 200
 		Me.Sistema._ARK_MultiSelect = False
 		Me.Sistema._ARK_Ordenar = False
-		Me.Sistema._ARK_Origen = EvteTro.PanelOpciones.Origen.ListaAutoCAD
+		Me.Sistema._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
 		Me.Sistema._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 7)
 		Me.Sistema._ARK_Path = "ltScale"
 		Me.Sistema._ARK_PuedoBorrar = False
@@ -209,7 +209,7 @@ Partial Class Acc_CambiarLtScale
 		Me.formaPresentaciones._ARK_AnchoControles = 200
 		Me.formaPresentaciones._ARK_MultiSelect = False
 		Me.formaPresentaciones._ARK_Ordenar = False
-		Me.formaPresentaciones._ARK_Origen = EvteTro.PanelOpciones.Origen.ListaAutoCAD
+		Me.formaPresentaciones._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
 		Me.formaPresentaciones._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 7)
 		Me.formaPresentaciones._ARK_Path = "ppartido"
 		Me.formaPresentaciones._ARK_PuedoBorrar = False

@@ -130,11 +130,11 @@ Partial Class Acc_CambiarVista
         Me.TipoZoom._ARK_AnchoControles = 200
         Me.TipoZoom._ARK_MultiSelect = False
         Me.TipoZoom._ARK_Ordenar = False
-        Me.TipoZoom._ARK_Origen = EvteTro.PanelOpciones.Origen.__ArrayList
+        Me.TipoZoom._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.TipoZoom._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 7)
         Me.TipoZoom._ARK_Path = "C:\Mis documentos\bienes.xml"
         Me.TipoZoom._ARK_PuedoBorrar = False
-        Me.TipoZoom._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.Opciones
+        Me.TipoZoom._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.RadioButton
         Me.TipoZoom._ARK_UsarClavesRegistro = False
         Me.TipoZoom._ARK_Varias_Fuentes = False
         Me.TipoZoom.AutoScroll = True

@@ -75,11 +75,11 @@ Partial Class Acc_ColorCapas
         Me.Modo._ARK_AnchoControles = 200
         Me.Modo._ARK_MultiSelect = False
         Me.Modo._ARK_Ordenar = False
-        Me.Modo._ARK_Origen = EvteTro.PanelOpciones.Origen.caldatoXML
+        Me.Modo._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.Modo._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 0)
         Me.Modo._ARK_Path = ";pres;capas;filtro"
         Me.Modo._ARK_PuedoBorrar = False
-        Me.Modo._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.listaMultiple
+        Me.Modo._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.CheckBox
         Me.Modo._ARK_UsarClavesRegistro = False
         Me.Modo._ARK_Varias_Fuentes = False
         Me.Modo.AutoScroll = True

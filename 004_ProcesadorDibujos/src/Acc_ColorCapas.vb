@@ -65,7 +65,7 @@ Public Class Acc_ColorCapas
     ''' Al cargar la acción ("ACCIONACTUAL") lee la lista de capas y colores; al aceptar la guarda.
     ''' </summary>
     Public Overrides Sub ref_cambia_caminos_menu(ByVal camino As String)
-        If camino = "ACCIONACTUAL" Then camino = Modo._ARK_Path
+        If camino = "ACCIONACTUAL" Then camino = ";pres;capas;filtro"
         GestionoPropiedades(camino)
     End Sub
     Private Sub AnadirLinea(ByVal ClaveColor As String, ByVal Valor As String)

@@ -135,7 +135,7 @@ Partial Class Acc_HacerFoto
         Me.Destino._ARK_AnchoControles = 200
         Me.Destino._ARK_MultiSelect = False
         Me.Destino._ARK_Ordenar = False
-        Me.Destino._ARK_Origen = EvteTro.PanelOpciones.Origen.Disco
+        Me.Destino._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.Destino._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 0)
         Me.Destino._ARK_Path = ":Directorios en disco"
         Me.Destino._ARK_PuedoBorrar = False
@@ -239,7 +239,7 @@ Partial Class Acc_HacerFoto
         Me.TipoEspacio._ARK_AnchoControles = 200
         Me.TipoEspacio._ARK_MultiSelect = False
         Me.TipoEspacio._ARK_Ordenar = False
-        Me.TipoEspacio._ARK_Origen = EvteTro.PanelOpciones.Origen.Disco
+        Me.TipoEspacio._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.TipoEspacio._ARK_padding = New System.Windows.Forms.Padding(0, 2, 40, 0)
         Me.TipoEspacio._ARK_Path = ":Mostrar Espacios"
         Me.TipoEspacio._ARK_PuedoBorrar = False
@@ -267,7 +267,7 @@ Partial Class Acc_HacerFoto
         Me.TipoFoto._ARK_AnchoControles = 200
         Me.TipoFoto._ARK_MultiSelect = False
         Me.TipoFoto._ARK_Ordenar = False
-        Me.TipoFoto._ARK_Origen = EvteTro.PanelOpciones.Origen.Disco
+        Me.TipoFoto._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.TipoFoto._ARK_padding = New System.Windows.Forms.Padding(0, 2, 40, 0)
         Me.TipoFoto._ARK_Path = ":Modelos de Hacer Foto"
         Me.TipoFoto._ARK_PuedoBorrar = False

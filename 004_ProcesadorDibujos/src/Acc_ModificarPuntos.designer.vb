@@ -200,11 +200,11 @@ Partial Class Acc_ModificarPuntos
         Me.Modificacion._ARK_AnchoControles = 200
         Me.Modificacion._ARK_MultiSelect = False
         Me.Modificacion._ARK_Ordenar = False
-        Me.Modificacion._ARK_Origen = EvteTro.PanelOpciones.Origen.Fichero
+        Me.Modificacion._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.Modificacion._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 5)
         Me.Modificacion._ARK_Path = "Input"
         Me.Modificacion._ARK_PuedoBorrar = False
-        Me.Modificacion._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.Imagenes_y_zoom
+        Me.Modificacion._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.RadioButton
         Me.Modificacion._ARK_UsarClavesRegistro = False
         Me.Modificacion._ARK_Varias_Fuentes = False
         Me.Modificacion.AutoScroll = True
@@ -285,11 +285,11 @@ Partial Class Acc_ModificarPuntos
         Me.Destino._ARK_AnchoControles = 200
         Me.Destino._ARK_MultiSelect = False
         Me.Destino._ARK_Ordenar = False
-        Me.Destino._ARK_Origen = EvteTro.PanelOpciones.Origen.Fichero
+        Me.Destino._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.Destino._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 10)
         Me.Destino._ARK_Path = "Input"
         Me.Destino._ARK_PuedoBorrar = False
-        Me.Destino._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.Imagenes_y_zoom
+        Me.Destino._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.RadioButton
         Me.Destino._ARK_UsarClavesRegistro = False
         Me.Destino._ARK_Varias_Fuentes = False
         Me.Destino.AutoScroll = True

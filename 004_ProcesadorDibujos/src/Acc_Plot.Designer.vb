@@ -148,11 +148,11 @@ Partial Class Acc_Plot
         Me.Destino._ARK_AnchoControles = 200
         Me.Destino._ARK_MultiSelect = False
         Me.Destino._ARK_Ordenar = False
-        Me.Destino._ARK_Origen = EvteTro.PanelOpciones.Origen.Path
+        Me.Destino._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.Destino._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 0)
         Me.Destino._ARK_Path = "TipoEspacio"
         Me.Destino._ARK_PuedoBorrar = False
-        Me.Destino._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.Tree
+        Me.Destino._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.RadioButton
         Me.Destino._ARK_UsarClavesRegistro = False
         Me.Destino._ARK_Varias_Fuentes = False
         Me.Destino.AutoScroll = True
@@ -304,7 +304,7 @@ Partial Class Acc_Plot
         Me.TipoEspacio._ARK_AnchoControles = 200
         Me.TipoEspacio._ARK_MultiSelect = False
         Me.TipoEspacio._ARK_Ordenar = False
-        Me.TipoEspacio._ARK_Origen = EvteTro.PanelOpciones.Origen.Path
+        Me.TipoEspacio._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.TipoEspacio._ARK_padding = New System.Windows.Forms.Padding(0, 2, 40, 0)
         Me.TipoEspacio._ARK_Path = "DESTINO_PLOT"
         Me.TipoEspacio._ARK_PuedoBorrar = False

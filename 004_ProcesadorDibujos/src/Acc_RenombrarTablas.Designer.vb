@@ -217,7 +217,7 @@ Partial Class Acc_RenombrarTablas
         Me.FormaModif._ARK_AnchoControles = 200
         Me.FormaModif._ARK_MultiSelect = False
         Me.FormaModif._ARK_Ordenar = False
-        Me.FormaModif._ARK_Origen = EvteTro.PanelOpciones.Origen.Interno
+        Me.FormaModif._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.FormaModif._ARK_padding = New System.Windows.Forms.Padding(10, 2, 0, 17)
         Me.FormaModif._ARK_Path = "RenombrarTablas_Forma_Modif"
         Me.FormaModif._ARK_PuedoBorrar = False
@@ -245,11 +245,11 @@ Partial Class Acc_RenombrarTablas
         Me.TipoTabla._ARK_AnchoControles = 200
         Me.TipoTabla._ARK_MultiSelect = False
         Me.TipoTabla._ARK_Ordenar = False
-        Me.TipoTabla._ARK_Origen = EvteTro.PanelOpciones.Origen.Interno
+        Me.TipoTabla._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.TipoTabla._ARK_padding = New System.Windows.Forms.Padding(10, 2, 0, 5)
         Me.TipoTabla._ARK_Path = "CaminoMenu_TiposTabla"
         Me.TipoTabla._ARK_PuedoBorrar = False
-        Me.TipoTabla._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.SoloUno
+        Me.TipoTabla._ARK_TipoLista = EvteTro.PanelOpciones.TiposLista.RadioButton
         Me.TipoTabla._ARK_UsarClavesRegistro = False
         Me.TipoTabla._ARK_Varias_Fuentes = False
         Me.TipoTabla.AutoScroll = True

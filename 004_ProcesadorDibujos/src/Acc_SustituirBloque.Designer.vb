@@ -254,7 +254,7 @@ Partial Class Acc_SustituirBloque
         Me.TipoBloque._ARK_AnchoControles = 200
         Me.TipoBloque._ARK_MultiSelect = False
         Me.TipoBloque._ARK_Ordenar = False
-        Me.TipoBloque._ARK_Origen = EvteTro.PanelOpciones.Origen.Blocs
+        Me.TipoBloque._ARK_Origen = EvteTro.PanelOpciones.Origen.RegistroW
         Me.TipoBloque._ARK_padding = New System.Windows.Forms.Padding(0, 2, 0, 5)
         Me.TipoBloque._ARK_Path = "IDIOMA_Lista_Blocks"
         Me.TipoBloque._ARK_PuedoBorrar = False

@@ -5,8 +5,8 @@ Imports System.Globalization
 ''' The non-visual manager of a dialog (the painted header is BandaSuperior). It keeps the values
 ''' of the form's controls in the registry under the dialog path (a key of RegWin(True)), one
 ''' value per control named by its upper-cased Name: at construction it puts the kept values back
-''' into the controls and the window where it was, CerrarVentana keeps them again on Ok and
-''' closes the form. Parameters with no control (CambioParametro) are kept beside them.
+''' into the controls (and the window where SalvoPosicionVentanaActual left it), CerrarVentana
+''' keeps them again on Ok and closes the form. Parameters with no control (CambioParametro) are kept beside them.
 ''' With an empty dialog path or tipoForm.NormalSinParametros nothing is kept.
 ''' </summary>
 Public Class BarraSuperior
@@ -268,6 +268,7 @@ Public Class BarraSuperior
         If valores Is Nothing Then Exit Sub
         For Each v As RegWin.ElementoRegistro In valores
             Dim nombre As String = v.Nombre.ToUpper
+            If nombre = NombrePosicion.ToUpper Then Continue For
             If ListaControles IsNot Nothing AndAlso Not ListaControles.Contains(nombre) Then Continue For
             If TodosControles.ContainsKey(nombre) Then
                 TodosControles(nombre).ValorActual = v.Valor
@@ -345,18 +346,14 @@ Public Class BarraSuperior
     End Sub
 
     ''' <summary>
-    ''' Ok (Aceptar) and Si keep the controls' values and the window position and close the form
-    ''' with OK; Transferir keeps them and leaves the form open; any other button (Salir, Cancelar,
+    ''' Ok (Aceptar) and Si keep the controls' values and close the form with OK; Transferir keeps them and leaves the form open; any other button (Salir, Cancelar,
     ''' Cerrar, Cruz, -1 ...) closes it with Cancel and keeps nothing. ElUltimoBotonMarcado tells
     ''' which it was. The last two arguments are taken as the callers pass them.
     ''' </summary>
     Public Sub CerrarVentana(ByVal boton As BotonMarcado, Optional ByVal b As Boolean = False, Optional ByVal s As String = "")
         mUltimoBoton = boton
         Dim guardo As Boolean = (boton = BotonMarcado.Ok OrElse boton = BotonMarcado.Si OrElse boton = BotonMarcado.Transferir)
-        If guardo Then
-            RecojoParametrosControles(True, Nothing, Nothing)
-            SalvoPosicionVentanaActual()
-        End If
+        If guardo Then RecojoParametrosControles(True, Nothing, Nothing)
         If boton = BotonMarcado.Transferir Then Exit Sub
         If mFormulario Is Nothing OrElse mFormulario.IsDisposed Then Exit Sub
         mFormulario.DialogResult = CType(IIf(guardo, DialogResult.OK, DialogResult.Cancel), DialogResult)

@@ -241,30 +241,31 @@ Public Class PanelOpciones
         Image_Label_SingleSelect = 10
         ComboBox = 11
         ListBox = 12
-        ' Names the callers' designers use: Lista is the ListBox; the rest are types of their own,
-        ' which build no option controls.
+        ' Names the callers' designers use: Lista and Lista_Sencilla are the ListBox, SoloUno the RadioButton,
+        ' listaMultiple the CheckBox; the rest say no kind, and take the property's default (CheckBox): a kind
+        ' of its own would build no control for an option (Ordenar_construir).
         Lista = ListBox
-        Alineacion = 13
-        Configuracion = 14
-        cuadrado = 15
-        Formatos = 16
-        Imagenes_y_zoom = 17
-        Importaciones = 18
-        Lista_Fuentes = 19
-        Lista_Sencilla = 20
-        ListaCompatibleAlmacenPalabras = 21
-        listaMultiple = 22
-        NoFijo = 23
-        Opciones = 24
-        Pictures = 25
-        Separadores = 26
-        simple = 27
-        SoloUno = 28
-        T_Payload = 29
-        Text = 30
-        Texto = Text
-        TextoIni = 31
-        Tree = 32
+        Lista_Sencilla = ListBox
+        SoloUno = RadioButton
+        listaMultiple = CheckBox
+        Alineacion = CheckBox
+        Configuracion = CheckBox
+        cuadrado = CheckBox
+        Formatos = CheckBox
+        Imagenes_y_zoom = CheckBox
+        Importaciones = CheckBox
+        Lista_Fuentes = CheckBox
+        ListaCompatibleAlmacenPalabras = CheckBox
+        NoFijo = CheckBox
+        Opciones = CheckBox
+        Pictures = CheckBox
+        Separadores = CheckBox
+        simple = CheckBox
+        T_Payload = CheckBox
+        Text = CheckBox
+        Texto = CheckBox
+        TextoIni = CheckBox
+        Tree = CheckBox
     End Enum
     <DefaultValueAttribute(GetType(TiposLista), "0")> _
     <DescriptionAttribute("Tipo de control a usar para hacer la lista.")> _

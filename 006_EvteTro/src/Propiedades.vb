@@ -424,7 +424,7 @@ Public Class Propiedades
     ''' </summary>
     Private Sub Redibujarme(ByVal e As Object, ByVal o As System.Windows.Forms.DrawListViewSubItemEventArgs) Handles Me.DrawSubItem
         Dim elSubItem As ListViewItem.ListViewSubItem = o.SubItem
-        Dim Milista As CadaItem = e.Items(o.ItemIndex)
+        Dim Milista As CadaItem = Me.Items(o.ItemIndex)
         Dim sbitem As CadaItem.CadaSubItem = Milista.SubItems(o.SubItem.Name)
         If sbitem Is Nothing Then
             o.DrawDefault = True
@@ -649,6 +649,11 @@ Public Class Propiedades
 
         Sub New(ByVal _prop As ListView)
             MyBase.New(_prop)
+            ' Mono's collection keeps a list of its own (.NET's shows the owner's rows): share the owner's.
+            For Each campo In {"list", "is_main_collection"}
+                Dim f As Reflection.FieldInfo = GetType(ListView.ListViewItemCollection).GetField(campo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If f IsNot Nothing Then f.SetValue(Me, f.GetValue(_prop.Items))
+            Next
         End Sub
 
 
@@ -720,6 +725,9 @@ Public Class Propiedades
             Sub New(ByVal _prop As CadaItem)
                 MyBase.New(_prop)
                 Me._prop = _prop
+                ' As in ListViewItemCollection2: under Mono share the item's own subitem list.
+                Dim f As Reflection.FieldInfo = GetType(ListViewItem.ListViewSubItemCollection).GetField("list", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If f IsNot Nothing Then f.SetValue(Me, f.GetValue(DirectCast(_prop, ListViewItem).SubItems))
             End Sub
 
             Public Shadows Function add(ByVal text As String, Optional ByVal _tipoDato As CadaSubItem.TipoItem = CadaSubItem.TipoItem.Text, Optional ByVal _origen As CadaSubItem.Origen = CadaSubItem.Origen.RegistroW, Optional ByVal _path As String = Nothing, Optional ByVal _leerClaves As Boolean = False, Optional ByVal _claveRegistro As String = Nothing, Optional ByVal _name As String = Nothing) As CadaItem.CadaSubItem

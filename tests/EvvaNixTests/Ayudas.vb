@@ -32,12 +32,28 @@ Module Ayudas
     ''' Shows the form without blocking and lets its Load and Shown handlers run.
     ''' </summary>
     Sub Muestro(ByVal frm As Form)
+        ' A box the test does not answer (Contesto) is closed and fails the test at the next Espero.
+        Dim guarda As New Timer With {.Interval = 200}
+        AddHandler guarda.Tick,
+            Sub()
+                If Contestando Then Return
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not f.Modal OrElse Not f.Visible Then Continue For
+                    Dim texto = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    SyncLock Fallos
+                        Fallos.Add(New InvalidOperationException("box opened: " & f.Text & ": " & If(texto Is Nothing, "", CStr(texto.GetValue(f)))))
+                    End SyncLock
+                    f.Close()
+                Next
+            End Sub
+        AddHandler frm.Disposed, Sub() guarda.Dispose()
+        guarda.Start()
         frm.Show()
         Espero()
     End Sub
 
     Private ReadOnly Fallos As New List(Of Exception)
-    Private Enganchado As Boolean
+    Private Enganchado, Contestando As Boolean
 
     ''' <summary>
     ''' Lets the form's events run. An exception in one of its handlers fails the test here (instead
@@ -92,6 +108,7 @@ Module Ayudas
     ''' </summary>
     Function Contesto(ByVal accion As Action, Optional ByVal texto As String = Nothing) As List(Of String)
         Dim vistos As New List(Of String)
+        Contestando = True
         Dim reloj As New Timer With {.Interval = 100}
         AddHandler reloj.Tick,
             Sub()
@@ -113,6 +130,7 @@ Module Ayudas
         Finally
             reloj.Stop()
             reloj.Dispose()
+            Contestando = False
         End Try
         Return vistos
     End Function

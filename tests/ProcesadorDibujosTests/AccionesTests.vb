@@ -8,16 +8,34 @@ Imports ProcesadorDibujos
 Public Class AccionesTests
     Implements IClassFixture(Of RegistroDePrueba)
 
+    ''' <summary>
+    ''' El programa mismo (mono ProcesadorDibujos.exe Purgar, con su propio registro en un HOME aparte)
+    ''' abre esa acción y ninguna otra: al abrirla, Acciones traduce su panel bajo
+    ''' FORMULA.es.SCRIPT/ACCIONES/Acc_Purgar. La ventana espera al usuario, así que se cierra el proceso.
+    ''' </summary>
     <Fact>
     Public Sub ElArranqueConUnNombreAbreEsaAccion()
-        Dim ventana = Abro("Purgar")
+        Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "ProcesadorDibujosTests-" & Guid.NewGuid().ToString("N"))
+        Dim traducidas As String = IO.Path.Combine(carpeta, ".mono/registry/CurrentUser/formula.es.script/acciones")
+        IO.Directory.CreateDirectory(carpeta)
+        Dim info As New ProcessStartInfo("mono", """" & GetType(Acciones).Assembly.Location & """ Purgar") With {.UseShellExecute = False}
+        info.EnvironmentVariables("HOME") = carpeta
         Try
-            Assert.IsType(Of Acc_Purgar)(ventana.ClaseActual)
-            Assert.Equal("PURGAR", ventana.NombreAccionActual.ToUpper())
-            Dim grupo As Control = ventana.Controls.Find("GRUPO", True).Single()
-            Assert.Same(ventana, grupo.FindForm())
+            Using programa = Process.Start(info)
+                Dim hasta As Date = Now.AddSeconds(60)
+                Do Until IO.Directory.Exists(traducidas) OrElse programa.HasExited OrElse Now > hasta
+                    Threading.Thread.Sleep(200)
+                Loop
+                Threading.Thread.Sleep(1000)
+                Dim abiertas As New List(Of String)
+                If IO.Directory.Exists(traducidas) Then abiertas.AddRange(IO.Directory.GetDirectories(traducidas).Select(Function(d) IO.Path.GetFileName(d)))
+                Dim seguia As Boolean = Not programa.HasExited
+                If seguia Then programa.Kill()
+                Assert.True(seguia, "el programa terminó")
+                Assert.Equal({"acc_purgar"}, abiertas)
+            End Using
         Finally
-            ventana.Close()
+            IO.Directory.Delete(carpeta, True)
         End Try
     End Sub
 
@@ -38,13 +56,13 @@ Public Class AccionesTests
                               "CambioUnidades", "CatalogoBloques", "ColorCapas", "ExportarDibujo", "Guion", "HacerFoto",
                               "MedirSumar", "ModificarPuntos", "PaqueteXREF", "Plot", "Purgar", "Recover", "RenombrarDWG",
                               "RenombrarTablas", "RenumerarBloques", "Sombreados", "SustituirBloque", "VersionDibujo"}
-                   Where Environment.GetEnvironmentVariable("ACCION_PRUEBA") Is Nothing OrElse n = Environment.GetEnvironmentVariable("ACCION_PRUEBA") Select New Object() {n}
+                   Select New Object() {n}
         End Get
     End Property
 
     ''' <summary>
-    ''' Cambia el primer control guardado que sabe cambiar (una casilla, un texto, una lista, un
-    ''' panel de opciones), acepta, y al volver a elegir la acción el control tiene ese valor. El
+    ''' Cambia el primer control guardado que sabe cambiar (una casilla, un texto, una lista, una
+    ''' fila de una tabla), acepta, y al volver a elegir la acción el control tiene ese valor. El
     ''' resumen de la acción queda en PARAMETROS\VALOR_SALVADO.
     ''' </summary>
     <Theory>
@@ -79,8 +97,10 @@ Public Class AccionesTests
             control.Text = "7"
         ElseIf TypeOf control Is ListBox AndAlso CType(control, ListBox).Items.Count > 1 Then
             CType(control, ListBox).SelectedIndex = CType(control, ListBox).Items.Count - 1
-        ElseIf TypeOf control Is EvteTro.PanelOpciones AndAlso control.Controls.Count > 1 Then
-            CType(control, EvteTro.PanelOpciones)._ARK_Valor = control.Controls(control.Controls.Count - 1).Name
+        ElseIf TypeOf control Is EvteTro.Propiedades Then
+            Dim fila As EvteTro.Propiedades.CadaItem = CType(control, EvteTro.Propiedades).Items.Add("", Nothing)
+            fila.SubItems.add("CAPA_PRUEBA", EvteTro.Propiedades.CadaItem.CadaSubItem.TipoItem.Texto)
+            fila.SubItems.add("3", EvteTro.Propiedades.CadaItem.CadaSubItem.TipoItem.Color)
         Else
             Return Nothing
         End If
@@ -91,7 +111,10 @@ Public Class AccionesTests
     Private Function Leo(ByVal control As Control) As String
         If TypeOf control Is CheckBox Then Return CType(control, CheckBox).Checked.ToString()
         If TypeOf control Is ListBox Then Return CStr(CType(control, ListBox).SelectedItem)
-        If TypeOf control Is EvteTro.PanelOpciones Then Return CType(control, EvteTro.PanelOpciones)._ARK_Valor
+        If TypeOf control Is EvteTro.Propiedades Then
+            Return String.Join(";", From f As EvteTro.Propiedades.CadaItem In CType(control, EvteTro.Propiedades).Items
+                                    Select f.SubItems(0).Text & "=" & f.SubItems(1).Text)
+        End If
         Return control.Text
     End Function
 

@@ -6,12 +6,25 @@ Imports Microsoft.Win32
 ''' </summary>
 Module Ayudas
     ''' <summary>
-    ''' Acciones con la acción del primer argumento, mostrada hasta que corren su Load y su Shown.
+    ''' Acciones con la acción del primer argumento, mostrada hasta que corren su Load y su Shown;
+    ''' un mensaje que se abra entretanto se cierra y la prueba falla.
     ''' </summary>
     Function Abro(ByVal accion As String) As ProcesadorDibujos.Acciones
         Dim ventana As New ProcesadorDibujos.Acciones With {.AccionAEjecutar = accion}
+        Dim mensajes As New List(Of String)
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If f.Modal AndAlso f.Visible Then mensajes.Add(f.Text) : f.Close()
+                Next
+            End Sub
+        reloj.Start()
         ventana.Show()
         Espero()
+        reloj.Stop()
+        reloj.Dispose()
+        Assert.True(mensajes.Count = 0, "mensajes al abrir: " & String.Join(", ", mensajes))
         Return ventana
     End Function
 

@@ -124,7 +124,7 @@ Public Class StartDialogTests
                                          "HATCH" & vbTab & "boundary=20,0;30,0;30,10" & vbTab & "pattern=SOLID")
             Dim ar As New ARClass
             ar.Sombreados()
-            Assert.True(ar.myPaletteTramas.Visible)
+            Assert.True(ar.myPaletteTramas.Visible, "palette")
 
             Anfitrion.Preseleccionar(doc, Anfitrion.Entidades(doc))
             Assert.Equal(5021, Codigo(ar.Convertir_Degradado(Lisp(doc.Editor.SelectImplied().Value))))
@@ -139,7 +139,7 @@ Public Class StartDialogTests
                     End If
                     Dim s As Hatch = CType(ent, Hatch)
                     sombreados += 1
-                    Assert.True(s.IsGradient)
+                    Assert.True(s.IsGradient, "gradient")
                     Assert.Equal("CYLINDER", s.GradientName)
                     Assert.Equal(Math.PI / 2, s.GradientAngle, 6)
                     Assert.False(s.GradientOneColorMode)
@@ -191,13 +191,30 @@ Public Class StartDialogTests
 
     <Fact>
     Public Sub ReactorPuntoEnciendeApagaYDiceSuEstado()
-        Dibujo("LAYER" & vbTab & "name=0")
+        Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0")
+        ' The tooltip shows the FormTooltipAcad panel the registry names, when that panel asks for it.
+        Registry.CurrentUser.CreateSubKey("StartDialog").SetValue("ControlTooltip", "ControlDistancias")
+        Registry.CurrentUser.CreateSubKey("ControlDistancias").SetValue("PulsaTecla", "SI")
         Dim r As New RepresentarDistancia2
-        Assert.Equal(5021, CType(r.CmdReactorPuntoON(Nothing), ResultBuffer).AsArray.Last.TypeCode)
-        Assert.True(r.reactorOn)
-        Assert.Equal(5021, CType(r.CmdReactorPuntosActive(Nothing), ResultBuffer).AsArray.Last.TypeCode)
-        Assert.Equal(False, r.CmdReactorPuntoOFF(Nothing))
-        Assert.Equal(5019, CType(r.CmdReactorPuntosActive(Nothing), ResultBuffer).AsArray.Last.TypeCode)
+        Try
+            Assert.Equal(5021, CType(r.CmdReactorPuntoON(Nothing), ResultBuffer).AsArray.Last.TypeCode)
+            Assert.True(r.ElFormulario.Visible)
+            Assert.Equal(5021, CType(r.CmdReactorPuntosActive(Nothing), ResultBuffer).AsArray.Last.TypeCode)
+            ' While on, the reactor follows the cursor's point.
+            Anfitrion.AgregarRespuesta("3,4,0")
+            doc.Editor.GetPoint("punto")
+            Assert.Equal(New Point3d(3, 4, 0), r.ultimopto)
+
+            Assert.Equal(False, r.CmdReactorPuntoOFF(Nothing))
+            Assert.True(r.ElFormulario.IsDisposed)
+            Assert.Equal(5019, CType(r.CmdReactorPuntosActive(Nothing), ResultBuffer).AsArray.Last.TypeCode)
+            Anfitrion.AgregarRespuesta("5,5,0")
+            doc.Editor.GetPoint("punto")
+            Assert.Equal(New Point3d(3, 4, 0), r.ultimopto)
+        Finally
+            Registry.CurrentUser.OpenSubKey("StartDialog", True).DeleteValue("ControlTooltip", False)
+            Registry.CurrentUser.DeleteSubKeyTree("ControlDistancias", False)
+        End Try
     End Sub
 
 End Class
