@@ -118,8 +118,8 @@ Partial Public Class Tramas
 
                         ' The gradient colour at index 1 goes to the first colour control, and
                         ' index 0 goes to the second.
-                        ColorSlted._ARK_Valor = utilAcadDeg.ColorToString(colores(1))
-                        LbE2Color._ARK_Valor = utilAcadDeg.ColorToString(colores(0))
+                        ColorSlted._ARK_Valor = utilAcadDeg.TraduzcoColor(colores(1))
+                        LbE2Color._ARK_Valor = utilAcadDeg.TraduzcoColor(colores(0))
                         ' The box is checked for two-colour mode, the inverse of
                         ' GradientOneColorMode. The second colour panel is visible only in that
                         ' mode.
