@@ -114,8 +114,7 @@ Public Class BarraSuperior
     ''' </summary>
     Private Sub RecojoControles(ByVal contenedor As Control)
         For Each c As Control In contenedor.Controls
-            Dim valor As String = Nothing
-            If LeoValor(c, valor) AndAlso c.Name <> "" AndAlso Not TodosControles.ContainsKey(c.Name.ToUpper) Then
+            If LeoValor(c, Nothing) AndAlso c.Name <> "" AndAlso Not TodosControles.ContainsKey(c.Name.ToUpper) Then
                 Dim datos As New DatosControl
                 datos.Enabled = True
                 datos.Nombre = c.Name.ToUpper
@@ -346,9 +345,10 @@ Public Class BarraSuperior
     End Sub
 
     ''' <summary>
-    ''' Ok (Aceptar) and Si keep the controls' values and close the form with OK; Transferir keeps them and leaves the form open; any other button (Salir, Cancelar,
-    ''' Cerrar, Cruz, -1 ...) closes it with Cancel and keeps nothing. ElUltimoBotonMarcado tells
-    ''' which it was. The last two arguments are taken as the callers pass them.
+    ''' Ok (Aceptar) and Si keep the controls' values and close the form with OK; Transferir keeps
+    ''' them and leaves the form open; any other button (Salir, Cancelar, Cerrar, Cruz, -1 ...)
+    ''' closes it with Cancel and keeps nothing. ElUltimoBotonMarcado tells which it was. The last
+    ''' two arguments are taken as the callers pass them.
     ''' </summary>
     Public Sub CerrarVentana(ByVal boton As BotonMarcado, Optional ByVal b As Boolean = False, Optional ByVal s As String = "")
         mUltimoBoton = boton

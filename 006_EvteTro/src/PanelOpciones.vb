@@ -188,26 +188,19 @@ Public Class PanelOpciones
         ' Names the callers' designers use: another word for a member above takes its value; the
         ' rest are origins of their own, which load no options.
         Archivo = Archivos
-        Fichero = Archivos
         File = Archivos
         ArchivoXML = XML
-        caldatoXML = XML
         Path_Registro = RegistroW
         RegEditor = RegistroW
-        __ArrayList = 3
-        ArchivoGrupoPath = 4
         Automatico = 5
-        Blocs = 6
         Codigo = 7
         Construccion = 8
         cuadro_lista_util = 9
-        Disco = 10
         Errores = 11
         FuteDatosCSV = 12
         Ini = 13
         Interno = 14
         Internos = Interno
-        ListaAutoCAD = 15
         MANUAL = 16
         Objetos = 17
         Path = 18
@@ -241,31 +234,25 @@ Public Class PanelOpciones
         Image_Label_SingleSelect = 10
         ComboBox = 11
         ListBox = 12
-        ' Names the callers' designers use: Lista and Lista_Sencilla are the ListBox, SoloUno the RadioButton,
-        ' listaMultiple the CheckBox; the rest say no kind, and take the property's default (CheckBox): a kind
-        ' of its own would build no control for an option (Ordenar_construir).
+        ' Names the callers' designers use: Lista and Lista_Sencilla are the ListBox; the rest say no kind, and
+        ' take the property's default (CheckBox): a kind of its own would build no control for an option
+        ' (Ordenar_construir).
         Lista = ListBox
         Lista_Sencilla = ListBox
-        SoloUno = RadioButton
-        listaMultiple = CheckBox
         Alineacion = CheckBox
         Configuracion = CheckBox
         cuadrado = CheckBox
         Formatos = CheckBox
-        Imagenes_y_zoom = CheckBox
         Importaciones = CheckBox
         Lista_Fuentes = CheckBox
         ListaCompatibleAlmacenPalabras = CheckBox
         NoFijo = CheckBox
-        Opciones = CheckBox
         Pictures = CheckBox
         Separadores = CheckBox
         simple = CheckBox
         T_Payload = CheckBox
         Text = CheckBox
         Texto = CheckBox
-        TextoIni = CheckBox
-        Tree = CheckBox
     End Enum
     <DefaultValueAttribute(GetType(TiposLista), "0")> _
     <DescriptionAttribute("Tipo de control a usar para hacer la lista.")> _

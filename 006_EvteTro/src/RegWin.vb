@@ -5,9 +5,8 @@ Imports Microsoft.Win32
 ''' HKEY_LOCAL_MACHINE (New(False)) unless it starts with a hive name such as
 ''' "HKEY_LOCAL_MACHINE\...". Backslashes and slashes both separate key names, and empty or "."
 ''' names are skipped, so "A\\B\" and "A/B" are the same key as "A\B"; a Nothing path is no key.
-''' Values are written as text.
-''' The extra Boolean flags of the methods are taken as the callers pass them; nothing in the
-''' callers tells what they select, so they change nothing.
+''' Values are written as text. The extra Boolean flags of the methods are taken as the callers
+''' pass them; nothing in the callers tells what they select, so they change nothing.
 ''' </summary>
 Public Class RegWin
 

@@ -1,7 +1,6 @@
 ' Stand-in for the AutoCAD .NET API (Autodesk.AutoCAD.DatabaseServices): an in-memory drawing database with its
 ' symbol tables, entities, summary info and transactions, read from and written to the small text format of
 ' Dibujo.vb. Only the members the add-ins 002 and 010 call (and what the host needs to fill a drawing).
-Imports System.Collections
 Imports Autodesk.AutoCAD.Geometry
 Imports Autodesk.AutoCAD.Runtime
 

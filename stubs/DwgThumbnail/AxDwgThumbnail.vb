@@ -1,8 +1,6 @@
 ' Stand-in for the DWG thumbnail ActiveX control (AxDWGTHUMBNAILLib.AxDwgThumbnail) that Icono
 ' (006 EvteTro) uses to preview drawings. ActiveX does not exist here and the preview stored in a
 ' drawing file is not read: Picture is a blank thumbnail of the control's size.
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace AxDWGTHUMBNAILLib
     Public Class AxDwgThumbnail

@@ -7,7 +7,7 @@ Imports EvteTro
 Public Class BarraSuperiorTests
     Implements IDisposable
 
-    Private Const Camino As String = "EvteTroTests\h-frame\Dialogo"
+    Private Const Camino As String = "EvteTroTests-BarraSuperior\Dialogo"
 
     Private Class Dialogo
         Inherits Form
@@ -67,7 +67,7 @@ Public Class BarraSuperiorTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Call (New RegWin(True)).Borro_lista_claves("EvteTroTests\h-frame", Nothing, False)
+        Call (New RegWin(True)).Borro_lista_claves("EvteTroTests-BarraSuperior", Nothing, False)
     End Sub
 
     <Fact>

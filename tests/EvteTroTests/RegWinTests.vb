@@ -3,7 +3,7 @@ Imports EvteTro
 Public Class RegWinTests
     Implements IDisposable
 
-    Private Const Raiz As String = "EvteTroTests\h-frame-reg"
+    Private Const Raiz As String = "EvteTroTests-RegWin"
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Call (New RegWin(True)).Borro_lista_claves(Raiz, Nothing, False)

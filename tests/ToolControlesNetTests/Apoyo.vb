@@ -1,7 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports System.Security.Cryptography
-Imports System.Text
 Imports System.Windows.Forms
 Imports Microsoft.Win32
 Imports Cad = Autodesk.AutoCAD.ApplicationServices
@@ -41,18 +39,21 @@ Friend Module Apoyo
         Registry.CurrentUser.DeleteSubKeyTree(ruta, False)
     End Sub
 
-    ''' <summary>Starts the trial count of a program again, or sets the runs already made.</summary>
-    Friend Sub ReiniciarPrueba(programa As String, Optional ejecuciones As Integer = -1)
-        Dim id As String
-        Using sha As SHA1 = SHA1.Create()
-            id = BitConverter.ToString(sha.ComputeHash(Encoding.UTF8.GetBytes(programa.ToUpper & "|" & Environment.UserName))).Replace("-", "").Substring(0, 16)
+    ''' <summary>
+    ''' Removes the trial runs that the tests counted for a program (found by the program each record names), in the
+    ''' tests' own registry (Registro.runsettings).
+    ''' </summary>
+    Friend Sub ReiniciarPrueba(programa As String)
+        Using raiz As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\MachineProtect", True)
+            If raiz Is Nothing Then Return
+            For Each id As String In raiz.GetSubKeyNames()
+                Dim suyo As Boolean
+                Using k As RegistryKey = raiz.OpenSubKey(id)
+                    suyo = String.Equals(CStr(k.GetValue("Programa")), programa, StringComparison.OrdinalIgnoreCase)
+                End Using
+                If suyo Then raiz.DeleteSubKeyTree(id)
+            Next
         End Using
-        Borrar("Software\MachineProtect\" & id)
-        If ejecuciones >= 0 Then
-            Using k As RegistryKey = Clave("Software\MachineProtect\" & id)
-                k.SetValue("Ejecuciones", ejecuciones, RegistryValueKind.DWord)
-            End Using
-        End If
     End Sub
 
     ''' <summary>Lets messages flow (timers, shown forms) until the condition holds or the time passes.</summary>

@@ -43,10 +43,18 @@ Public Class CADReviewTests
         End Using
     End Sub
 
-    ''' <summary>With the trial runs spent, the notice can only be closed, and the command gives nil.</summary>
+    ''' <summary>With the trial runs spent (ten runs through the notice), it can only be closed, and the command gives nil.</summary>
     <Fact>
     Public Sub PruebaAgotada_DaNil()
-        ReiniciarPrueba("CAD-Review", 10)
+        ReiniciarPrueba("CAD-Review")
+        Abrir(Dibujo("Solo.dwg", "LINE|start=0,0,0|end=1,1,0"))
+        For i As Integer = 1 To 10
+            Using u As New Usuario
+                u.Cuando(Of EvteTro.MensajeRegistro)(AddressOf AceptarPrueba)
+                u.CuandoMensaje()
+                revision.Act_cad_backup(Nothing)
+            End Using
+        Next
         Abrir(Dibujo("A.dwg", "LINE|start=0,0,0|end=1,1,0"), Dibujo("B.dwg", "LINE|start=0,0,0|end=1,1,0"))
         Using u As New Usuario
             u.Cuando(Of EvteTro.MensajeRegistro)(Sub(f)

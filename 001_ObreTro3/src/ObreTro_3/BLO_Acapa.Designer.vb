@@ -33,8 +33,6 @@ Partial Class BLO_Acapa
         '
         'StatusBar
         '
-        Me.StatusBar._ARK_checkProteccion = False
-        Me.StatusBar._ARK_Proteccion = ""
         Me.StatusBar._ARK_ShowNameProgram = False
         Me.StatusBar.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.StatusBar.Dock = System.Windows.Forms.DockStyle.Bottom

@@ -1,4 +1,3 @@
-Imports System.Drawing
 
 Namespace Utilidades
 ''' <summary>
