@@ -44,11 +44,6 @@ Namespace Autodesk.AutoCAD.DatabaseServices
             End Get
         End Property
 
-        Public ReadOnly Property ObjectClass As RXClass
-            Get
-                Return If(Objeto Is Nothing, Nothing, RXObject.GetClass(Objeto.GetType))
-            End Get
-        End Property
 
         ''' <summary>Opens the object in the database's top transaction.</summary>
         Public Function GetObject(mode As OpenMode) As DBObject
@@ -712,11 +707,7 @@ Namespace Autodesk.AutoCAD.DatabaseServices
         Public Function GetObject(id As ObjectId, mode As OpenMode, openErased As Boolean) As DBObject
             Return GetObject(id, mode)
         End Function
-        Public Sub AddNewlyCreatedDBObject(obj As DBObject, add As Boolean)
-        End Sub
         Public Sub Commit()
-        End Sub
-        Public Sub Abort()
         End Sub
         Protected Overrides Sub DeleteUnmanagedObject()
             gestor.Quitar(Me)
@@ -734,11 +725,6 @@ Namespace Autodesk.AutoCAD.DatabaseServices
         Public ReadOnly Property TopTransaction As Transaction
             Get
                 Return If(pila.Count = 0, Nothing, pila(pila.Count - 1))
-            End Get
-        End Property
-        Public ReadOnly Property NumberOfActiveTransactions As Integer
-            Get
-                Return pila.Count
             End Get
         End Property
         Friend Sub Quitar(t As Transaction)

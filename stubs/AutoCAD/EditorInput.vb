@@ -19,7 +19,6 @@ Namespace Autodesk.AutoCAD.EditorInput
 
     Public Class PromptResult
         Public ReadOnly Property Status As PromptStatus
-        Public ReadOnly Property StringResult As String = ""
         Friend Sub New(s As PromptStatus)
             Status = s
         End Sub

@@ -29,9 +29,6 @@ Namespace Autodesk.AutoCAD.Geometry
         Public Function IsEqualTo(p As Point2d) As Boolean
             Return Math.Abs(X - p.X) <= Tolerance.Global.EqualPoint AndAlso Math.Abs(Y - p.Y) <= Tolerance.Global.EqualPoint
         End Function
-        Public Function GetDistanceTo(p As Point2d) As Double
-            Return Math.Sqrt((X - p.X) ^ 2 + (Y - p.Y) ^ 2)
-        End Function
         Public Shared Operator -(a As Point2d, b As Point2d) As Vector2d
             Return New Vector2d(a.X - b.X, a.Y - b.Y)
         End Operator
@@ -243,13 +240,6 @@ Namespace Autodesk.AutoCAD.Geometry
             Return Displacement(center.GetAsVector()) * rot * Displacement(-center.GetAsVector())
         End Function
 
-        ''' <summary>The matrix that takes world coordinates to the system (origin, x, y, z).</summary>
-        Public Shared Function AlignCoordinateSystem(fromOrigin As Point3d, fromX As Vector3d, fromY As Vector3d, fromZ As Vector3d,
-                                                     toOrigin As Point3d, toX As Vector3d, toY As Vector3d, toZ As Vector3d) As Matrix3d
-            Dim desde As New Matrix3d(New Double(,) {{fromX.X, fromY.X, fromZ.X, fromOrigin.X}, {fromX.Y, fromY.Y, fromZ.Y, fromOrigin.Y}, {fromX.Z, fromY.Z, fromZ.Z, fromOrigin.Z}, {0, 0, 0, 1}})
-            Dim hacia As New Matrix3d(New Double(,) {{toX.X, toY.X, toZ.X, toOrigin.X}, {toX.Y, toY.Y, toZ.Y, toOrigin.Y}, {toX.Z, toY.Z, toZ.Z, toOrigin.Z}, {0, 0, 0, 1}})
-            Return hacia * desde.Inverse()
-        End Function
 
         Public ReadOnly Property CoordinateSystem3d As CoordinateSystem3d
             Get

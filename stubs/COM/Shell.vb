@@ -1,3 +1,4 @@
+' Stand-in for the COM server WScript.Shell (see below).
 Imports System.Runtime.InteropServices
 
 ''' <summary>
