@@ -1,6 +1,10 @@
 Imports Microsoft.Win32
 Imports EvteTro
 
+' The Timers below walk Application.OpenForms, which every thread shares: no other test may show
+' or close a form meanwhile.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' The licence check (ProteccionPlus) behind the machine-licence stand-in: no key is ever accepted,
 ' the trial runs are counted. The modal MensajeRegistro dialog is driven by a Timer.
 Public Class ProteccionTests
@@ -8,13 +12,14 @@ Public Class ProteccionTests
     Private Const Protect As String = "SOFTWARE\Sie-arkitectura\Protect\"
 
     ' Runs the check while a Timer answers the MensajeRegistro dialog: Demo when it is enabled,
-    ' otherwise the window is closed. Each dialog seen adds whether Demo was enabled.
+    ' otherwise the window is closed. Each dialog seen adds whether Demo was enabled. The dialog sets
+    ' Demo and its message in Shown, after it turns visible: the Timer waits for the message.
     Private Shared Function Chequeo(ByVal p As ProteccionPlus, ByVal programa As String, ByVal ejecuciones As Integer, ByVal vistos As List(Of Boolean)) As Boolean
         Dim reloj As New Timer With {.Interval = 100}
         AddHandler reloj.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    If TypeOf f Is MensajeRegistro AndAlso f.Visible Then
+                    If TypeOf f Is MensajeRegistro AndAlso f.Visible AndAlso Mostrado(f, programa) Then
                         reloj.Stop()
                         Dim demo As Button = CType(f.Controls.Find("Demo", True)(0), Button)
                         vistos.Add(demo.Enabled)
@@ -29,6 +34,10 @@ Public Class ProteccionTests
         Finally
             reloj.Dispose()
         End Try
+    End Function
+
+    Private Shared Function Mostrado(ByVal f As Form, ByVal programa As String) As Boolean
+        Return f.Controls.Find("Elmensaje", True)(0).Text.StartsWith(programa.ToUpper)
     End Function
 
     Private Shared Sub BorroRegistro(ByVal p As ProteccionPlus, ByVal programa As String)
@@ -78,6 +87,7 @@ Public Class ProteccionTests
         Dim programa As String = "Prueba-" & Guid.NewGuid.ToString("N")
         Dim p As New ProteccionPlus
         Dim avisos, mensajes As Integer
+        Dim aceptado As Boolean
         Dim reloj As New Timer With {.Interval = 100}
         AddHandler reloj.Tick,
             Sub()
@@ -87,16 +97,19 @@ Public Class ProteccionTests
                 Next
                 If arriba Is Nothing Then Exit Sub
                 If TypeOf arriba Is MensajeRegistro Then
+                    If Not Mostrado(arriba, programa) Then Exit Sub
                     avisos += 1
                     If avisos = 1 Then CType(arriba.Controls.Find("Registro", True)(0), Button).PerformClick() Else arriba.Close()
                 ElseIf TypeOf arriba Is RegistroAplicaciones Then
                     Dim barra As StatusStrip = CType(arriba.Controls.Find("Barra", True)(0), StatusStrip)
-                    If mensajes = 0 Then
+                    If Not aceptado Then
+                        aceptado = True
                         arriba.Controls.Find("Programa", True)(0).Text = programa
                         arriba.Controls.Find("Codigo", True)(0).Text = "A1B2-C3D4-E5F6"
-                        ' After this Tick returns: the refusal message is modal.
+                        ' After this Tick returns: the refusal message is modal. Once only: a Tick
+                        ' may come before that message shows.
                         arriba.BeginInvoke(New Action(Sub() barra.Items("Aceptar").PerformClick()))
-                    Else
+                    ElseIf mensajes > 0 Then
                         barra.Items("Cancelar").PerformClick()
                     End If
                 Else

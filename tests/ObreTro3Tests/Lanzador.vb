@@ -1,5 +1,9 @@
 Imports EvteTro.Utilidades
 
+' GEN_TraduceTests and TOP_AcotarTests show forms: two threads showing forms at once crash Mono's
+' X11 driver, so the test classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs the 001 program's own start in this process, since its End stops the process:
 ''' "run /switch" starts it with a timer that writes the dialog it opens and the separator seen
