@@ -1,6 +1,6 @@
 ''' <summary>
-''' Constants and settings that the LISP functions share: the interface parameter of Lim_Duplicados (AU_*), the
-''' and the registry key of the backup settings.
+''' Constants and settings that the LISP functions share: the interface parameters of Lim_Duplicados (AU_*) and the
+''' registry key of the backup settings.
 ''' </summary>
 Public Module ConstantesLisp
     ''' <summary>Parameter of the Lim_Duplicados dialog that chooses the interface; AU_SCI runs it without the dialog.</summary>

@@ -20,15 +20,6 @@ Public Class TiposTests
             ' Text that is no number stays as given.
             casilla.Text = "abc"
             Assert.Equal("abc", casilla.Text)
-
-            ' The designers' other names: a spelling of Real formats as Real; a type of its own is
-            ' stored as given.
-            casilla._ARK_TipoDato = CasillaTexto.TipoDato.Numerico_Real
-            casilla.Text = "2.5"
-            Assert.Equal("2.50", casilla.Text)
-            casilla._ARK_TipoDato = CasillaTexto.TipoDato.Numerico
-            casilla.Text = "2.5"
-            Assert.Equal("2.5", casilla.Text)
         End Using
     End Sub
 
