@@ -603,11 +603,11 @@ Public Class PanelOpciones
                         ' If the registry reader returns no result, the list stays empty.
                         If Not Valores Is Nothing Then
                             For Each mivalor In Valores
-                                Opciones_Temp.text = mivalor.text.ToString.Replace(S_ElimPartesSuffix, "")
+                                Opciones_Temp.text = mivalor.text.ToString.Replace(S_ElimPartesSuffix, "").Replace("¬", "")
                                 fila = mivalor.key
                                 ' An entry without a key falls back to its name.
                                 If fila = "" Then fila = mivalor.name
-                                fila = fila.ToString.Replace(S_ElimPartesSuffix, "")
+                                fila = fila.ToString.Replace(S_ElimPartesSuffix, "").Replace("¬", "")
                                 Opciones_Temp.key = fila  '? deberiamos hacer esto !!!
 
                                 ' Nothing before this branch assigns i in this call, so i starts

@@ -8,12 +8,19 @@ Public Class TOP_AcotarTests
     ''' </summary>
     Private Const Camino As String = "MEC_ARQ_B1_DISTANCIAS"
 
+    ''' <summary>
+    ''' Also the FormaRotular panel's option list and the per-language copy the language selector makes of it.
+    ''' </summary>
+    Private ReadOnly Claves As String() = {Camino, "RECORTAR TEXTOS", "OPCIONES.es.RECORTAR TEXTOS"}
+
     Public Sub New()
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Camino, False)
+        Dispose()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Camino, False)
+        For Each clave In Claves
+            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(clave, False)
+        Next
     End Sub
 
     <Fact>
@@ -33,6 +40,31 @@ Public Class TOP_AcotarTests
             Assert.Equal("0.35", Altura(f).Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub LaOpcionGuardadaSeVuelveAMarcarDesdeLaCopiaDelIdioma()
+        Dim lista = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("RECORTAR TEXTOS\Cuando_horizontal")
+        lista.SetValue("Si", "")
+        lista.SetValue("No", "")
+        Using f As New TOP_Acotar
+            f.Show()
+            Opcion(f, "Si").Checked = True
+            Pulso(f, "TRUE")
+        End Using
+        ' The second open reads the per-language copy of the list.
+        Using f As New TOP_Acotar
+            f.Show()
+            Assert.Equal({"No", "Si"}, f.Controls.Find("FormaRotular", True).Single().Controls.OfType(Of RadioButton)().Select(Function(r) r.Text).OrderBy(Function(t) t))
+            Assert.True(Opcion(f, "Si").Checked)
+            Assert.True(f.Controls.Find("PanelFormarotular", True).Single().Enabled)
+            Pulso(f, "TRUE")
+        End Using
+        Assert.Equal("Si", Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Camino).GetValue("FORMAROTULAR"))
+    End Sub
+
+    Private Shared Function Opcion(ByVal f As Form, ByVal texto As String) As RadioButton
+        Return f.Controls.Find("FormaRotular", True).Single().Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = texto)
+    End Function
 
     Private Shared Function Altura(ByVal f As Form) As Control
         Return f.Controls.Find("Altura", True).Single()
