@@ -633,7 +633,7 @@ Public Class Almacen
     End Sub
 
     ''' <summary>
-    ''' Outside list mode, the combo gets the bar width minus each other visible item's width plus
+    ''' Outside list mode, the combo gets the bar width minus each other visible item's laid-out width plus
     ''' 3. With a bar of 300, the title at 52 and three buttons of 18, the result is 300 - 55 - 21 -
     ''' 21 - 21 = 182.
     ''' </summary>
@@ -644,7 +644,7 @@ Public Class Almacen
             Dim ColdBox As ToolStripItem
 
             For Each ColdBox In Me.Barra.Items
-                If Not ColdBox Is Lista And ColdBox.Visible Then TamanoHueco -= (ColdBox.Width + 3)
+                If Not ColdBox Is Lista And ColdBox.Visible Then TamanoHueco -= (ColdBox.Bounds.Width + 3)
             Next
             Tamano.Width = TamanoHueco
             Me.Lista.Visible = True

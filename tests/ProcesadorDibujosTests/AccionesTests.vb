@@ -119,20 +119,30 @@ Public Class AccionesTests
     End Function
 
     ''' <summary>
-    ''' Elegir un juego del almacén pone sus valores en los controles y la acción se rehace con
-    ''' ellos (AlmacenOk).
+    ''' El almacén como lo usa el usuario: el nombre escrito en su casilla (visible en la barra) y
+    ''' Guardar guardan los valores del panel como un juego; al abrir otra vez, elegir ese nombre
+    ''' pone sus valores en los controles y la acción se rehace con ellos (AlmacenOk).
     ''' </summary>
     <Fact>
-    Public Sub UnJuegoDelAlmacenSeAplicaALaAccion()
-        Using k = Registry.CurrentUser.CreateSubKey(RegistroDePrueba.Almacen & "\ALMACEN_DE_ACCIONES\BorrarCapa\Prueba")
-            k.SetValue("CAPAS", "CAPA_DEL_ALMACEN")
-        End Using
+    Public Sub UnJuegoGuardadoEnElAlmacenSeAplicaALaAccion()
         Dim ventana = Abro("BorrarCapa")
+        Dim barra = Busco(Of ToolStrip)(ventana.Controls.Find("Almacen", True).Single())
+        Dim lista = CType(barra.Items("Lista"), ToolStripComboBox)
+        Assert.True(lista.Visible, "la casilla del almacén no se ve")
+        ventana.BarraSuperior.TodosControles("CAPAS").ptControl.Text = "CAPA_DEL_ALMACEN"
+        lista.Text = "Prueba"
+        Contesto(Sub() barra.Items("Guardar").PerformClick())
+        Using k = Registry.CurrentUser.OpenSubKey(RegistroDePrueba.Almacen & "\ALMACEN_DE_ACCIONES\BorrarCapa\Prueba")
+            Assert.Equal("CAPA_DEL_ALMACEN", CStr(k.GetValue("CAPAS")))
+        End Using
+        Pulso(ventana, False)
+
+        ventana = Abro("BorrarCapa")
         Try
-            Dim almacen As Control = ventana.Controls.Find("Almacen", True).Single()
-            Dim lista = CType(Busco(Of ToolStrip)(almacen).Items("Lista"), ToolStripComboBox)
+            lista = CType(Busco(Of ToolStrip)(ventana.Controls.Find("Almacen", True).Single()).Items("Lista"), ToolStripComboBox)
             Dim juego As Object = lista.Items.Cast(Of Object)().Single(Function(i) UCase(CStr(i)) = "PRUEBA")
             Contesto(Sub() lista.SelectedItem = juego)
+            Assert.Equal("CAPA_DEL_ALMACEN", ventana.BarraSuperior.TodosControles("CAPAS").ptControl.Text)
             Assert.StartsWith("Borrar capa CAPA_DEL_ALMACEN", CStr(ventana.ClaseActual.Text))
         Finally
             ventana.Close()
