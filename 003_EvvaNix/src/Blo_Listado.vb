@@ -81,11 +81,11 @@ Public Class Blo_Listado
     Private Sub BarraSuperior_BotonPinchado(ByVal BotonPulsado As EvteTro.BarraSuperior.BotonMarcado) Handles StatusBar.BotonPinchado
         Me.BarraSuperior.CerrarVentana(BotonPulsado, False, "")
         Dim w32 As New EvteTro.RegWin(True)
-        w32.Borro_lista_valores(Me.Configurador & "\Listado", False)
         If BotonPulsado = EvteTro.BarraSuperior.BotonMarcado.Aceptar Then
+            w32.Borro_lista_valores(Me.Configurador & "\Listado", False)
             For Each Listado As EvteTro.Propiedades.CadaItem In ItemList.Items
                 If Listado.Checked Then
-                    Dim valor As String = Listado.SubItems(0).Text
+                    Dim valor As String = Listado.SubItems(0).Text & ";" & IIf(Listado.SubItems(1).Text = "Si", "1", "0")
                     w32.Escribir_Valor(Me.Configurador & "\Listado", Listado.Name, valor, False, False, True)
                 End If
             Next

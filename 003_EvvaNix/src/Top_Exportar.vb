@@ -65,8 +65,8 @@ Partial Public Class Top_Exportar
     End Sub
 
     ''' <summary>
-    ''' Controls are enabled from the current options before the list is filled from the ALMACEN
-    ''' store.
+    ''' Controls are enabled from the current options before the list is filled from
+    ''' DirectorioExportar.
     ''' </summary>
     Private Sub Top_Exportar_Shown(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Shown
         activar_controles()
@@ -161,7 +161,7 @@ Partial Public Class Top_Exportar
 
         ' Reloads the columns from the selected setup, then re-applies enabling, because the
         ' options may have changed with it.
-        Leer_Dir_Ficheros()
+        Leer_Dir_Ficheros(e)
         activar_controles()
 
 
@@ -210,8 +210,7 @@ Partial Public Class Top_Exportar
     End Sub
 
     Private Sub Leer_Dir_Ficheros(Optional ByVal m_dir As String = Nothing)
-        ' IIf evaluates both branches, so GetParametro is called even when m_dir is given.
-        Dim m_dirSelec As String = IIf(m_dir Is Nothing, BarraSuperior.GetParametro("ALMACEN"), m_dir)
+        Dim m_dirSelec As String = IIf(m_dir Is Nothing, DirectorioExportar, m_dir)
 
         ''Leemos las lineas que hay en el directorio
 
@@ -219,7 +218,7 @@ Partial Public Class Top_Exportar
 
         Dim m_cont As Integer = 1
         Dim regGeneral = New RegWin(True)
-        Dim texto_existe As String = "" 'almacenamos el texto en un string separado por comas para luego dividirlo    
+        Dim texto_existe As String = ColumnasMarcadas.Text 'almacenamos el texto en un string separado por comas para luego dividirlo    
         '''aqui comprobamos q no hay ninguno
         Columnas.Items.Clear()
 
@@ -256,8 +255,6 @@ Partial Public Class Top_Exportar
 
     Private Sub Escribir_Dir_Ficheros(Optional ByVal m_dir As String = Nothing)
 
-        ' With no name given, this writes under DirectorioExportar, while Leer_Dir_Ficheros reads
-        ' from the ALMACEN parameter.
         Dim m_dirSelec As String = IIf(m_dir Is Nothing, DirectorioExportar, m_dir)
         Dim texto_marcados As String = ""
 

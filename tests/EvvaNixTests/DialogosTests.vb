@@ -24,7 +24,8 @@ Public Class DialogosTests
         Next
         IO.File.Delete(Archivo)
         Borro("Variables", "COMPLEMENTOS", "Aplicacion", "bls-Localización parcelas", "LAY_O", "GENERAL_LAY_O", "#10770", "PLANTA_LAY_O", "Listado",
-              "Informes", "listaDefiniciones", "Est_Contabilizar", "DATOS.mdb")
+              "Informes", "listaDefiniciones", "Est_Contabilizar", "DATOS.mdb", "RESPALDO.DIRECTORIO.NUEVO", "Exportar", "Exportacion",
+              "VECTORES_LONGITUDINALES")
     End Sub
 
     <Theory>
@@ -96,7 +97,31 @@ Public Class DialogosTests
         frm.FilterBox.Text = "planta"
         frm.FilterButton.PerformClick()
         Pulso(frm, True)
-        Assert.Equal({"Planta baja=Plantas"}, Valores("Listado").ToArray())
+        Assert.Equal({"Planta baja=Plantas;1"}, Valores("Listado").ToArray())
+
+        ' Cancelar keeps the list; opened again, it shows the kept text and flag.
+        Pulso(Abro(Of Blo_Listado)(), False)
+        Assert.Equal({"Plantas|Si"}, DialogosTests.Filas(Abro(Of Blo_Listado)().ItemList))
+    End Sub
+
+    <Fact>
+    Public Sub TopExportarGuardaEtiquetasYMarcasYLeeLasDelAlmacen()
+        Escribo("RESPALDO.DIRECTORIO.NUEVO", "Cota", "P\Z", "Nombre", "P\N")
+        Escribo("Exportar\Elemento_1", "ETIQUETA", "X", "VALOR_A_EXPORTAR", "P\Z")
+        Escribo("Exportar\Elemento_2", "ETIQUETA", "Y", "VALOR_A_EXPORTAR", "P\N")
+        Escribo("VECTORES_LONGITUDINALES\CALDATO 3D\P1\Elemento_1", "ETIQUETA", "W", "VALOR_A_EXPORTAR", "P\N")
+        Dim frm = Abro(Of Top_Exportar)()
+        Dim columnas = frm.Columnas.Items.Cast(Of EvteTro.Propiedades.CadaItem)().ToArray()
+        columnas(0).SubItems(0).Text = "Altura"
+        columnas(1).Checked = True
+        Pulso(frm, True)
+
+        Dim otra = Abro(Of Top_Exportar)()
+        Assert.Equal({"Altura|Cota", "Y|Nombre"}, Filas(otra.Columnas))
+        Assert.Equal({False, True}, otra.Columnas.Items.Cast(Of ListViewItem)().Select(Function(f) f.Checked).ToArray())
+        ' A preset picked in the store shows the columns kept under it.
+        Disparo(otra.Almacen1, "ItemSeleccionado", "VECTORES_LONGITUDINALES\CALDATO 3D\P1")
+        Assert.Equal({"W|Nombre"}, Filas(otra.Columnas))
     End Sub
 
     <Fact>
