@@ -43,9 +43,10 @@ Public Class TOP_AcotarTests
 
     <Fact>
     Public Sub LaOpcionGuardadaSeVuelveAMarcarDesdeLaCopiaDelIdioma()
-        Dim lista = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("RECORTAR TEXTOS\Cuando_horizontal")
-        lista.SetValue("Si", "")
-        lista.SetValue("No", "")
+        Using lista = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("RECORTAR TEXTOS\Cuando_horizontal")
+            lista.SetValue("Si", "")
+            lista.SetValue("No", "")
+        End Using
         Using f As New TOP_Acotar
             f.Show()
             Opcion(f, "Si").Checked = True
@@ -54,7 +55,7 @@ Public Class TOP_AcotarTests
         ' The second open reads the per-language copy of the list.
         Using f As New TOP_Acotar
             f.Show()
-            Assert.Equal({"No", "Si"}, f.Controls.Find("FormaRotular", True).Single().Controls.OfType(Of RadioButton)().Select(Function(r) r.Text).OrderBy(Function(t) t))
+            Assert.Equal({"No", "Si"}, Opciones(f).Select(Function(r) r.Text).OrderBy(Function(t) t))
             Assert.True(Opcion(f, "Si").Checked)
             Assert.True(f.Controls.Find("PanelFormarotular", True).Single().Enabled)
             Pulso(f, "TRUE")
@@ -62,8 +63,12 @@ Public Class TOP_AcotarTests
         Assert.Equal("Si", Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Camino).GetValue("FORMAROTULAR"))
     End Sub
 
+    Private Shared Function Opciones(ByVal f As Form) As IEnumerable(Of RadioButton)
+        Return f.Controls.Find("FormaRotular", True).Single().Controls.OfType(Of RadioButton)()
+    End Function
+
     Private Shared Function Opcion(ByVal f As Form, ByVal texto As String) As RadioButton
-        Return f.Controls.Find("FormaRotular", True).Single().Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = texto)
+        Return Opciones(f).Single(Function(r) r.Text = texto)
     End Function
 
     Private Shared Function Altura(ByVal f As Form) As Control
