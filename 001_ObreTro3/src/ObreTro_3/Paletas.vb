@@ -23,7 +23,7 @@ Public Class Paletas
     End Sub
 
     ''' <summary>
-    ''' Returns False only when GeneroAllXML throws; registry read errors only show a message.
+    ''' Returns False when the registry read or GeneroAllXML throws; registry read errors also show a message.
     ''' </summary>
     Public Function GeneroAllPaletas() As Boolean
         Try
@@ -31,9 +31,8 @@ Public Class Paletas
                 MsgBox("Es necesario indicar la ruta de la carpeta donde se encuentran los comandos", vbCritical)
                 Return False
             Else
-                ' LeoRegWinVirtual reports its own errors and returns normally, so GeneroAllXML
-                ' still runs. With a partial or empty dictionary the folder is still wiped and
-                ' only the commands that were read get written.
+                ' LeoRegWinVirtual reports its own errors and then rethrows, so GeneroAllXML
+                ' does not run after a failed read and the existing palettes are kept.
                 LeoRegWinVirtual()
                 GeneroAllXML()
             End If
@@ -88,6 +87,7 @@ Public Class Paletas
             End If
         Catch ex As Exception
             MsgBox("Error en la extracción de los comandos" & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -152,7 +152,9 @@ Public Class Paletas
             If CheckFileXML(xmlFilePath) = False Then
                 CreateFileXML(xmlFilePath, codificacion, contextmenuname)
             End If
-            CreateMenuXML(xmlFilePath, codificacion, clave, cmd)
+            If CreateMenuXML(xmlFilePath, codificacion, clave, cmd) = False Then
+                Throw New Exception("No se pudo agregar el comando " & cmd.Abreviatura & " a la paleta " & xmlFilePath)
+            End If
             If encon.Contains(xmlFilePath) = False Then
                 encon.Add(xmlFilePath)
             End If
