@@ -56,13 +56,15 @@ Public Class CAD_Backup
 
         Try
 
-            Dim main_form As New Form_CAD_Backup
+            Using main_form As New Form_CAD_Backup
 
             Dim res As DialogResult
 
             ' The dialog result is not consulted. True is returned whether it was accepted or
             ' cancelled, and only an AutoCAD exception gives False.
             res = main_form.ShowDialog()
+
+            End Using
 
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
 
@@ -155,8 +157,8 @@ Public Class CAD_Backup
 
             Dim Key_Backup_Date As String
 
-            ' The stamp is a 12-hour time with no date, so 14:05:09 gives "02-05-09".
-            Idioma_Date = "hh-mm-ss"
+            ' The stamp is a 24-hour date and time, so 14:05:09 on 3 May 2024 gives "2024-05-03_14-05-09".
+            Idioma_Date = "yyyy-MM-dd_HH-mm-ss"
 
             '' Fecha para archivo backup
             Key_Backup_Date = "<backup_date>"
@@ -355,7 +357,7 @@ Public Class CAD_Backup
 
                             InfUltimo = My.Computer.FileSystem.GetFileInfo(Ultimo_Archivo)
 
-                            If Format(DateAdd(DateInterval.Day, CDbl(Dias_Copia), InfUltimo.CreationTime), Idioma_Date) < Format(Now, Idioma_Date) Then
+                            If DateAdd(DateInterval.Day, CDbl(Dias_Copia), InfUltimo.CreationTime) < Now Then
                                 copiar_comprimir = True
                             End If
 
@@ -467,7 +469,7 @@ Public Class CAD_Backup
 
 
         '' comprueba los segundos
-        If Not Time_REG_minutos Is Nothing Then
+        If Not Time_REG_minutos Is Nothing AndAlso IsNumeric(Time_REG_minutos) Then
 
             ' Fix truncates the minutes, so with a setting of 10, 595 s gives 9 and waits, while
             ' 600 s gives 10 and triggers. The counter goes back to zero only when

@@ -56,7 +56,7 @@ Public Class CADBackupTests
         Assert.False(Miembro(Of Timer)(cb, "RelojCAD_Backup").Enabled)
     End Sub
 
-    ''' <summary>Folder under the drawing's, no prefix, and with no last-backup time the copy is stamped hh-mm-ss.</summary>
+    ''' <summary>Folder under the drawing's, no prefix, and with no last-backup time the copy is stamped with the date and the 24-hour time.</summary>
     <Fact>
     Public Sub Activar_SubcarpetaYSelloDeHora()
         Ajustes("pb_interval_time", "0", "pb_use_path_backup", "<pcra_persoinic_>", "pb_project_path_backup", "sub",
@@ -68,7 +68,19 @@ Public Class CADBackupTests
         cb.Act_cad_backup(Nothing)
         Bombear(8, Function() Directory.Exists(sub_) AndAlso Directory.GetFiles(sub_).Length > 0)
         cb.Act_cad_backup(New ResultBuffer(New TypedValue(5005, "parar")))
-        Assert.Matches(New Regex("^Sello\d\d-\d\d-\d\dbackup_date>\.0$"), Path.GetFileName(Directory.GetFiles(sub_).Single()))
+        Assert.Matches(New Regex("^Sello\d{4}-\d\d-\d\d_\d\d-\d\d-\d\dbackup_date>\.0$"), Path.GetFileName(Directory.GetFiles(sub_).Single()))
+    End Sub
+
+    ''' <summary>With the interval setting empty, the timer's ticks go on without an error and save no copy.</summary>
+    <Fact>
+    Public Sub Activar_SinIntervalo_NoFalla()
+        Ajustes("pb_interval_time", "", "pb_use_path_backup", "<predetermina_>", "pb_directory_backup", copias)
+        Abrir(Dibujo("Plano.dwg", "LINE|start=0,0,0|end=1,1,0"))
+        Dim cb As New CAD_Backup
+        cb.Act_cad_backup(Nothing)
+        Bombear(6)
+        cb.Act_cad_backup(New ResultBuffer(New TypedValue(5005, "parar")))
+        Assert.False(Directory.Exists(copias))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
