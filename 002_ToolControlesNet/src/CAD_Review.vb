@@ -53,6 +53,7 @@ Public Class CAD_Review
                 ' is queued and runs only after this function returns.
                 Application.DocumentManager.MdiActiveDocument.SendStringToExecute("""_formatoventanas"" " & dlg.FormatoVentanas & " ", False, True, False)
             End If
+            dlg.Dispose()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
             result = New ResultBuffer(New TypedValue(5019, False))
             Return result
@@ -84,6 +85,7 @@ Public Class CAD_Review
                     actView.ViewTwist <> Vista_Anterior_CAD_Review.ViewTwist Or _
                     actView.CenterPoint.IsEqualTo(Vista_Anterior_CAD_Review.CenterPoint) = False Then
                 ' Stored before syncing so the same change is not pushed again on the next tick.
+                Vista_Anterior_CAD_Review.Dispose()
                 Vista_Anterior_CAD_Review = actView
                 For Each documento As Document In Application.DocumentManager
                     If documento <> doc Then
@@ -100,6 +102,8 @@ Public Class CAD_Review
                     End If
                 Next
                 Application.DocumentManager.MdiActiveDocument = doc
+            ElseIf actView IsNot Vista_Anterior_CAD_Review Then
+                actView.Dispose()
             End If
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
             ' Any AutoCAD error stops syncing until the command is run again.

@@ -78,6 +78,7 @@ Public Class CAD_Review
 
                 Application.DocumentManager.MdiActiveDocument.SendStringToExecute("_ACADVIEW " & frmgeneral.FormatoVentanas & " ", False, True, False)
                 End If
+                frmgeneral.Dispose()
             Return New ResultBuffer(New TypedValue(5021, True))
         Catch ex As Teigha.Runtime.Exception
             Return New ResultBuffer(New TypedValue(5019, False))
