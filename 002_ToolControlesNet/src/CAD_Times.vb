@@ -11,8 +11,8 @@ Imports Autodesk.AutoCAD.EditorInput
 ''' property.
 ''' </summary>
 Public Class CAD_Times
-    Private WithEvents RelojCAD_Times As Timer = Nothing
-    Private NombreUsuario As String
+    Private Shared WithEvents RelojCAD_Times As Timer = Nothing
+    Private Shared NombreUsuario As String
     Private prot As New EvteTro.ProteccionPlus
     ''' <summary>
     ''' Any argument stops the timer and returns T. No argument captures the user name and starts
@@ -51,15 +51,16 @@ Public Class CAD_Times
                 result = New ResultBuffer(New TypedValue(5019, False))
                 Return result
             End If
-            Dim dlg As New Form_CAD_Tiempos
-            Dim result2 As DialogResult = dlg.ShowDialog
+            Using dlg As New Form_CAD_Tiempos
+                Dim result2 As DialogResult = dlg.ShowDialog
+            End Using
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
             result = New ResultBuffer(New TypedValue(5019, False))
             Return result
         End Try
         Return New ResultBuffer(New TypedValue(5021, False))
     End Function
-    Private Sub RelojCAD_Times_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RelojCAD_Times.Tick
+    Private Shared Sub RelojCAD_Times_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RelojCAD_Times.Tick
         Dim propiedad As String
         Dim documento As Document
         Try
@@ -82,7 +83,8 @@ Public Class CAD_Times
                 If Not Props.ContainsKey(propiedad) Then
                     Props.Add(propiedad, "0:0")
                 End If
-                infoBuilder = New DatabaseSummaryInfoBuilder()
+                infoBuilder = New DatabaseSummaryInfoBuilder(infoCustom)
+                infoBuilder.CustomProperties.Clear()
                 Dim valor As String
                 Dim minutos As Integer
                 Dim segundos As Integer

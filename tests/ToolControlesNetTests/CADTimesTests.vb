@@ -67,6 +67,25 @@ Public Class CADTimesTests
         Assert.Equal({"10:0", "10:0"}, docs.Select(Function(d) valor(d)))
     End Sub
 
+    ''' <summary>Activated from each of two drawings (the host makes one instance per drawing), a tick still adds 10 once.</summary>
+    <Fact>
+    Public Sub Activar_DesdeDosDibujos_CuentaUnaVez()
+        Dim doc = Abrir(Dibujo("T1.dwg", "LINE|start=0,0,0|end=1,1,0"), Dibujo("T2.dwg", "LINE|start=0,0,0|end=1,1,0"))
+        Dim clave As String = ("clave" & Now.Day & "abcdef" & Now.Month & "hijklmn" & Now.Year & "opqrstu" & Environment.UserName).ToLower
+        Dim uno As New CAD_Times, otro As New CAD_Times
+        uno.Act_Inf_Tiempos(Nothing)
+        otro.Act_Inf_Tiempos(Nothing)
+        Dim valor = Function() As Object
+                        Dim p As New DatabaseSummaryInfoBuilder(doc.Database.SummaryInfo)
+                        Return If(p.CustomProperties.ContainsKey(clave), p.CustomProperties(clave), Nothing)
+                    End Function
+        Bombear(12, Function() valor() IsNot Nothing)
+        Bombear(1)
+        uno.Act_Inf_Tiempos(New ResultBuffer(New TypedValue(5005, "parar")))
+        otro.Act_Inf_Tiempos(New ResultBuffer(New TypedValue(5005, "parar")))
+        Assert.Equal("10:0", valor())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Borrar(Camino)
         ReiniciarPrueba("CAD-Times")
