@@ -50,19 +50,19 @@ Partial Public Class Form_CAD_Backup
     End Sub
     'Sirve para controlar el Evento del formulario.
     Private Sub completo()
-        PanelsubDir.Enabled = DIR_SUB.Checked
-        PanelOtroDir.Enabled = DIR_OTRO.Checked
-        PanelNombre.Enabled = AddSufijo.Checked
-        PanelInteligente.Enabled = CopiaInteligente.Checked
-        PanelInborrable.Enabled = CopiaInborrable.Checked
-        ' This loop runs after the per-option lines above. Every panel it returns ends with the
-        ' CopiasOn state, replacing the value set above.
+        ' This loop runs before the per-option lines below. Every panel it returns takes the
+        ' CopiasOn state, and the per-option lines then narrow it.
         Dim dialo As New EvteTro.Utilidades.Dialogos : dialo.BuscoControlesByTipo("System.Windows.Forms.Panel", Me, Nothing)
         For Each ind As Integer In dialo.listacont.Keys
             With dialo.listacont(ind)
                 .Enabled = CopiasOn.Checked()
             End With
         Next
+        PanelsubDir.Enabled = CopiasOn.Checked AndAlso DIR_SUB.Checked
+        PanelOtroDir.Enabled = CopiasOn.Checked AndAlso DIR_OTRO.Checked
+        PanelNombre.Enabled = CopiasOn.Checked AndAlso AddSufijo.Checked
+        PanelInteligente.Enabled = CopiasOn.Checked AndAlso CopiaInteligente.Checked
+        PanelInborrable.Enabled = CopiasOn.Checked AndAlso CopiaInborrable.Checked
     End Sub
     'Sirve para controlar el Evento del formulario.
     Private Sub Interpretador(ByVal Ape As EvteTro.BarraSuperior.BotonMarcado) Handles BarraEstado1.BotonPinchado
