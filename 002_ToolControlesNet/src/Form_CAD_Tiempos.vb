@@ -149,6 +149,7 @@ Public Class Form_CAD_Tiempos
                 ActualizarListado()
             End If
         End With
+        _logBrowserFolder.Dispose()
 
     End Sub
 
@@ -257,7 +258,7 @@ Public Class Form_CAD_Tiempos
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function Totales(lista As Dictionary(Of String, String), e As Integer) As String
-        ' Only values containing "Tiempo de ficha" are added. Every other entry contributes
+        ' Only values containing ":" are added. Every other entry contributes
         ' nothing, and if none match the result is "0d 0h 0min".
         Dim _totalesComplet As Decimal = 0
         Dim _totales As String = Nothing
@@ -265,7 +266,7 @@ Public Class Form_CAD_Tiempos
         For Each _id As String In lista.Keys
             Dim _Data As String = lista(_id)
 
-            If _Data.Contains("Tiempo de ficha") = True Then
+            If _Data.Contains(":") = True Then
                 Dim _datasplit = _Data.Split(New Char() {":"c})
                 ' The selected part must convert to Integer, otherwise the conversion throws.
                 Dim _dataOut As Integer = _datasplit(e)
@@ -346,6 +347,7 @@ Public Class Form_CAD_Tiempos
                     ' Nothing.
                     _dataBase.ReadDwgFile(_File, System.IO.FileShare.Read, False, Nothing)
                 Catch axx As Autodesk.AutoCAD.Runtime.Exception
+                    If _dataBase IsNot Nothing Then _dataBase.Dispose()
                     _dataBase = Nothing
                     abierto = True
                 Finally
@@ -391,6 +393,7 @@ Public Class Form_CAD_Tiempos
                 abierto = True
                 Return Nothing
             Finally
+                If _Document Is Nothing Then _dataBase.Dispose()
             End Try
         End If
 
@@ -466,8 +469,8 @@ Public Class Form_CAD_Tiempos
                 .Columns.Clear()
 
                 .Columns.Add("Fecha", _1tab * 40)
-                .Columns.Add("Total", _1tab * 20)
                 .Columns.Add("Ficha", _1tab * 20)
+                .Columns.Add("Total", _1tab * 20)
                 .Columns.Add("Usuario", _1tab * 20)
 
                 For Each _id As String In _lista.Keys
@@ -521,6 +524,7 @@ Public Class Form_CAD_Tiempos
             _util.ResizeColumnas(_formTiempos.Listado, Nothing)
 
             _formTiempos.ShowDialog()
+            _formTiempos.Dispose()
 
         Catch axx As Autodesk.AutoCAD.Runtime.Exception
         Finally
