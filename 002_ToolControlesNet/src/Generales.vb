@@ -92,8 +92,6 @@ Public Class Generales
                         End Try
                     End If
                 Next
-                trans.Commit()
-                trans.Dispose()
 
                 For Each clavesEx In dic.Keys
                     Dim listaEx As List(Of Entity) = dic(clavesEx)
@@ -115,10 +113,10 @@ Public Class Generales
                             End Try
 
                             ' Se consideran los grip points pero ordenados
-                            Dim dic2 As New SortedDictionary(Of Double, Point3d)
+                            Dim dic2 As New SortedDictionary(Of String, Point3d)(StringComparer.Ordinal)
                             Dim pto0 As New Point3d(0, 0, 0)
                             For Each pt As Point3d In stretchPts
-                                Dim dist As Double = pto0.DistanceTo(pt)
+                                Dim dist As String = pto0.DistanceTo(pt).ToString("R") & pt.ToString
                                 If dic2.ContainsKey(dist) = False Then
                                     dic2.Add(dist, pt)
                                 End If
@@ -183,6 +181,8 @@ Public Class Generales
 
                     End If
                 Next
+                trans.Commit()
+                trans.Dispose()
 
                 ' When no duplicates were found, a single value is returned instead of an empty
                 ' buffer.

@@ -46,6 +46,14 @@ Public Class LimDuplicadosTests
         Assert.Equal("5021 False", Valores(New Tool_ControlesNet.Generales().Lim_EliminarDuplicados(Nothing)))
     End Sub
 
+    ''' <summary>Two polylines over the same box whose vertices lie at equal distances from the origin, (3,4) and (5,0), differ.</summary>
+    <Fact>
+    Public Sub PolilineasDistintas_ConVerticesAIgualDistancia_NoSeRepiten()
+        Parametros("SCI", "1", "")
+        Abrir(Dibujo("Polilineas.dwg", "POLYLINE|vertices=0,0;3,4;4,3;5,5", "POLYLINE|vertices=0,0;3,4;5,0;5,5"))
+        Assert.Equal("5021 False", Valores(New Tool_ControlesNet.Generales().Lim_EliminarDuplicados(Nothing)))
+    End Sub
+
     ''' <summary>With its dialog: Aceptar takes the values shown; Cancelar gives nil.</summary>
     <Fact>
     Public Sub ConDialogo_AceptarBuscaYCancelarDaNil()
