@@ -32,7 +32,7 @@ Namespace Global.App.Bootstrap
             CallByName(shell, Decode(122), CallType.Method, Decode(142), "")
             shell = Nothing
             efectuado = False
-            Select Case e.CommandLine.Item(0)
+            Select Case If(e.CommandLine.Count > 0, e.CommandLine.Item(0), String.Empty)
                 Case Decode(216)
                     formulario = My.Forms.Top_Urbaniza
                 Case Decode(244)
