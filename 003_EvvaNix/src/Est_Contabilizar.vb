@@ -57,6 +57,8 @@ Public Class Est_Contabilizar
             ' Column widths are percentages of the control width. With width 271, 271 / 100 = 2.71
             ' rounds to 3, giving 0, 30, 75, 75, 75. The first column is hidden at width 0.
             Dim w As Integer = .Width / 100
+            .Columns.Clear()
+            .Items.clear()
             .Columns.Add("", 0 * w)
             .Columns.Add(Idiomas1.msg(7, "Texto"), 10 * w)
             .Columns.Add(Idiomas1.msg(8, "Mediciones"), 25 * w)
@@ -90,6 +92,8 @@ Public Class Est_Contabilizar
             .EliminarRegistro = True
             .CrearRegistro = True
             Dim w As Integer = .Width / 100
+            .Columns.Clear()
+            .Items.clear()
             .Columns.Add("", 0 * w)
             .Columns.Add(Idiomas1.msg(5, "Código"), 30 * w)
             .Columns.Add(Idiomas1.msg(6, "Definición"), 50 * w)

@@ -143,6 +143,16 @@ Public Class DialogosTests
         Assert.Equal({"A1=Hormigon", "C3=Comentario añadido"}, Valores("Informes\Configuraciones\PreCalculo\Contabilizar").OrderBy(Function(v) v).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub EstContabilizarMuestraSoloLaConfiguracionElegida()
+        Escribo("Informes\Configuraciones\PreCalculo\Contabilizar", "A1", "Hormigon")
+        Escribo("Informes\Otra\Contabilizar", "D4", "Madera")
+        Dim frm = Abro(Of Est_Contabilizar)()
+        Disparo(frm.Almacen1, "ItemSeleccionado", "Informes\Otra")
+        Assert.Equal({"D4|Madera"}, Filas(frm.Pesos))
+        Assert.Equal({3, 5, 3}, {frm.Pesos.Columns.Count, frm.Datos.Columns.Count, frm.Datos.Items.Count})
+    End Sub
+
     Private Shared Function Filas(ByVal lista As EvteTro.Propiedades) As String()
         Return lista.Items.Cast(Of EvteTro.Propiedades.CadaItem)().Select(Function(f) f.SubItems(0).Text & "|" & f.SubItems(1).Text).OrderBy(Function(v) v).ToArray()
     End Function
