@@ -162,12 +162,13 @@ Partial Class Lay_Ordenar
                     Case "PROPIEDADES.BUTTON2"
                         destino = maxIndex + 2
                     Case "PROPIEDADES.BUTTON4"
-                        destino = maximo
+                        destino = maximo + 1
                 End Select
                 lstCuales.Add(itm4.Name, itm4)
             Next
 
             ' Controla que no se camine del final o del principio
+            Dim alFinal As Boolean = destino > maximo
             If destino < 0 Then destino = 0
             ' destino is kept within 0..maximo; on an empty list maximo is -1.
             If destino > maximo Then destino = maximo
@@ -206,10 +207,10 @@ Partial Class Lay_Ordenar
                 End If
 
                 contador = Me.ItemList.Items.Count
-                ' When the list already holds maximo items, an unselected item goes
-                ' lstCuales.Count places before the end instead of being appended.
+                ' When moving past the end and the list already holds maximo items, an unselected
+                ' item goes lstCuales.Count places before the end instead of being appended.
                 If lstCuales.ContainsKey(itm3) = False Then
-                    If contador = maximo Then
+                    If contador = maximo AndAlso alFinal Then
                         contador = maximo - lstCuales.Count
                     End If
                     Me.ItemList.Items.Insert(contador, itm)
