@@ -160,7 +160,7 @@ Partial Public Class Top_Importar
                 Next
             End If
         Catch ex As Exception
-
+            If Not e Then MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub AddNewItems(ByVal Dato_1 As String, ByVal Dato_2 As String)
