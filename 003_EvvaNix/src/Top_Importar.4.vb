@@ -17,11 +17,15 @@ Partial Public Class Top_Importar
                     Exit Sub
             End Select
 
+            If GetContentList().Items.Count = 0 Then
+                MsgBox(GetLanguageSelector().msg(14, "Error en el nombre de campos a importar, no se puede reconocer la formación del texto, mínimo debe existir 3 campos: menú, submenú y valor"), MsgBoxStyle.Critical, GetLanguageSelector().msg(15, "Formato de datos"))
+                Exit Sub
+            End If
             Dim f As String = GetContentList().Items(0)
             Dim _ARK_Valor As String = GetOptionsPanel()._ARK_Valor
             ' Only the first line is checked, so the list must hold at least one line by now.
-            If _ARK_Valor = "¦" Then
-                _ARK_Valor = "\¦"
+            If _ARK_Valor = "\¦" Then
+                _ARK_Valor = "¦"
             End If
             Dim x = f.Split(_ARK_Valor)
 
@@ -70,7 +74,11 @@ Partial Public Class Top_Importar
             GetContentList().Visible = False
             Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
             Dim f As New EvteTro.RegWin(True)
-            If GetFileNameBox().Text = "" Then Exit Sub
+            If GetFileNameBox().Text = "" Then
+                Cursor.Current = System.Windows.Forms.Cursors.Default
+                GetContentList().Visible = True
+                Exit Sub
+            End If
             Dim fi As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(GetFileNameBox().Text)
             Dim i As Int32 = 0
             If fi.Exists Then
@@ -83,7 +91,7 @@ Partial Public Class Top_Importar
                         For Each c In f.Leo_lista_valores("Variables", False, False, True, False)
                             Dim cCampo As String = c.Texto
                             If cCampo = "¦" Then cCampo = "\¦"
-                            If Datos.Contains(cCampo) Then
+                            If Datos.Contains(c.Texto) Then
                                 ' The backslash is doubled only after the Contains test, so the
                                 ' search uses the single character.
                                 If cCampo = "\" Then cCampo = "\\"
@@ -104,6 +112,7 @@ Partial Public Class Top_Importar
             Cursor.Current = System.Windows.Forms.Cursors.Default
             GetContentList().Visible = True
         Catch ex As Exception
+            FileClose(12)
             GetContentList().Visible = True
         End Try
     End Sub

@@ -279,6 +279,7 @@ Partial Public Class Txt_Almacen
             End If
 
         Catch ex As Exception
+            FileClose(12)
         End Try
         Cursor.Current = Cursors.Default
 

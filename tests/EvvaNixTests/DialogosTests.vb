@@ -48,6 +48,28 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
+    Public Sub TopImportarSinArchivoMuestraLaListaYPideLineas()
+        Dim frm = Abro(Of Top_Importar)()
+        Assert.True(frm.ContentList.Visible)
+        frm.OptionsPanel._ARK_Valor = ";"
+        Assert.Equal({"Formato de datos"}, Contesto(Sub() Pulso(frm, True)).ToArray())
+        Assert.True(frm.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TopImportarDetectaLaBarraPartida()
+        Escribo("Variables", "¦", "¦")
+        IO.File.WriteAllLines(Archivo, {"x¦y¦z"})
+        Dim frm As New Top_Importar()
+        Formularios.Add(frm)
+        frm.InputBox.Text = Archivo
+        Muestro(frm)
+        Assert.Equal("\¦", frm.OptionsPanel._ARK_Valor)
+        Assert.Empty(Contesto(Sub() Pulso(frm, True)))
+        Assert.False(frm.Visible)
+    End Sub
+
+    <Fact>
     Public Sub TopLocParcelasGuardaLasParcelasDelArchivo()
         IO.File.WriteAllLines(Archivo, {"P-1", "P-2"})
         Dim frm = Abro(Of Top_LocParcelas)()
