@@ -47,7 +47,7 @@ Public Class Top_Urbaniza
 
         With ofd
             .Title = Me.LanguagesControl.msg(1, "Buscar archivo para exportar datos")
-            .Filter = Me.LanguagesControl.msg(2, "Archivo excel (*.xls)")
+            .Filter = Me.LanguagesControl.msg(2, "Archivo excel (*.xls)|*.xls")
             .InitialDirectory = Application.StartupPath
             .AddExtension = True
             ' The file need not exist yet, since the user may name a new file to create.
