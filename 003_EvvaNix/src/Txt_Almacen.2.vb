@@ -162,6 +162,9 @@ Partial Public Class Txt_Almacen
            registry.Borro_valor(registryPath, "", False)
            ' Polls every 100 ms until the CAD side empties the registry value, then hands focus
            ' back.
+           If FocusTimer IsNot Nothing Then
+               FocusTimer.Dispose()
+           End If
            FocusTimer = New Timer()
            With FocusTimer
                .Interval = 100
@@ -171,8 +174,9 @@ Partial Public Class Txt_Almacen
            registry.Escribir_Valor(_registryPath, "", "", False, False, True)
            util.EjecutoOrdenAutoCAD(Nothing, "", Me)
        Catch ex As Exception
+           MsgBox(LanguageSource.msg(1, "" & ex.Message), MsgBoxStyle.OkOnly)
        End Try
-       ' Runs even when the save failed, because exceptions above are swallowed. Selecting the
+       ' Runs even when the save failed, after the error has been shown. Selecting the
        ' whole text lets the next keystroke replace it.
        _ctlTexto.Select(0, _ctlTexto.TextLength)
        _ctlTexto.Focus()
