@@ -30,7 +30,7 @@ Partial Public Class Txt_Almacen
             ' extra lists below are read under that original key.
             If PorValor Then strNombre = reg.Leer_Valor(strSQLSugerencias & strNombre, "Valor", False, False)
 
-            ValorSelect = EscapeSearchText(strNombre)
+            ValorSelect = Replace(strNombre, "'", "''")
             ' This is an exact match on the stored key. If a row already has this key, nothing is
             ' added and the function returns False.
             filasSuger = _dataTable.Select("Clave_Sugerencia = '" & ValorSelect & "'")
@@ -114,11 +114,14 @@ Partial Public Class Txt_Almacen
 
             Dim cadFinal As String = ""
             Dim lista As List(Of String) = New List(Of String)(New String() {"'", "<", ">", "(", ")", "'", "#", ";"})
-            ' Each listed character is wrapped in brackets and "%" is doubled. For example "A(1)%"
+            ' An apostrophe is doubled, each other listed character is wrapped in brackets and "%"
+            ' is doubled. For example "A(1)%"
             ' becomes "A[(]1[)]%%". Empty input gives "", and Nothing input ends in the Catch and
             ' returns Nothing.
             For Each car As String In strClave
-                If lista.Contains(car) Then
+                If car = "'" Then
+                    car = "''"
+                ElseIf lista.Contains(car) Then
                     car = "[" & car & "]"
                 End If
                 If car = "%" Then
@@ -183,10 +186,11 @@ Partial Public Class Txt_Almacen
                 cont += 1
             Next
 
-            ' With a single match, the record is loaded and the text after what was typed is
+            ' With a single match that starts with the typed text, the record is loaded and the
+            ' text after what was typed is
             ' selected. For example, typing "Tor" loads "Tornillo" and selects "nillo", so the
             ' next keystroke overwrites it.
-            If filasEncontradas.Length = 1 And CheckBoxCopyRecords.Checked Then
+            If filasEncontradas.Length = 1 AndAlso CheckBoxCopyRecords.Checked AndAlso CStr(filasEncontradas(0).Item("Clave_Sugerencia")).StartsWith(_ctlTexto.Text, StringComparison.CurrentCultureIgnoreCase) Then
                 longitud = _ctlTexto.TextLength
                 LoadRecordIntoControls(filasEncontradas(0).Item("Clave_Sugerencia"))
                 ''seleccionamos hasta la parte oculta (para seguir escribiendo la siguiente
@@ -321,7 +325,7 @@ Partial Public Class Txt_Almacen
         ' Every key other than Backspace-with-selection clears _isPlaced, so suggestions resume on
         ' the next text change.
         _isPlaced = False
-        If e.KeyData = Keys.Down Or e.KeyData = Keys.Up Then
+        If (e.KeyData = Keys.Down Or e.KeyData = Keys.Up) AndAlso ValuesListBox.Items.Count > 0 Then
             ' Up and Down always load the first listed suggestion, not the one under the cursor.
             Dim valorProc As String = ValuesListBox.Items(0)
             LoadRecordIntoControls(valorProc)
