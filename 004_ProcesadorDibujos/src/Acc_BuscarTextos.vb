@@ -50,7 +50,7 @@ Public Class Acc_BuscarTextos
 		refrescar()
 	End Sub
 
-	Private Sub TextoLocalizar_textChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles Resaltar.CheckedChanged
+	Private Sub TextoLocalizar_textChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles Resaltar.CheckedChanged, TextoLocalizar.TextChanged
 		refrescar()
 	End Sub
 
