@@ -49,7 +49,8 @@ Public Class Acc_CambiarVariable
         Dim NuevoNombre As String
         VActive = Variables.SelectedItem
         NuevoNombre = InputBox("Introduzca el nuevo nombre para la variable:" & VActive & "")
-        ' A cancelled InputBox returns an empty string, which still produces an "old -> " entry.
+        ' A cancelled InputBox returns an empty string, so no entry is added for it.
+        If NuevoNombre = "" Then Exit Sub
         NuevoNombre = VActive & " -> " & NuevoNombre
         VarModificar.Items.Add(NuevoNombre)
     End Sub

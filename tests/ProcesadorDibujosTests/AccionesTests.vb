@@ -148,4 +148,22 @@ Public Class AccionesTests
             ventana.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Doble clic en una variable y Aceptar con el nuevo nombre vacío: no queda ninguna entrada
+    ''' "variable -> " entre las variables a modificar.
+    ''' </summary>
+    <Fact>
+    Public Sub UnNombreVacioNoAnadeLaVariableAModificar()
+        Dim ventana = Abro("CambiarVariable")
+        Try
+            Dim variables = CType(ventana.BarraSuperior.TodosControles("VARIABLES").ptControl, ListBox)
+            Dim aModificar = CType(ventana.BarraSuperior.TodosControles("VARMODIFICAR").ptControl, ListBox)
+            variables.SelectedIndex = variables.Items.Add("OSMODE")
+            Contesto(Sub() GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(variables, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)}))
+            Assert.Empty(aModificar.Items)
+        Finally
+            ventana.Close()
+        End Try
+    End Sub
 End Class
