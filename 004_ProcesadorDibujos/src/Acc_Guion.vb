@@ -46,6 +46,7 @@ Public Class Acc_Guion
 #Region " Eventos "
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'creamos los objetos
+        Dim anterior As String = Archivo.Text
         Try
             Dim openDialog As New System.Windows.Forms.OpenFileDialog
 
@@ -75,8 +76,10 @@ Public Class Acc_Guion
 
         Catch ex As Exception
 
-            ' Errors from the dialog or from reading the file are dropped silently, and Archivo
-            ' keeps the chosen path even when loading fails.
+            ' Errors from the dialog or from reading the file are shown to the user, and Archivo
+            ' goes back to the previous path when loading fails.
+            Archivo.Text = anterior
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
 
