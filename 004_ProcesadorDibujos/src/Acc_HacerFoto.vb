@@ -42,7 +42,7 @@ Public Class Acc_HacerFoto
 
         If Me.TipoEspacio._ARK_Valor.Contains(":No llevarse ningún espacio") Then Me.Text = Me.Text & " eliminando espacios"
 
-        If Me.FiltroEspacios.Checked Then Me.Text = Me.Text & " (" & Me.NombreFiltro.Text
+        If Me.FiltroEspacios.Checked Then Me.Text = Me.Text & " (" & Me.NombreFiltro.Text & ")"
 
     End Sub
 
