@@ -296,7 +296,7 @@ Partial Class Acc_BuscarTextos
         Me.TextoLocalizar._ARK_MinimunValue = 0!
         Me.TextoLocalizar._ARK_Numero_Decimales = 2
         Me.TextoLocalizar._ARK_Slider = False
-        Me.TextoLocalizar._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Decimal
+        Me.TextoLocalizar._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.TextoLocalizar._ARK_Varias_Fuentes = False
         Me.TextoLocalizar.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.TextoLocalizar.Location = New System.Drawing.Point(128, 27)

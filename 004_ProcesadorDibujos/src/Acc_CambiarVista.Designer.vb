@@ -78,7 +78,7 @@ Partial Class Acc_CambiarVista
         Me.NombreVista._ARK_MinimunValue = 0.0!
         Me.NombreVista._ARK_Numero_Decimales = 2
         Me.NombreVista._ARK_Slider = False
-        Me.NombreVista._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Numero
+        Me.NombreVista._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.NombreVista._ARK_Varias_Fuentes = False
         Me.NombreVista.Location = New System.Drawing.Point(224, 161)
         Me.NombreVista.Name = "NombreVista"

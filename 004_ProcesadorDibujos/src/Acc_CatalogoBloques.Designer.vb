@@ -92,7 +92,7 @@ Partial Class Acc_CatalogoBloques
         Me.Directorio._ARK_MinimunValue = 0!
         Me.Directorio._ARK_Numero_Decimales = 2
         Me.Directorio._ARK_Slider = False
-        Me.Directorio._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Decimal
+        Me.Directorio._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.Directorio._ARK_Varias_Fuentes = False
         Me.Directorio.Location = New System.Drawing.Point(152, 32)
         Me.Directorio.Name = "Directorio"

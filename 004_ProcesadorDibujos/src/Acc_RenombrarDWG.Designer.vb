@@ -103,7 +103,7 @@ Partial Class Acc_RenombrarDWG
         Me.TextoSustituir._ARK_MinimunValue = 0!
         Me.TextoSustituir._ARK_Numero_Decimales = 2
         Me.TextoSustituir._ARK_Slider = False
-        Me.TextoSustituir._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Dato_numerico_real
+        Me.TextoSustituir._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.TextoSustituir._ARK_Varias_Fuentes = False
         Me.TextoSustituir.Location = New System.Drawing.Point(155, 18)
         Me.TextoSustituir.Name = "TextoSustituir"
@@ -127,7 +127,7 @@ Partial Class Acc_RenombrarDWG
         Me.NuevoTexto._ARK_MinimunValue = 0!
         Me.NuevoTexto._ARK_Numero_Decimales = 2
         Me.NuevoTexto._ARK_Slider = False
-        Me.NuevoTexto._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Dato_numerico_real
+        Me.NuevoTexto._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.NuevoTexto._ARK_Varias_Fuentes = False
         Me.NuevoTexto.Location = New System.Drawing.Point(155, 48)
         Me.NuevoTexto.Name = "NuevoTexto"
@@ -243,7 +243,7 @@ Partial Class Acc_RenombrarDWG
         Me.Sufijo._ARK_MinimunValue = 0!
         Me.Sufijo._ARK_Numero_Decimales = 2
         Me.Sufijo._ARK_Slider = False
-        Me.Sufijo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Dato_numerico_real
+        Me.Sufijo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.Sufijo._ARK_Varias_Fuentes = False
         Me.Sufijo.Location = New System.Drawing.Point(171, 56)
         Me.Sufijo.Name = "Sufijo"
@@ -269,7 +269,7 @@ Partial Class Acc_RenombrarDWG
         Me.Prefijo._ARK_MinimunValue = 0!
         Me.Prefijo._ARK_Numero_Decimales = 2
         Me.Prefijo._ARK_Slider = False
-        Me.Prefijo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Dato_numerico_real
+        Me.Prefijo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.Prefijo._ARK_Varias_Fuentes = False
         Me.Prefijo.Location = New System.Drawing.Point(171, 23)
         Me.Prefijo.Name = "Prefijo"

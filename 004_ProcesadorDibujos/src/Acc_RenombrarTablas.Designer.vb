@@ -106,7 +106,7 @@ Partial Class Acc_RenombrarTablas
         Me.NuevoTexto._ARK_MinimunValue = 0!
         Me.NuevoTexto._ARK_Numero_Decimales = 2
         Me.NuevoTexto._ARK_Slider = False
-        Me.NuevoTexto._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Numerico
+        Me.NuevoTexto._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.NuevoTexto._ARK_Varias_Fuentes = False
         Me.NuevoTexto.Location = New System.Drawing.Point(311, 217)
         Me.NuevoTexto.Name = "NuevoTexto"
@@ -150,7 +150,7 @@ Partial Class Acc_RenombrarTablas
         Me.Abuscar._ARK_MinimunValue = 0!
         Me.Abuscar._ARK_Numero_Decimales = 2
         Me.Abuscar._ARK_Slider = False
-        Me.Abuscar._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Numerico
+        Me.Abuscar._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.Abuscar._ARK_Varias_Fuentes = False
         Me.Abuscar.Location = New System.Drawing.Point(191, 18)
         Me.Abuscar.Name = "Abuscar"
@@ -165,7 +165,7 @@ Partial Class Acc_RenombrarTablas
         Me.Texto._ARK_MinimunValue = 0!
         Me.Texto._ARK_Numero_Decimales = 2
         Me.Texto._ARK_Slider = False
-        Me.Texto._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Numerico
+        Me.Texto._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.Texto._ARK_Varias_Fuentes = False
         Me.Texto.Location = New System.Drawing.Point(96, 217)
         Me.Texto.Name = "Texto"
@@ -189,7 +189,7 @@ Partial Class Acc_RenombrarTablas
         Me.Prefijo._ARK_MinimunValue = 0!
         Me.Prefijo._ARK_Numero_Decimales = 2
         Me.Prefijo._ARK_Slider = False
-        Me.Prefijo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Numerico
+        Me.Prefijo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.Prefijo._ARK_Varias_Fuentes = False
         Me.Prefijo.Location = New System.Drawing.Point(243, 114)
         Me.Prefijo.Name = "Prefijo"
@@ -204,7 +204,7 @@ Partial Class Acc_RenombrarTablas
         Me.Sufijo._ARK_MinimunValue = 0!
         Me.Sufijo._ARK_Numero_Decimales = 2
         Me.Sufijo._ARK_Slider = False
-        Me.Sufijo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Numerico
+        Me.Sufijo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.Sufijo._ARK_Varias_Fuentes = False
         Me.Sufijo.Location = New System.Drawing.Point(243, 149)
         Me.Sufijo.Name = "Sufijo"

@@ -386,7 +386,7 @@ Partial Class Acc_RenumerarBloques
         Me.NombreBloque._ARK_MinimunValue = CType(0.0!, Single)
         Me.NombreBloque._ARK_Numero_Decimales = 2
         Me.NombreBloque._ARK_Slider = False
-        Me.NombreBloque._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.RealPositivo
+        Me.NombreBloque._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.NombreBloque._ARK_Varias_Fuentes = False
         Me.NombreBloque.Location = New System.Drawing.Point(176, 26)
         Me.NombreBloque.Name = "NombreBloque"
@@ -401,7 +401,7 @@ Partial Class Acc_RenumerarBloques
         Me.Atributo._ARK_MinimunValue = CType(0.0!, Single)
         Me.Atributo._ARK_Numero_Decimales = 2
         Me.Atributo._ARK_Slider = False
-        Me.Atributo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.RealPositivo
+        Me.Atributo._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.Atributo._ARK_Varias_Fuentes = False
         Me.Atributo.Location = New System.Drawing.Point(261, 64)
         Me.Atributo.Name = "Atributo"

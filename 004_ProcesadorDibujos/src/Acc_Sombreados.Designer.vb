@@ -303,7 +303,7 @@ Partial Class Acc_Sombreados
         Me.CapasBuscar._ARK_MinimunValue = 0!
         Me.CapasBuscar._ARK_Numero_Decimales = 2
         Me.CapasBuscar._ARK_Slider = False
-        Me.CapasBuscar._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Real
+        Me.CapasBuscar._ARK_TipoDato = EvteTro.CasillaTexto.TipoDato.Texto
         Me.CapasBuscar._ARK_Varias_Fuentes = False
         Me.CapasBuscar.Location = New System.Drawing.Point(295, 24)
         Me.CapasBuscar.Name = "CapasBuscar"
