@@ -11,8 +11,8 @@ Public Class Acc_VersionDibujo
         If HacerCopia.Checked Then
             Text &= " - dxf"
         End If
-        If Destino._ARK_Valor.Contains("F") Then
-            Text &= " - Path (" & NombreDirectorio.Text
+        If Destino._ARK_Valor.Contains("D") Then
+            Text &= " - Path (" & NombreDirectorio.Text & ")"
         Else
             Text &= " - Path (Por defecto)"
         End If

@@ -166,4 +166,19 @@ Public Class AccionesTests
             ventana.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Con un destino que marca "D" (el que habilita la carpeta), el resumen guardado da la carpeta
+    ''' elegida, con su paréntesis cerrado.
+    ''' </summary>
+    <Fact>
+    Public Sub ElResumenDeVersionDibujoDaLaCarpetaElegida()
+        Dim ventana = Abro("VersionDibujo")
+        CObj(ventana.BarraSuperior.TodosControles("DESTINO").ptControl)._ARK_Valor = "Directorio"
+        ventana.BarraSuperior.TodosControles("NOMBREDIRECTORIO").ptControl.Text = "Planos"
+        Pulso(ventana, True)
+        Using k = Registry.CurrentUser.OpenSubKey("AccionVidial2007._ACCIONACTUAL_VersionDibujo\PARAMETROS")
+            Assert.EndsWith(" - Path (Planos)", CStr(k.GetValue("VALOR_SALVADO")))
+        End Using
+    End Sub
 End Class
