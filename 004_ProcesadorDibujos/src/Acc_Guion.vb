@@ -31,12 +31,12 @@ Public Class Acc_Guion
         If fil.Exists() = True Then
             Dim fs As New System.IO.FileStream(Archivo.Text, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
-            Dim sr As New System.IO.StreamReader(fs)
-            Dim contenidoFichero As String
-            contenidoFichero = sr.ReadToEnd()
-            Listado.Text = contenidoFichero
-            ' Closing the reader also closes the underlying FileStream.
-            sr.Close()
+            ' Closing the reader also closes the underlying FileStream, also when reading fails.
+            Using sr As New System.IO.StreamReader(fs)
+                Dim contenidoFichero As String
+                contenidoFichero = sr.ReadToEnd()
+                Listado.Text = contenidoFichero
+            End Using
         End If
 
     End Sub

@@ -40,7 +40,7 @@ Public Class UtilACAD
         Try
             ' A version missing from the table, or any conversion failure, returns False.
             If _DicVersionExt.ContainsKey(VersionAcad) Then
-                VersionAcad = _DicVersionExt(VersionAcad)
+                VersionAcad = _DicVersionExt(VersionAcad).Substring(1)
                 If CInt(versionArchivo) <= CInt(VersionAcad) Then
                     Return True
                 Else
@@ -60,10 +60,13 @@ Public Class UtilACAD
             Dim archivo As New FileStream(nombre, FileMode.Open, FileAccess.Read)
             Dim dat As New StreamReader(archivo)
             Dim sr As String
-            sr = dat.ReadToEnd
-            ' A file shorter than six characters throws here and ends in the empty-string return.
-            sr = sr.Substring(0, 6)
-            dat.Close()
+            Try
+                sr = dat.ReadToEnd
+                ' A file shorter than six characters throws here and ends in the empty-string return.
+                sr = sr.Substring(0, 6)
+            Finally
+                dat.Close()
+            End Try
 
             Select Case sr
                 Case "AC1004"
@@ -169,7 +172,7 @@ Public Class UtilACAD
         ' Nothing is returned when CurVer is missing or not in the table.
         If Not AutoCADActual Is Nothing Then
             If _DicVersionExt.ContainsKey(AutoCADActual) Then
-                Return "R" + _DicVersionExt(AutoCADActual)
+                Return _DicVersionExt(AutoCADActual)
             End If
         End If
         Return Nothing
