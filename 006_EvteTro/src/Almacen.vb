@@ -200,7 +200,7 @@ Public Class Almacen
             Return _ARK_AlmacenGeneral_Var
         End Get
         Set(ByVal value As String)
-            ' The path is built only here, so set _ARK_DirRegistroGeneral before this property.
+            ' The path is built here and rebuilt whenever _ARK_DirRegistroGeneral changes.
             _ARK_AlmacenGeneral_CamNom = _ARK_DirRegistroGeneral & "\" & value
             _ARK_AlmacenGeneral_Var = value
         End Set
@@ -227,6 +227,7 @@ Public Class Almacen
         End Get
         Set(ByVal value As String)
             _ARK_DirRegistroGeneral_Var = value
+            If Not _ARK_AlmacenGeneral_Var Is Nothing Then _ARK_AlmacenGeneral_CamNom = value & "\" & _ARK_AlmacenGeneral_Var
         End Set
     End Property
 
@@ -458,7 +459,7 @@ Public Class Almacen
 
     Private Sub Lista_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lista.SelectedIndexChanged, ListaElementos.SelectedIndexChanged
         Dim Lista As New RegWin(True)
-        Dim NombreAlmacen As String = Me.Lista.SelectedItem
+        Dim NombreAlmacen As String = sender.SelectedItem
 
         RaiseEvent BeforeItemSeleccionado(_ARK_Almacen_CamNom & "\" & NombreAlmacen)
 
@@ -559,7 +560,9 @@ Public Class Almacen
 
     Private Sub ListaBorrar_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListaBorrar.LostFocus
         Me.ListaBorrar.Visible = False
+        Dim Suelta As Control = Me.ListaBorrar
         Me.ListaBorrar = Nothing
+        Me.BeginInvoke(New MethodInvoker(AddressOf Suelta.Dispose))
     End Sub
 
     Private Sub ListaBorrar_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListaBorrar.SelectedIndexChanged
@@ -578,6 +581,7 @@ Public Class Almacen
             If itemas = "Eliminar Todas..." Then
                 TextoGuay = IdiomasRe.msg(6, "Vas a eliminar todos los disefños de este almacen." & vbCrLf & "?Estas seguro?")
                 CaminoAlmacen = _ARK_Almacen_CamNom
+                If Me.SoyUnaLista Then CaminoAlmacen = _ARK_AlmacenGeneral_CamNom
             Else
                 TextoGuay = IdiomasRe.msg(7, "Vas a eliminar el directorio del disefño seleccionado del almacen." & vbCrLf & "?Estas seguro?" & vbCrLf & _
                             "Saldra el directorio de cada una de las aplicaciones que tengan el almacen dado de alta." & vbCrLf & _
