@@ -19,16 +19,6 @@ Partial Public Class AlzadosMemoria
         InitializeComponent()
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
-        Dim Titulo As String = ""
-        Select Case TipoCarpinteria
-            Case tipoCarp.Armarios
-                Titulo = "Carpintería de Armarios"
-            Case tipoCarp.Puertas
-                Titulo = "Carpintería de Puertas"
-            Case tipoCarp.Ventanas
-                Titulo = "Carpintería de Ventanas"
-        End Select
-        Me.BarraControl = New BarraSuperior(Me, "Alzados de Memoria - " & Titulo, BarraSuperior.tipoForm.Normal, Nothing, True, True, Nothing)
         Dialogos = New EvteTro.Utilidades.Dialogos
     End Sub
 
@@ -38,6 +28,16 @@ Partial Public Class AlzadosMemoria
     End Sub
 
     Private Sub MiAlzado_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim Titulo As String = ""
+        Select Case TipoCarpinteria
+            Case AlzadosMemoria.tipoCarp.Armarios
+                Titulo = "Carpintería de Armarios"
+            Case AlzadosMemoria.tipoCarp.Puertas
+                Titulo = "Carpintería de Puertas"
+            Case AlzadosMemoria.tipoCarp.Ventanas
+                Titulo = "Carpintería de Ventanas"
+        End Select
+        Me.BarraControl = New BarraSuperior(Me, "Alzados de Memoria - " & Titulo, BarraSuperior.tipoForm.Normal, Nothing, True, True, Nothing)
         Dim reg As New RegWin(True)
         ' SinInfo stays True until the lists are filled, so a NodoPinchado raised during load
         ' returns early in DirectorioLlamada and does not reload the list.
@@ -176,7 +176,7 @@ Partial Public Class AlzadosMemoria
         If Not DejoCambiarNodo Then
             ' Puts the selection back on the drawing whose data is still shown, so the edits stay
             ' tied to it.
-            Me.ultimoPinchado.Selected = True
+            If Me.ultimoPinchado IsNot Nothing Then Me.ultimoPinchado.Selected = True
             Item.Selected = False
             Exit Sub
         Else
@@ -209,7 +209,7 @@ Partial Public Class AlzadosMemoria
                         Dim LineIN As String = LineInput(12)
                         If Not LineIN Is Nothing Then
                             'splitamos la linea para separar los datos del archivo
-                            Dim Vec As Object = LineIN.Split("=")
+                            Dim Vec As Object = LineIN.Split(New Char() {"="c}, 2)
                             Dim Key As String = Vec(0)
                             Dim Valor As String = Vec(1)
                             'buscamos si existe ese elemento en la lista
@@ -219,9 +219,11 @@ Partial Public Class AlzadosMemoria
                             If Not Elemento Is Nothing Then Elemento.SubItems(0).Text = Valor
                         End If
                     Loop
-                    FileClose(12)
                 Catch ex As Exception
                     Debug.Print(ex.Message)
+                    MsgBox("No se han podido leer todos los datos: " & ex.Message, MsgBoxStyle.Exclamation, "MENSAJE DE ATENCION")
+                Finally
+                    FileClose(12)
                 End Try
             End If
         End If
