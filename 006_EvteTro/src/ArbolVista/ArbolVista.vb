@@ -361,8 +361,8 @@ Public Class ArbolVista
 
         Dim NewNode As TreeNode
         Dim MyNode As TreeNode
-        For Each MyNode In nodeBase.Nodes.Find("", False)
-            MyNode.Remove()
+        For i As Integer = nodeBase.Nodes.Count - 1 To 0 Step -1
+            If nodeBase.Nodes(i).Name = "" Then nodeBase.Nodes(i).Remove()
         Next
 
 
@@ -555,6 +555,7 @@ Public Class ArbolVista
         ' GetNodeAt.
         Dim clientPoint As Point = TreeObj.PointToClient(loc)
         nodoActual = p1Sender.GetNodeAt(clientPoint)
+        If nodoActual Is Nothing Then Exit Sub
 
         haEntrado = Nothing
 
@@ -586,17 +587,23 @@ Public Class ArbolVista
                                 ' UIOption.AllDialogs, cancelling the copy dialog raises
                                 ' OperationCanceledException before the delete runs, so the source
                                 ' is kept.
-                                My.Computer.FileSystem.CopyFile(elem, tempDir, FileIO.UIOption.AllDialogs)
-                                If p = DragDropEffects.Move Then
-                                    My.Computer.FileSystem.DeleteFile(elem)
-                                End If
+                                Try
+                                    My.Computer.FileSystem.CopyFile(elem, tempDir, FileIO.UIOption.AllDialogs)
+                                    If p = DragDropEffects.Move Then
+                                        My.Computer.FileSystem.DeleteFile(elem)
+                                    End If
+                                Catch ex As OperationCanceledException
+                                End Try
                             Case "6"
                                 Dim MyFile As System.IO.DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(elem)
                                 tempDir = nodoActual.Name & "7" & MyFile.Name
-                                My.Computer.FileSystem.CopyDirectory(elem, tempDir, FileIO.UIOption.AllDialogs)
-                                If p = DragDropEffects.Move Then
-                                    My.Computer.FileSystem.DeleteDirectory(elem, FileIO.DeleteDirectoryOption.DeleteAllContents)
-                                End If
+                                Try
+                                    My.Computer.FileSystem.CopyDirectory(elem, tempDir, FileIO.UIOption.AllDialogs)
+                                    If p = DragDropEffects.Move Then
+                                        My.Computer.FileSystem.DeleteDirectory(elem, FileIO.DeleteDirectoryOption.DeleteAllContents)
+                                    End If
+                                Catch ex As OperationCanceledException
+                                End Try
                         End Select
 
                     Next
@@ -705,9 +712,10 @@ Public Class ArbolVista
         End If
 
         ' A click on the node that was last expanded or collapsed is ignored, so toggling a branch
-        ' does not raise NodoPinchado. mLastNode is cleared only after a left click that gets past
-        ' this check.
+        ' does not raise NodoPinchado. The skipped click clears mLastNode, as does a left click
+        ' that gets past this check.
         If mLastNode Is p2E.Node Then
+            mLastNode = Nothing
             Exit Sub
         End If
         If p2E.Button = MouseButtons.Left Then
