@@ -73,8 +73,7 @@ Public Class Archivos
         archivo = ObtengoNombrearchivo(archivo)
         ' A Nothing clave reaches Windows as a null key and deletes the section. A Nothing valor
         ' deletes the key.
-        Escribir_valor_clave(archivo, propiedad, clave, valor)
-        Return True
+        Return Escribir_valor_clave(archivo, propiedad, clave, valor)
     End Function
     Public Function Eliminar_propiedades(ByVal archivo As String, ByVal propiedad As String, Optional ByVal clave As String = Nothing) As Boolean
         archivo = ObtengoNombrearchivo(archivo)
@@ -83,6 +82,7 @@ Public Class Archivos
         Else
             Eliminar_seccion(archivo, propiedad)
         End If
+        Return True
     End Function
     Public Function ConviertoDatos(ByVal datos As Object, Optional ByVal cantidad As Integer = 2) As Object
         Dim Res_Propiedades() As R_Datos = Nothing
@@ -114,9 +114,8 @@ Public Class Archivos
     Private Function ObtengoNombrearchivo(ByVal e As String) As String
         Dim ss As String = e
         If sinExtensionAdicional = False Then
-            ' Mid takes the last five characters, so a name of four or fewer characters makes the
-            ' start below 1, and Mid throws.
-            If UCase(Mid(e, Len(e) - 4, 5)) <> My.Resources.ARC00 Then ss = e & My.Resources.ARC00 Else ss = e
+            ' Right takes the last five characters, or the whole name when it is shorter.
+            If UCase(Right(e, 5)) <> My.Resources.ARC00 Then ss = e & My.Resources.ARC00 Else ss = e
         End If
         Return ss
     End Function
@@ -147,10 +146,11 @@ Public Class Archivos
             Return Left(strReturnValue, lngReturnCode)
         End If
     End Function
-    Private Sub Escribir_valor_clave(ByVal nombre_del_archivo_ini As String, ByVal propiedad As String, ByVal clave As String, ByVal valor As String)
+    Private Function Escribir_valor_clave(ByVal nombre_del_archivo_ini As String, ByVal propiedad As String, ByVal clave As String, ByVal valor As String) As Boolean
         Dim lngReturnCode As Integer
         lngReturnCode = WritePrivateProfileString(propiedad, clave, valor, nombre_del_archivo_ini)
-    End Sub
+        Return lngReturnCode <> 0
+    End Function
     Private Function Genero_listado_Propiedades(ByVal nombre_del_archivo_ini As String, ByVal propiedad As String) As String()
         Dim _T(0) As String
         Dim lngReturnCode As Integer
