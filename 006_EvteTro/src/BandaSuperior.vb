@@ -117,6 +117,7 @@ Public Property MargenX() As Single
         End Get
         Set(ByVal value As ImageList)
             _imagenescentrales = value
+            If _dictionary IsNot Nothing Then _dictionary.Clear()
             If DesignMode Then
                 Invalidate()
             End If
@@ -455,6 +456,8 @@ Public Property MargenX() As Single
             ' With None, both ends get the same colour, so the gradient brush paints a solid fill.
             If Me._gradientMode = LinearGradientMode.None Then
                 brush = New Drawing2D.LinearGradientBrush(r, Me._shadeColor, Me._shadeColor, Drawing2D.LinearGradientMode.Vertical)
+            ElseIf Me._gradientMode = LinearGradientMode.HorizontalInversa Then
+                brush = New Drawing2D.LinearGradientBrush(r, Me._shadeColor2, Me._shadeColor, Drawing2D.LinearGradientMode.Horizontal)
             Else
                 brush = New Drawing2D.LinearGradientBrush(r, Me._shadeColor, Me._shadeColor2, CType(Me._gradientMode, Drawing2D.LinearGradientMode))
             End If
@@ -509,6 +512,8 @@ Public Property MargenX() As Single
                 If _Orientacion = Orientado.Horizontal Then
                     pos.X = rupper.X + rupper.Width + 5
                     pos.Y = 5
+                    tmppos.X = pos.X - 1
+                    tmppos.Y = pos.Y - 1
                 Else
                     ypos = 30
                     pos.X = 27
@@ -523,6 +528,7 @@ Public Property MargenX() As Single
                     ' point makes it read upward from the bottom of the band.
                     matrix.RotateAt(180.0F, New Point(pos.X, pos.Y))
                     e.Graphics.Transform = matrix
+                    matrix.Dispose()
 
 
                     ' A one-pixel offset from pos, so the gray copy drawn first shows as a shadow
@@ -538,6 +544,9 @@ Public Property MargenX() As Single
                 e.Graphics.DrawString(_titulo, _titleFont, shadeBrush, pos, fmt)
                 ' Set the drawing matrix back
                 e.Graphics.Transform = revertMatrix
+                revertMatrix.Dispose()
+                shadeBrush.Dispose()
+                fmt.Dispose()
             End If
             If Not _descripcion Is Nothing Then
                 Dim fmt As New StringFormat(StringFormatFlags.FitBlackBox)
@@ -565,14 +574,21 @@ Public Property MargenX() As Single
                         End If
                         matrix.RotateAt(180.0F, New Point(pos.X, pos.Y))
                         e.Graphics.Transform = matrix
+                        matrix.Dispose()
                     End If
                 End If
                 Dim desplazamientoy As Integer = Me.Height - 30
+                If _Orientacion = Orientado.Horizontal Then
+                    pos.Y = desplazamientoy
+                End If
                 Dim shadeBrush As New SolidBrush(_Subtitulocolor)
                 e.Graphics.DrawString(_descripcion, _MediumFont, shadeBrush, pos, fmt)
 
                 ' Set the drawing matrix back
                 e.Graphics.Transform = revertMatrix
+                revertMatrix.Dispose()
+                shadeBrush.Dispose()
+                fmt.Dispose()
             End If
             ' Measured on every paint, so the footer keeps its corner position of 2 pixels from
             ' the right and 1 from the bottom at any size.
@@ -595,6 +611,7 @@ Public Property MargenX() As Single
                     If _Orientacion = Orientado.Horizontal Then
                         rupper.X = posImagen.X
                         rupper.Y = (Me.Height - i.Height) / 2
+                        posImagen.Y = rupper.Y
                         rupper.Width = i.Width
                         rupper.Height = i.Height
                     Else
@@ -617,6 +634,7 @@ Public Property MargenX() As Single
                         posImagen.Y += i.Height + _desplazamiento
                     End If
                     contador += 1
+                    i.Dispose()
                 Next
             End If
 
