@@ -50,7 +50,7 @@ Partial Class BarraEstado
         '
         'Cancelar
         '
-        Me.Cancelar.AccessibleRole = System.Windows.Forms.AccessibleRole.IpAddress
+        Me.Cancelar.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.Cancelar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         resources.ApplyResources(Me.Cancelar, "Cancelar")
         Me.Cancelar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
