@@ -172,10 +172,11 @@ Public Class BotonesOkSalir
         End Try
 Enviarv:
         Try
-            ' Exceptions from event handlers are swallowed and only printed to the debug output.
+            ' Exceptions from event handlers are printed to the debug output and shown to the user.
             RaiseEvent BotonPinchado(v)
         Catch exn As Exception
             Debug.Print(exn.Message)
+            MsgBox(exn.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
