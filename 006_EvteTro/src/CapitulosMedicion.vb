@@ -9,9 +9,9 @@ Public Class CapitulosMedicion
     <DefaultValue(GetType(String), ""), Description("Capitulos marcados para el control.."), Category("_ZalmeTro")> _
     Public Property _ARK_capitulos() As String
         Get
-            ' The getter rebuilds the list from the checked nodes every time, so it overwrites
-            ' whatever value was last set.
-            Me._ARK_capitulos_integer = Me.Dame_lista_marcado()
+            ' Once the tree has nodes, the getter rebuilds the list from the checked nodes, so it
+            ' overwrites whatever value was last set.
+            If Me.Nodes.Count > 0 Then Me._ARK_capitulos_integer = Me.Dame_lista_marcado()
             Return Me._ARK_capitulos_integer
         End Get
         Set(ByVal value As String)
@@ -40,8 +40,7 @@ Public Class CapitulosMedicion
     Public Function TraduzcoCapitulos(ByVal valor As String) As String
         Dim salida As String
         Dim capitulos_todos As New Dictionary(Of String, String)
-        ' Maps codes to paths. A code missing from the registry makes the indexer below throw
-        ' KeyNotFoundException.
+        ' Maps codes to paths. A code missing from the registry is skipped.
         capitulos_todos = Me.RecojoTodosCapitulos
         Dim regw As New RegWin(True)
 
@@ -52,6 +51,7 @@ Public Class CapitulosMedicion
         If valor = "" Then valor = Nothing
         If valor IsNot Nothing Then
             For Each Cap As String In valor.Split(",")
+                If Not capitulos_todos.ContainsKey(Cap) Then Continue For
                 Dim txt_salida = capitulos_todos(Cap)
                 ' Strips the prefix ruta_capitulos & codigo_Borrar from the path.
                 If txt_salida.Contains(ruta_capitulos & codigo_Borrar) Then
@@ -67,9 +67,11 @@ Public Class CapitulosMedicion
         Return salida
     End Function
     Public Overrides Sub Refresh()
+        If Me.Nodes.Count > 0 Then Me._ARK_capitulos_integer = Me.Dame_lista_marcado()
         MyBase.Refresh()
         ' Runs after the base refresh so tags are set on the nodes as they stand afterwards.
         Me.Present_Arbol_Codigos()
+        Me.EstableceCheck()
     End Sub
     Private Sub Present_Arbol_Codigos()
         codigo_capitulos.Clear()
