@@ -81,6 +81,10 @@ Public Class CasillaTexto
     ''' Raw value last given to Text, before any formatting.
     ''' </summary>
     Private mTextoOriginal As String = Nothing
+    ''' <summary>
+    ''' What the Text setter last showed, to tell a value the user typed since.
+    ''' </summary>
+    Private mTextoMostrado As String = Nothing
 
     Private elGlobo As ToolTip
     Public valorDecimal As String
@@ -139,9 +143,10 @@ Public Class CasillaTexto
     Public Property _ARK_Numero_Decimales As Integer
         Set(value As Integer)
             mNumeroDecimales = value
-            ' Goes through MyBase, so the raw text is shown again without the override's
-            ' formatting.
-            MyBase.Text = mTextoOriginal
+            ' Goes through the Text override, so the value is formatted again with the new number
+            ' of decimals: the raw value last given to Text, or the one typed over it since.
+            If MyBase.Text <> mTextoMostrado Then mTextoOriginal = Text
+            Text = mTextoOriginal
         End Set
         Get
             Return mNumeroDecimales
@@ -214,6 +219,7 @@ Public Class CasillaTexto
             End Try
 
             MyBase.Text = value
+            mTextoMostrado = MyBase.Text
 
         End Set
 
@@ -381,15 +387,17 @@ Public Class CasillaTexto
 
     ''' <summary>
     ''' Returns 0 for empty text, for text not starting with a digit, '.' or '-' (codes 48-57, 46,
-    ''' 45), and for any failed parse. Reads the displayed text, not the converted value.
+    ''' 45), and for any failed parse. Reads the value returned by Text, so feet and inches are
+    ''' read as their inch total.
     ''' </summary>
     Public Function GetSingle() As Single
         Dim retorno As Single = 0.0
         Try
-            If Not MyBase.Text = "" Then
-                Dim Tecla As Integer = Asc(MyBase.Text.Substring(0, 1))
+            Dim laCad As String = Text
+            If Not laCad = "" Then
+                Dim Tecla As Integer = Asc(laCad.Substring(0, 1))
                 If (Tecla > 47 And Tecla < 58) Or Tecla = 46 Or Tecla = 45 Then
-                    retorno = CSng(MyBase.Text)
+                    retorno = CSng(laCad)
                     Return retorno
                 End If
             End If

@@ -24,6 +24,23 @@ Public Class TiposTests
     End Sub
 
     <Fact>
+    Public Sub CasillaTextoCambiaDeDecimalesSinPerderElValor()
+        Using casilla As New CasillaTexto
+            casilla.valorDecimal = "."
+            casilla._ARK_Numero_Decimales = 2
+            casilla.Text = "1.23456"
+            Assert.Equal("1.23", casilla.Text)
+            casilla._ARK_Numero_Decimales = 4
+            Assert.Equal("1.2346", casilla.Text)
+            ' The user types another value over it.
+            casilla.SelectAll()
+            casilla.SelectedText = "5.5"
+            casilla._ARK_Numero_Decimales = 2
+            Assert.Equal("5.50", casilla.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RedondearLlevaAlMultiploMasCercanoConEmpatesHaciaArriba()
         Dim num As New Utilidades.Numeros
         Assert.Equal(10.0F, num.Redondear(8, 5))
