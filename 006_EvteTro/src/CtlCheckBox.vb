@@ -12,7 +12,7 @@ Public Class CtlCheckBox
 #Region "Propiedades"
 
 
-    <DefaultValue(GetType(Boolean), "Indica si el control tiene varias fuentes, es decir si esta mostrando datos de varias entidades"), Category("_ZalmeTro")>
+    <DefaultValue(False), Description("Indica si el control tiene varias fuentes, es decir si esta mostrando datos de varias entidades"), Category("_ZalmeTro")>
     Public Property _ARK_Varias_Fuentes As Boolean
         Set(valor As Boolean)
             ' Dialogos runs before the field is stored, so the getter still returns the old state
@@ -48,7 +48,7 @@ Public Class CtlCheckBox
         ' A click ends the multiple-sources state and clears the tooltip.
         If _ARK_Varias_Fuentes Then
             _ARK_Varias_Fuentes = False
-            elGlobo.RemoveAll()
+            If elGlobo IsNot Nothing Then elGlobo.RemoveAll()
         End If
     End Sub
 End Class
