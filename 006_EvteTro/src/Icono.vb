@@ -281,6 +281,7 @@ Public Class Icono
                 Dim br1 = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(128, 220, 20, 60))
                 Dim rect As RectangleF = pe.Graphics.VisibleClipBounds
                 pe.Graphics.FillRectangle(br1, rect)
+                br1.Dispose()
             End If
 
         Catch ex As Exception
@@ -312,7 +313,7 @@ Public Class Icono
                         End If
                     End If
                     If msg IsNot Nothing Then
-                        Dim ima As RectangleF = e.Graphics.VisibleClipBounds
+                        Dim ima As RectangleF = Me.ClientRectangle
                         msg = msg & saltoLinea & saltoLinea & IdiomaIcono.msg(4, "CLICK PARA SELECCIONAR IMAGEN")
                         Dim sformat = New StringFormat(StringFormatFlags.LineLimit)
                         sformat.Trimming = StringTrimming.Character
@@ -341,37 +342,39 @@ Public Class Icono
                         Case Else
                             myImage = Image.FromFile(elArchivo)
                     End Select
-                    Dim laRe As RectangleF = e.Graphics.VisibleClipBounds
+                    Dim laRe As RectangleF = Me.ClientRectangle
                     Select Case Me.SizeMode
                         Case PictureBoxSizeMode.Normal
                             Dim wi = myImage.Width
-                            ' Normal mode keeps the natural size and centres horizontally: clip
+                            ' Normal mode keeps the natural size and centres horizontally: client
                             ' width 200 and image width 120 give x = 40.
                             e.Graphics.DrawImage(myImage, (laRe.Width - wi) / 2, laRe.Top, wi, myImage.Height)
                         Case Else
                             e.Graphics.DrawImage(myImage, laRe.Left, laRe.Top, laRe.Width, laRe.Height)
                     End Select
+                    If Me._ARK_Extension <> "dwg" Then myImage.Dispose()
                     Select Case Me._ARK_TipoAlmacen
                         Case tiposIcono.Tramas
-                            Dim ima As RectangleF = e.Graphics.VisibleClipBounds
+                            Dim ima As RectangleF = Me.ClientRectangle
                             Dim font2 = New Font(Me.Font, FontStyle.Bold)
                             Dim stretchSize = e.Graphics.MeasureString(Me._ARK_Valor, font2)
-                            ' The band starts one text height above the bottom of the clip area
+                            ' The band starts one text height above the bottom of the control
                             ' and is filled before the text so the value stays readable over the
                             ' image.
                             Dim re2 = New Rectangle(ima.X, ima.Height - stretchSize.Height, ima.Width, ima.Height)
                             Dim br = Brushes.Black
                             e.Graphics.FillRectangle(Brushes.AliceBlue, re2)
                             e.Graphics.DrawString(Me._ARK_Valor, font2, br, re2)
+                            font2.Dispose()
                     End Select
                     If _ARK_MostrarTitulo_VAR Then
-                        Dim ima As RectangleF = e.Graphics.VisibleClipBounds
+                        Dim ima As RectangleF = Me.ClientRectangle
                         Dim font2 = Me.Font
                         msg = Me._ARK_Valor
                         Dim sFormat = New StringFormat(StringFormatFlags.LineLimit)
                         sFormat.Trimming = StringTrimming.Character
                         sFormat.Alignment = StringAlignment.Center
-                        ' Measures with the clip width so the title wraps like the DrawString
+                        ' Measures with the control width so the title wraps like the DrawString
                         ' below; the band height then matches the wrapped text.
                         Dim stretchSize = e.Graphics.MeasureString(msg, font2, CInt(ima.Width), sFormat)
                         Dim re2 = New Rectangle(ima.X, ima.Height - stretchSize.Height, ima.Width, stretchSize.Height)
@@ -473,8 +476,15 @@ Public Class Icono
                             Dim drawFont As Font = New Font(drawFontFamily, te.tamañoTexto, FontStyle.Regular, GraphicsUnit.Point)
                             Dim solidBrush = New System.Drawing.SolidBrush(te.colorRelleno)
                             Dim matriz2 = New System.Drawing.Drawing2D.Matrix(escala, 0, 0, -1 * escala, 0, g.VisibleClipBounds.Height)
-                            g.DrawString(te.Cadena, drawFont, solidBrush, te.puntos(0).X, te.puntos(0).Y)
+                            Dim puntoTexto() As PointF = {New PointF(te.puntos(0).X * FactorEscalaDibujar, te.puntos(0).Y * FactorEscalaDibujar)}
+                            matriz.TransformPoints(puntoTexto)
+                            g.ResetTransform()
+                            g.DrawString(te.Cadena, drawFont, solidBrush, puntoTexto(0))
+                            g.Transform = matriz
+                            matriz2.Dispose()
                             solidBrush.Dispose()
+                            drawFont.Dispose()
+                            drawFontFamily.Dispose()
                         Case Parametros.queDibujar.rectangulo, Parametros.queDibujar.imagen, Parametros.queDibujar.rectanguloGradiente
                             ' The rectangle starts at puntos(0) with absolute width and height, so
                             ' puntos(0) must be the corner with the smallest X and Y or the
@@ -502,6 +512,9 @@ Public Class Icono
                                             Dim lbb = New System.Drawing.Drawing2D.LinearGradientBrush(rect, te.ColorGradiente1, te.ColorGradiente2, te.TipoGradiente)
                                             g.FillRectangle(lbb, rect)
                                             lbb.Dispose()
+                                            backgrbrush2.Dispose()
+                                            Brush2.Dispose()
+                                            grbrush.Dispose()
                                     End Select
 
                                 End If
@@ -514,6 +527,7 @@ Public Class Icono
                     End Select
                 End With
             Next
+            g.Dispose()
 #End Region
         Catch ex As Exception
             Debug.Print(ex.Message)
@@ -655,8 +669,10 @@ Public Class Icono
             Case tiposIcono.ExploradorArchivos
                 Dim openFileDialog1 = New OpenFileDialog
                 With openFileDialog1
-                    .Filter = "*." + Me._ARK_Extension
-                    .InitialDirectory = Me._ARK_DirectorioBase
+                    .Filter = "*." + Me._ARK_Extension + "|*." + Me._ARK_Extension
+                    If Me._ARK_DirectorioBase IsNot Nothing Then
+                        .InitialDirectory = regw.Leer_Valor("DirectoriosUentes", Me._ARK_DirectorioBase, False, False)
+                    End If
                     .Multiselect = False
                     .ShowDialog()
                     ' Cancelling leaves FileName empty and keeps the current value.
@@ -664,9 +680,15 @@ Public Class Icono
                         Exit Sub
                     End If
                     Dim clave = .FileName
-                    ' Stripped with the base of the last ObtenerArchivo, which need not match the
-                    ' folder the user browsed to.
-                    Me._ARK_Valor = QuitarBaseYExtension(clave)
+                    ' Stripped only when it starts with the base and ends with the extension of the
+                    ' last ObtenerArchivo; otherwise the full path is kept.
+                    Dim baseClave = If(baseArchivo, "")
+                    Dim extClave = If(baseExt, "")
+                    If clave.Length >= baseClave.Length + extClave.Length AndAlso clave.StartsWith(baseClave, StringComparison.OrdinalIgnoreCase) AndAlso clave.EndsWith(extClave, StringComparison.OrdinalIgnoreCase) Then
+                        Me._ARK_Valor = QuitarBaseYExtension(clave)
+                    Else
+                        Me._ARK_Valor = clave
+                    End If
                     Me.RecreateHandle()
                 End With
                 Exit Sub
@@ -697,6 +719,7 @@ Public Class Icono
                 End If
             End If
         End If
+        mostrador.Dispose()
     End Sub
 
 #End Region
