@@ -160,7 +160,7 @@ Partial Public Class MenusSeleccion
         If R1gH5d80lJ Is Nothing Then Exit Sub
         If CBool(R1gH5d80lJ.StartsWith("32070")) Then
             t1NF5MVShN().TabIndex = 2
-            Dim vecRGB As Object = R1gH5d80lJ.Substring("1")
+            Dim vecRGB As Object = R1gH5d80lJ.Substring("1").Split(",")
             te31QiWuSR().Value = vecRGB(0)
             oSUF3YPaR6().Value = vecRGB(1)
             w6BFTTjiQD().Value = vecRGB(2)
