@@ -172,11 +172,11 @@ Partial Public Class MenusSeleccion
                             Nombre = i.Text
                             ArkReg.Creo_clave_registro(ModuloActivo & "\" & Nombre, True, False)
                             Dim Ruta As String = ModuloActivo & "\" & Nombre
-                            .Escribir_Valor(Ruta, "Servidor", i.SubItems(1).Text, False, False, True)
-                            .Escribir_Valor(Ruta, "BD", i.SubItems(2).Text, False, False, True)
-                            .Escribir_Valor(Ruta, "Usuario", i.SubItems(3).Text, False, False, True)
-                            .Escribir_Valor(Ruta, "Password", i.SubItems(4).Text, False, False, True)
-                            .Escribir_Valor(Ruta, "Claves", i.SubItems(5).Text, False, False, True)
+                            .Escribir_Valor(Ruta, "Servidor", i.SubItems(2).Text, False, False, True)
+                            .Escribir_Valor(Ruta, "BD", i.SubItems(3).Text, False, False, True)
+                            .Escribir_Valor(Ruta, "Usuario", i.SubItems(4).Text, False, False, True)
+                            .Escribir_Valor(Ruta, "Password", i.SubItems(5).Text, False, False, True)
+                            .Escribir_Valor(Ruta, "Claves", "", False, False, True)
                         Case Else
                             ' The menu key name comes from SubItems(2), not from the item text.
                             ' Changing that cell renames the key on save. These indexes follow the
@@ -188,11 +188,13 @@ Partial Public Class MenusSeleccion
                             Dim Pulsado As String = "0"
                             ' The checked state is stored as "1" when checked and "0" otherwise.
                             If i.Checked = True Then Pulsado = "1"
-                            .Escribir_Valor(Ruta, "Pulsado", Pulsado, False, False, True)
+                            .Escribir_Valor(Ruta, "Activo", Pulsado, False, False, True)
                             .Escribir_Valor(Ruta, "Titulo", Nombre, False, False, True)
                             .Escribir_Valor(Ruta, "Orden", i.SubItems(1).Text, False, False, True)
-                            .Escribir_Valor(Ruta, "Valor", i.SubItems(3).Text, False, False, True)
-                            .Escribir_Valor(Ruta, "Tooltip", i.SubItems(4).Text, False, False, True)
+                            .Escribir_Valor(Ruta, "Pulsado", i.SubItems(3).Text, False, False, True)
+                            .Escribir_Valor(Ruta, "Tipo", i.SubItems(4).Text, False, False, True)
+                            .Escribir_Valor(Ruta, "Valor", "", False, False, True)
+                            .Escribir_Valor(Ruta, "Tooltip", "", False, False, True)
                     End Select
                 End With
             Next
