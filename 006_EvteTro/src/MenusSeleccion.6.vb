@@ -96,7 +96,7 @@ Partial Public Class MenusSeleccion
                 End With
                 ' The tooltip is the column number followed directly by the row label, with no
                 ' space between them, as in "2" followed by the label.
-                R1gH5d80lJ = CStr(numerodivwidth) + semana(numerodivheigth)
+                R1gH5d80lJ = CStr(numerodivwidth) + semana(numerodivheigth - 1)
 
 
             Case "Months"
@@ -376,6 +376,7 @@ Partial Public Class MenusSeleccion
 
         Try
 
+            If picFuente.Image IsNot Nothing Then picFuente.Image.Dispose()
             picFuente.Image = Nothing
             picFuente.Refresh()
             'cargamos la fuente
@@ -411,6 +412,8 @@ Partial Public Class MenusSeleccion
                     'dibujamos el texto en el picturebox con la fuente cargada
                     grafico.DrawString("Mapear fuentes", fuente, Brushes.Black, posicion)
                 End With
+                grafico.Dispose()
+                fuente.Dispose()
             End If
 
             ' txtstr receives the uppercased name.
