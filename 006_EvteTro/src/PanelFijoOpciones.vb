@@ -83,7 +83,7 @@ Public Property _ARK_Varias_Fuentes() As Boolean
     End Property
     ''' <summary>
     ''' leo = True rebuilds _valor from the controls; otherwise all are unchecked and only the
-    ''' control named _valor is checked again.
+    ''' controls named in _valor (joined by "#") are checked again.
     ''' </summary>
     Private Sub PonMarcado(Optional ByVal leo As Boolean = False)
 
@@ -121,20 +121,24 @@ Public Property _ARK_Varias_Fuentes() As Boolean
         Next
 
         Dim dlg As New Dialogos
-        Dim marco As Control = dlg.BuscoControlByName(_valor, Me)
+        Dim nombres() As String = _valor.Split(New Char() {"#"c}, StringSplitOptions.RemoveEmptyEntries)
+        ' Last to first, so a leading radio button is painted after the check boxes.
+        For i As Integer = nombres.Length - 1 To 0 Step -1
+            Dim marco As Control = dlg.BuscoControlByName(nombres(i), Me)
 
-        If marco IsNot Nothing Then
-            Dim tipo = UCase(marco.GetType().ToString)
-            If tipo.Contains("RADIOBUTTON") Then
-                Dim opc As RadioButton = marco
-                opc.Checked = True
-                pinta(opc)
-            ElseIf tipo.Contains("CHECKBOX") Then
-                Dim opc As CheckBox = marco
-                opc.Checked = True
-                pinta(opc)
+            If marco IsNot Nothing Then
+                Dim tipo = UCase(marco.GetType().ToString)
+                If tipo.Contains("RADIOBUTTON") Then
+                    Dim opc As RadioButton = marco
+                    opc.Checked = True
+                    pinta(opc)
+                ElseIf tipo.Contains("CHECKBOX") Then
+                    Dim opc As CheckBox = marco
+                    opc.Checked = True
+                    pinta(opc)
+                End If
             End If
-        End If
+        Next
     End Sub
 
     Private Sub pinta(ByVal sender As Object, Optional ByVal e As System.EventArgs = Nothing)
@@ -195,7 +199,7 @@ Public Property _ARK_Varias_Fuentes() As Boolean
         If _varias_fuentes = True Then
             ' Goes through the property so CambioEstadoVariasFuentes also runs.
             _ARK_Varias_Fuentes = False
-            m_tooltip.RemoveAll()
+            If m_tooltip IsNot Nothing Then m_tooltip.RemoveAll()
         End If
     End Sub
 End Class
