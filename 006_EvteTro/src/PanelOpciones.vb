@@ -560,6 +560,7 @@ Public Class PanelOpciones
     Private Function Ordenar_construir() As Boolean
         Dim i As Integer
         Dim r_Value As Boolean = False
+        Dim estabaVisible As Boolean = Me.Visible OrElse (Me.Parent IsNot Nothing AndAlso Not Me.Parent.Visible)
         Try
 
 
@@ -573,7 +574,12 @@ Public Class PanelOpciones
 
             ' Clears the old entries and children, so a rebuild never duplicates options.
             listaOpciones.Clear()
+            Dim viejos(Me.Controls.Count - 1) As Control
+            Me.Controls.CopyTo(viejos, 0)
             Me.Controls.Clear()
+            For Each viejo As Control In viejos
+                viejo.Dispose()
+            Next
 
             Try
                 Select Case _ARK_Origen
@@ -919,11 +925,11 @@ Public Class PanelOpciones
                 Next
             End If
 
-            Me.ResumeLayout()
-            Me.Visible = True
-
         Catch ex As Exception
             MsgBox("Error construyendo lista: " & ex.Message)
+        Finally
+            Me.ResumeLayout()
+            Me.Visible = estabaVisible
         End Try
         Return r_Value
     End Function
@@ -960,7 +966,7 @@ Public Class PanelOpciones
             ' The first click ends the multi-source state and clears its tooltips.
             If _ARK_Varias_Fuentes Then
                 _ARK_Varias_Fuentes = False
-                aTooltip.RemoveAll()
+                If aTooltip IsNot Nothing Then aTooltip.RemoveAll()
             End If
 
             OpcionPulsada_Anterior = Nothing
