@@ -1,7 +1,7 @@
 Public Class Parametros
     Public QueDibuja As queDibujar = queDibujar.rectangulo
     Public puntos As Collections.ObjectModel.Collection(Of Point) 
-    Public elColor As Pen = Pens.Black
+    Public elColor As Pen = New Pen(Color.Black)
     Public rellenar As Boolean = True
     Public colorRelleno As Color = Color.AliceBlue
     Public laImagen As Image = Nothing
@@ -21,12 +21,12 @@ Public Class Parametros
         rectanguloGradiente = 5
     End Enum
     ''' <summary>
-    ''' When no pen is passed, elColor ends up Nothing, replacing the Pens.Black set on the field.
+    ''' When no pen is passed, elColor keeps the black pen set on the field.
     ''' Field initializers run before this body.
     ''' </summary>
     Public Sub New(Optional _quedibujar As queDibujar = queDibujar.rectangulo, Optional _elColor As Pen = Nothing, Optional _Rellenar As Boolean = True)
         QueDibuja = _quedibujar
-        elColor = _elColor
+        If _elColor IsNot Nothing Then elColor = _elColor
         rellenar = _Rellenar
         ' The point list is only created here, so every instance starts with an empty collection.
         puntos = New Collections.ObjectModel.Collection(Of Point)
