@@ -250,7 +250,7 @@ Public Class Propiedades
     End Sub
 
     ''' <summary>
-    ''' Rebuilds the whole list in a new order. Every row is copied by name, the list is
+    ''' Rebuilds the whole list in a new order. Every row is kept by name, the list is
     ''' cleared, and the rows are added back. The dragged rows are placed just before the row
     ''' they were dropped on.
     ''' </summary>
@@ -273,7 +273,7 @@ Public Class Propiedades
             selItems = data.GetFileDropList()
             Dim itemsorig As New Dictionary(Of String, CadaItem)
             For Each item As CadaItem In Me.Items
-                Dim n_itm As CadaItem = item.Clone
+                Dim n_itm As CadaItem = item
                 ' Only the first row with each name is kept, so rows with duplicate names are
                 ' lost in the rebuild.
                 If Not itemsorig.ContainsKey(item.Name) Then
@@ -442,7 +442,7 @@ Public Class Propiedades
         If o.KeyValue = Keys.Escape Then
             ' cancelar la edición
             If estoyEditandoSubItem IsNot Nothing Then
-                estoyEditandoSubItem.HideControlDatos(True)
+                estoyEditandoSubItem.HideControlDatos(Nothing, True)
             End If
 
         End If
@@ -700,7 +700,7 @@ Public Class Propiedades
         Public Sub New(ByVal nombre As String, ByVal item As CadaItem)
             MyBase.Name = nombre
             MyBase.Text = nombre
-            For iSubit = 0 To item.SubItems.Count
+            For iSubit = 0 To item.SubItems.Count - 2
                 Dim sbitem As CadaItem.CadaSubItem = item.SubItems(iSubit)
                 Me.SubItems.add(sbitem.Text, sbitem._ARK_TipoDato, sbitem._ARK_Origen, sbitem._ARK_Path, sbitem._ARK_LeerClaves, sbitem._ARK_Clave, sbitem.Name)
             Next
@@ -1001,7 +1001,7 @@ Public Class Propiedades
                                     .Text &= TipoDatoExtYY & lista
                                 Next
                                 If .Text <> "" Then
-                                    .Text = .Text.Substring(2)
+                                    .Text = .Text.Substring(1)
                                 End If
                                 laaltura = 16 * (Me._ARK_Estructura.Count + 1)
                             Else
@@ -1161,7 +1161,7 @@ Public Class Propiedades
 
                 End Select
                 If Not separador Is Nothing Then
-                    Dim ElProcesado = laCadena.Split(separador)
+                    Dim ElProcesado = laCadena.Split(New String() {separador}, StringSplitOptions.None)
                     If Not ElProcesado Is Nothing Then
                         For Each laCadena2 As String In ElProcesado
                             Me.ValoresCheck.Add(laCadena2)
@@ -1194,8 +1194,8 @@ Public Class Propiedades
                     Next
                 End If
                 If dev <> "" Then
-                    If dev.Substring(0, 1) = separador Then
-                        dev = dev.Substring(1)
+                    If dev.StartsWith(separador, StringComparison.Ordinal) Then
+                        dev = dev.Substring(separador.Length)
                     End If
                 End If
                 Return dev
@@ -1260,10 +1260,10 @@ Public Class Propiedades
                         Case TipoItem.ComboBoxCheck
                             For i As Integer = 0 To CtlListCheck.Items.Count - 1
                                 If CtlListCheck.GetItemCheckState(i) = CheckState.Checked Then
-                                    ' Each checked entry is written with the joiner in front.
+                                    ' Checked entries are joined with vbCr.
                                     ' For example, checking "A" and "C" gives
-                                    ' joiner+"A"+joiner+"C".
-                                    elNuevo = elNuevo & TipoDatoExtYY & CtlListCheck.Items(i)
+                                    ' "A"+vbCr+"C".
+                                    elNuevo = elNuevo & If(elNuevo = "", "", vbCr) & CtlListCheck.Items(i)
                                 End If
                             Next
                         Case TipoItem.CapitulosMediciones
@@ -1280,7 +1280,7 @@ Public Class Propiedades
                         Case TipoItem.Text, TipoItem.ComboBoxEdit, TipoItem.MultiText
                             elNuevo = DevuelvoLoControl(TipoDatoExtYY, vbCrLf)
                         Case TipoItem.DatosPlanos
-                            elNuevo = DevuelvoLoControl(TipoDatoExtYY, Chr(9))
+                            elNuevo = DevuelvoLoControl(TipoDatoExtYY, vbCrLf)
                         Case TipoItem.Color
                             elNuevo = elValor
                         Case TipoItem.Directorio
@@ -1302,7 +1302,7 @@ Public Class Propiedades
 
                     ' ------------------- Desaparece el objeto de Entrada de Datos
                     Me._ListView.TopLevelControl.Controls.Remove(Me.thectl)
-                    Me.thectl.Dispose()
+                    If Me.thectl IsNot Me._ARK_Personalizado Then Me.thectl.Dispose()
                     Me.thectl = Nothing
                     If Me.CtlBoton IsNot Nothing Then
                         Me._ListView.TopLevelControl.Controls.Remove(Me.CtlBoton)
@@ -1386,6 +1386,7 @@ Public Class Propiedades
                         alineacion_traduccion.Alignment = e.Header.TextAlign
                         Dim elpincel_texto1 As Brush = New SolidBrush(Me.ForeColor)
                         e.Graphics.DrawString(elSubItemText, Me.Font, elpincel_texto1, Me.prectangulo, alineacion_traduccion)
+                        elpincel_texto1.Dispose()
                         alineacion_traduccion.Dispose()
 
                     Case TipoItem.Icono
@@ -1522,7 +1523,7 @@ Public Class Propiedades
                     ' editor narrows by 26 px so the two do not overlap.
                     elpropio.Left += elpropio.Width - 25
                     elpropio.Width = 25
-                    elpropio.Height = Me.CtlTexto.Height
+                    elpropio.Height = If(Me.CtlTexto Is Me.thectl, Me.CtlTexto.Height, altoBoton)
                     elpropio.Parent = MiPadre
                     elpropio.BringToFront()
                     elpropio.Visible = True
@@ -1561,7 +1562,7 @@ Public Class Propiedades
             Private Sub CtlTexto_KeyDown(ByVal e As Object, ByVal o As System.Windows.Forms.KeyEventArgs) Handles CtlTexto.KeyDown
                 If o.KeyValue = Keys.Escape Then
                     ' cancelar la edición
-                    HideControlDatos()
+                    HideControlDatos(Nothing, True)
                 End If
 
                 If o.KeyValue = Keys.Enter Then
@@ -1591,7 +1592,7 @@ Public Class Propiedades
 
                 If o.KeyValue = Keys.Escape Then
                     ' cancelar la edición
-                    Me.HideControlDatos(True)
+                    Me.HideControlDatos(Nothing, True)
                 End If
 
             End Sub

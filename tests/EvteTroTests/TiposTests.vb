@@ -153,6 +153,27 @@ Public Class TiposTests
     End Sub
 End Class
 
+Public Class PropiedadesTests
+    <Fact>
+    Public Sub UnaCeldaDeTextoGuardaLoEscrito()
+        Using f As New Form
+            Dim lista As New Propiedades With {.Dock = DockStyle.Fill}
+            lista.Columns.Add("Nombre", 100)
+            lista.Columns.Add("Valor", 200)
+            f.Controls.Add(lista)
+            Dim celda = lista.Items.add("Capa").SubItems.add("0", Propiedades.CadaItem.CadaSubItem.TipoItem.Texto, Propiedades.CadaItem.CadaSubItem.Origen.delTexto)
+            f.Show()
+            Application.DoEvents()
+            celda.ShowControlDatos(lista)
+            f.Controls.OfType(Of TextBox)().Single().Text = "Muros"
+            celda.HideControlDatos()
+            Assert.Equal("Muros", celda._ARK_Valor)
+            f.Close()
+            Application.DoEvents()
+        End Using
+    End Sub
+End Class
+
 Public Class SelColorTests
     <Fact>
     Public Sub GetColorWindowsLeeIndicesRGBYNombres()
