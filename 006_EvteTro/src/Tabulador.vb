@@ -26,10 +26,10 @@ Public Class Tabulador
 Description("Opcion u opciones marcadas en la lista.")> _
     Public Property _ARK_Valor() As String
         Get
-            Dim Retorno As String = Nothing
+            Dim Retorno As String = _Valor
             Try
                 ' With no pages SelectedTab is Nothing; the exception is caught and the getter
-                ' returns Nothing instead of _Valor.
+                ' returns _Valor.
                 Retorno = Me.SelectedTab.Name
                 If Retorno Is Nothing Then Retorno = _Valor
             Catch ex As Exception
