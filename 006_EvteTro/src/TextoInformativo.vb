@@ -41,6 +41,16 @@ Public Class TextoInformativo 'Clase para componer textos de ayuda para los dial
 
     Private frmAyuda As FormAyuda = Nothing
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            reloj.Stop()
+            reloj.Dispose()
+            If Not frmAyuda Is Nothing Then frmAyuda.Dispose()
+            frmAyuda = Nothing
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' The timer polls the cursor every 500 ms and only runs after a mouse move.
     ''' </summary>
@@ -220,7 +230,7 @@ Public Class TextoInformativo 'Clase para componer textos de ayuda para los dial
 
                 ' When collapsed, RTF shows the title, or the program name from RegWin if there is
                 ' no title.
-                If datos.Substring(0, 1) = "{" Then
+                If datos.StartsWith("{", StringComparison.Ordinal) Then
                     'es un texto RTF, plegado se muestra el titulo
 
                     extraido = _Titulo
@@ -237,7 +247,7 @@ Public Class TextoInformativo 'Clase para componer textos de ayuda para los dial
                     extraido = datos
                 End If
 
-                ' About one character per 6 px of the stored width. The cut goes back to the last
+                ' About one character per 6 px of the stored width. Longer text is cut back to the last
                 ' space, e.g. width 60 turns "Abre el dialogo" into "Abre el " and then "Abre el
                 ' ...". With no space, only "..." remains.
                 Dim ventana As Integer = CInt(tamañooriginal.Width / 6)
@@ -245,11 +255,13 @@ Public Class TextoInformativo 'Clase para componer textos de ayuda para los dial
 
                 metodo = extraido.Substring(0, ventana)
 
-                While metodo.Length > 0 AndAlso metodo.Substring(metodo.Length - 1) <> " "
-                    metodo = metodo.Substring(0, metodo.Length - 1)
-                End While
+                If ventana < extraido.Length Then
+                    While metodo.Length > 0 AndAlso metodo.Substring(metodo.Length - 1) <> " "
+                        metodo = metodo.Substring(0, metodo.Length - 1)
+                    End While
 
-                metodo = metodo + "..."
+                    metodo = metodo + "..."
+                End If
 
 
                 Dim compendio As New Rectangle
