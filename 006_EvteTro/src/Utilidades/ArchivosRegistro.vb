@@ -22,9 +22,12 @@ Public Class ArchivosRegistro
         Dim Remover = False
         Dim encod = System.Text.Encoding.Default
         'lee archivo original
-        Dim sr As System.IO.StreamReader = New System.IO.StreamReader(NewFichero.FullName, encod)
+        Dim sr As System.IO.StreamReader = Nothing
+        Dim sw As System.IO.StreamWriter = Nothing
+        Try
+        sr = New System.IO.StreamReader(NewFichero.FullName, encod)
         'Write archivo Final
-        Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter(archivoReg, False, encod)
+        sw = New System.IO.StreamWriter(archivoReg, False, encod)
 
         Do While Not sr.EndOfStream
             Dim registro As String = Nothing
@@ -52,6 +55,11 @@ Public Class ArchivosRegistro
         sw.Close()
         NewFichero.Delete
         Return True
+        Finally
+            If sr IsNot Nothing Then sr.Close()
+            ' Once the original is being rewritten, the copy is all that is left of it, so it stays.
+            If sw Is Nothing Then NewFichero.Delete Else sw.Close()
+        End Try
     End Function
 
 
