@@ -138,13 +138,14 @@ Public Class AutoCAD
             ' Shift, 2 Ctrl, 4 Alt). On a US layout "A" gives &H141, which means Shift plus key
             ' &H41.
             jjj = VkKeyScan(Asc(Mid(KeysToSend, I, 1)))
-            Chars = MapVirtualKey(jjj, 0)
+            Chars = MapVirtualKey(jjj And &HFF, 0)
             ' Is the shift key pressed?
             Shift = ((jjj And &H100) <> 0)
             Ctrl = ((jjj And &H200) <> 0)
             Alt = ((jjj And &H400) <> 0)
             jjj = jjj And &HFF
             'If shift then we need to press it, send the keystroke to the window and release the shift key
+            Cont = 0
             While GetForegroundWindow() <> WindowToSendTo And Cont < 20
                 Cont = Cont + 1
                 SetForegroundWindow(WindowToSendTo)
@@ -163,9 +164,10 @@ Public Class AutoCAD
             If Alt = True Then
                 keybd_event(VK_MENU, 0, 0, 0)
             End If
-            ' Only the key-down is sent for the character itself. Modifiers are pressed before it
+            ' The character key is pressed and then released. Modifiers are pressed before it
             ' and released after it.
             keybd_event(jjj, Chars, 0, 0)
+            keybd_event(jjj, Chars, KEYEVENTF_KEYUP, 0)
             If Shift = True Then
                 ' 2 is KEYEVENTF_KEYUP.
                 keybd_event(VK_SHIFT, 0, 2, 0)
@@ -324,6 +326,7 @@ Public Class AutoCAD
         escritorio = GetDesktopWindow
         ventCand = GetWindow(escritorio, GW_CHILD)
         Do
+            txtCade = New String(ChrW(0), 16)
             Call GetClassName(ventCand, txtCade, 15)
             ' GetClassName writes a null-terminated name, and the text after the null is not part
             ' of it.
@@ -331,7 +334,7 @@ Public Class AutoCAD
                 txtCade = Left(txtCade, InStr(txtCade, ChrW(0)) - 1)
             End If
             If InStr(txtCade, "#32770") Then
-                txtWind = ChrW(0)
+                txtWind = New String(ChrW(0), 50)
                 Call GetWindowText(ventCand, txtWind, 49)
                 ' Example: "AutoCAD - [Dibujo1.dwg]" becomes "AutoCAD ", so the drawing name
                 ' cannot cause a match.
