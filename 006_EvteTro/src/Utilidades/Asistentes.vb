@@ -21,6 +21,7 @@ Public Class Asistentes
             ' exits.
             Dim proceso As Process = System.Diagnostics.Process.Start(ficheroejecutable + "\Asistente.exe", "$ ShowModalView" + Id + "$")
             proceso.WaitForExit()
+            proceso.Dispose()
         End If
     End Sub
 
