@@ -3,6 +3,7 @@ Option Explicit On
 Namespace Utilidades
 Public Class Iconos
     Private Declare Function SHGetFileInfo Lib "shell32.dll" (ByVal pszPath As String, ByVal dwFileAttributes As Integer, ByRef psfi As SHFILEINFO, ByVal cbFileInfo As Integer, ByVal uFlags As Integer) As IntPtr
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
 
     Private Const SHGFI_LARGEICON = &H0     '  large icon 
     Private Const SHGFI_SMALLICON = &H1
@@ -40,13 +41,17 @@ Public Class Iconos
             End If
             ' Any exception, either from the shell call or from building the icon, makes the
             ' function return Nothing.
-            ico = Icon.FromHandle(shinfo.hIcon)
+            Using icoTemp As Icon = Icon.FromHandle(shinfo.hIcon)
+                ico = CType(icoTemp.Clone(), Icon)
+            End Using
 
 
         Catch ex As Exception
             Debug.Print(ex.Message)
             Return (Nothing)
 
+        Finally
+            If shinfo.hIcon <> IntPtr.Zero Then DestroyIcon(shinfo.hIcon)
         End Try
         Return ico
 
