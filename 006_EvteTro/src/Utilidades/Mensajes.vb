@@ -85,6 +85,7 @@ Public Class Mensajes
             If Xpos = -1 Or Ypos = -1 Then
                 .StartPosition = Windows.Forms.FormStartPosition.CenterParent
             Else
+                .StartPosition = Windows.Forms.FormStartPosition.Manual
                 .Top = Ypos
                 .Left = Xpos
             End If
@@ -94,6 +95,7 @@ Public Class Mensajes
             ' Result stays Nothing on Cancel, Escape or closing the window, while OK with an empty
             ' box returns an empty string, so callers can tell the two apart.
             If DR = Windows.Forms.DialogResult.OK Then Result = InputBoxTextBox.Text
+            .Dispose()
 
         End With
         Return Result
