@@ -19,4 +19,19 @@ Public Class ArchivosTests
             IO.File.Delete(ini)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ViviendasEscribeSoldanorCtesDentroDeLaCarpetaOBRA()
+        Dim obra As String = IO.Path.Combine(IO.Path.GetTempPath(), "ArchivosTests-" & Guid.NewGuid().ToString("N"), "OBRA")
+        IO.Directory.CreateDirectory(obra)
+        Dim reg As New EvteTro.RegWin(True)
+        Try
+            reg.Creo_clave_registro("Ctes_ConstructorV\muro")
+            Call (New EvteTro.Utilidades.Viviendas).Leo_Escribo_Ini(obra, True)
+            Assert.Equal("muro", (New EvteTro.Archivos(False)).Leer_propiedades(IO.Path.Combine(obra, "SoldanorCtes.ini"), "Dir", "muro"))
+        Finally
+            reg.Borro_lista_claves("Ctes_ConstructorV", Nothing, False)
+            IO.Directory.Delete(IO.Path.GetDirectoryName(obra), True)
+        End Try
+    End Sub
 End Class

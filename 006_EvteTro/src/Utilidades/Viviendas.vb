@@ -6,7 +6,7 @@ Public Class Viviendas
         Dim ContextoV As String
 
 
-        If direct.Substring(1, direct.Length - 1) = "OBRA" Then direct = direct & "\"
+        If direct.EndsWith("OBRA") Then direct = direct & "\"
         ContextoV = direct & "SoldanorCtes.ini"
 
         Dim ini As New Archivos(False)
