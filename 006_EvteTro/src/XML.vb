@@ -9,7 +9,9 @@ Public Class XML
 
         ' Reads Pruebas.xml from the current working directory. The schema is inferred from the
         ' data, so the tables and columns depend on the file's contents.
-        Myxml.DataSet.ReadXml(New System.IO.StreamReader("Pruebas.xml"), XmlReadMode.InferSchema)
+        Using reader As New System.IO.StreamReader("Pruebas.xml")
+            Myxml.DataSet.ReadXml(reader, XmlReadMode.InferSchema)
+        End Using
 
         Dim table As DataTable
         Dim col As DataColumn
@@ -22,14 +24,14 @@ Public Class XML
             Console.WriteLine("=======================================")
             Console.WriteLine("Columns:")
             For Each col In table.Columns
-                Console.Write(vbTab, col.ColumnName.ToString())
+                Console.Write(vbTab & col.ColumnName.ToString())
             Next
             Console.WriteLine()
             Console.WriteLine("Rows: " & table.Rows.Count.ToString())
             Console.WriteLine("=======================================")
             For Each row In table.Rows
                 For Each item In row.ItemArray
-                    Console.Write(vbTab, item.ToString())
+                    Console.Write(vbTab & item.ToString())
                 Next
                 Console.WriteLine()
             Next
@@ -39,11 +41,13 @@ Public Class XML
         Return (True)
     End Function
     Function XML_Escribir()
-        Dim writer As XmlWriter = XmlWriter.Create(New System.IO.StreamWriter("Pruebas2.xml"))
+        Dim output As New System.IO.StreamWriter("Pruebas2.xml")
+        Dim writer As XmlWriter = XmlWriter.Create(output)
         ' Writes whatever the document holds at this point, normally what XML_Leer loaded, to
         ' Pruebas2.xml in the working directory.
         Myxml.WriteContentTo(writer)
         writer.Close()
+        output.Close()
         Return (True)
     End Function
 
