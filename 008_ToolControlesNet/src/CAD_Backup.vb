@@ -18,6 +18,7 @@ Public Class CAD_Backup
         Try
             Dim flm = New Form_CAD_Backup
             Dim resp = flm.ShowDialog
+            flm.Dispose()
             ' The dialog result is not used, and T is returned unless a Teigha exception
             ' occurs.
             Return New ResultBuffer(New TypedValue(LispDataType.T_atom, False))
@@ -164,12 +165,9 @@ Public Class CAD_Backup
                             If lista_FABAK_TimeFecha.Count > 0 Then
                                 lista_FABAK_TimeFecha.Sort()
                                 Dim info_file = My.Computer.FileSystem.GetFileInfo(lista_FABAK_TimeFecha(lista_FABAK_TimeFecha.Count - 1))
-                                ' Dates are compared as formatted strings, so the order is
-                                ' right only when formato_fecha sorts the same way as the
-                                ' dates. For example, if the newest dated copy was made on day
-                                ' D and Num_days is 7, a new dated copy is due once D+7
-                                ' formats lower than today.
-                                If Format(DateAdd(DateInterval.Day, CDbl(Num_days), info_file.CreationTime), formato_fecha) < Format(Date.Now, formato_fecha) Then
+                                ' If the newest dated copy was made on day D and Num_days is
+                                ' 7, a new dated copy is due once D+7 is past.
+                                If DateAdd(DateInterval.Day, CDbl(Num_days), info_file.CreationTime) < Date.Now Then
                                     conmuta_backup = True
                                 End If
                             Else
@@ -218,7 +216,7 @@ Public Class CAD_Backup
         If conmutador_BAK Is Nothing Or conmutador_BAK = LocalizedStrings.texto(1202) Or doc.CommandInProgress <> "" Or Not ed.IsQuiescent Then tiempoc += 5
         CAD_Backup_Tiempos(d_name) = tiempoc
         Dim t_backup_min As String = RegW.Leer_Valor(raizCU, LocalizedStrings.texto(1208), False, False)
-        If Not t_backup_min Is Nothing Then
+        If Not t_backup_min Is Nothing AndAlso IsNumeric(t_backup_min) Then
             Dim t_backup As Integer = CInt(t_backup_min)
             ' Only whole minutes count: 295 s gives 4 and 300 s gives 5, compared with the
             ' configured minutes.
