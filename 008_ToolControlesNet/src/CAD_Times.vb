@@ -9,9 +9,9 @@ Imports Teigha.Runtime
 
 
 Public Class CAD_Times
-    Private WithEvents RelojCAD_Times As Timer
+    Private Shared WithEvents RelojCAD_Times As Timer
     'VARIABLES SUPERVISOR LA ACTIVACIÓN A PARA CADA MOMENTO
-    Private UsuDWG As String
+    Private Shared UsuDWG As String
     Private ControlTiempos As ProteccionPlus
     ' 6. COMANDO PARA LA ACTIVAR EL CONTROL DE tiempos PERMITE ACTIVAR O DESACTIVAR EL PROCESO DE SINCRONIZACION POR MODIFICACION DE EL DWG ACTUAL
    <LispFunctionAttribute("Activar-CAD-Times")> _
@@ -57,6 +57,7 @@ Public Class CAD_Times
             Dim frmgeneral = New Form_CAD_Tiempos
             Dim ResultadoFormulario As Integer
             ResultadoFormulario = frmgeneral.ShowDialog()
+            frmgeneral.Dispose()
 
             Return New ResultBuffer(New TypedValue(5021, False))
 
@@ -67,7 +68,7 @@ Public Class CAD_Times
     End Function
 
 
-Private Sub RelojCAD_Times_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles RelojCAD_Times.Tick
+Private Shared Sub RelojCAD_Times_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles RelojCAD_Times.Tick
 
         ' Every exception is swallowed. The remaining drawings miss this tick, and the next tick
         ' tries again.
@@ -107,7 +108,8 @@ Private Sub RelojCAD_Times_Tick(ByVal sender As Object, ByVal e As EventArgs) Ha
             End If
 
                 'Con el diccionario modifico la información y preparo la actualización de la información en el DWG correspondiente.
-                Dim builder As New DatabaseSummaryInfoBuilder
+                Dim builder As New DatabaseSummaryInfoBuilder(SummaryInfo)
+                builder.CustomProperties.Clear()
             For Each cadenacom As String In CadenasModificadas.Keys
                 Dim ValorCad As String = CadenasModificadas(cadenacom)
                 Dim ACTIVO As Integer = 0
