@@ -73,9 +73,6 @@ Public Class Generales
                         End Try
                     End If
                 Next
-                trBul.Commit()
-                trBul.Dispose()
-
                 For Each box As String In Entidades.Keys
                     Dim LEntXBox As List(Of Entity) = Entidades(box)
                     If LEntXBox.Count > 1 Then
@@ -94,21 +91,20 @@ Public Class Generales
                                 elidcomp = ""
                             End Try
                             'Orden el elemento en un sortedlist osea lista ordenada segun la key
-                            Dim gordendistancia As New SortedDictionary(Of Double, Point3d)
+                            Dim gordendistancia As New SortedDictionary(Of String, Point3d)(StringComparer.Ordinal)
                             Dim pt_orden As Point3d = New Point3d(0.0, 0.0, 0.0)
                             For Each ptt As Point3d In Puntos
                                 ' Sorting by distance from the origin makes the key
                                 ' independent of the order GetStretchPoints returns. Points at
-                                ' equal distance are kept only once; for example, (3,4,0) and
-                                ' (4,3,0) both lie at 5, and only the first one seen enters
-                                ' the key.
-                                Dim dist As Double = pt_orden.DistanceTo(ptt)
+                                ' equal distance are ordered by their coordinates; for example,
+                                ' (3,4,0) and (4,3,0) both lie at 5, and both enter the key.
+                                Dim dist As String = pt_orden.DistanceTo(ptt).ToString("R") & ptt.ToString
                                 If gordendistancia.ContainsKey(dist) = False Then
                                     gordendistancia.Add(dist, ptt)
                                 End If
                             Next
                             'armo el identificador de cada elemento
-                            For Each clavedist As Double In gordendistancia.Keys
+                            For Each clavedist As String In gordendistancia.Keys
                                 ' Matching is exact on the printed text, with no tolerance.
                                 ' Coordinates that differ in any printed digit give different
                                 ' keys.
@@ -130,9 +126,12 @@ Public Class Generales
                                 Case "MText"
                                     Dim pe As MText = CType(ent, MText)
                                     elidcomp += pe.Contents
-                                Case "DBText", "MLeader"
+                                Case "DBText"
                                     Dim pe As DBText = CType(ent, DBText)
                                     elidcomp += pe.TextString
+                                Case "MLeader"
+                                    Dim pe As MLeader = CType(ent, MLeader)
+                                    If pe.ContentType = ContentType.MTextContent Then elidcomp += pe.MText.Contents
                             End Select
 
                             If elidcomp IsNot Nothing Then
@@ -166,6 +165,8 @@ Public Class Generales
                         Next
                     End If
                 Next
+                trBul.Commit()
+                trBul.Dispose()
                 If resl.ToString = Rg("Prb-2") Then
                     resl.Add(New TypedValue(LispDataType.T_atom, False))
 
