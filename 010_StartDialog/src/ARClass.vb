@@ -45,6 +45,10 @@ Public Class ARClass
                     Case 2
                         ' The meter lives in an instance field so that later calls can advance or
                         ' stop the same one.
+                        If Not meter_prueba Is Nothing Then
+                            meter_prueba.Stop()
+                            meter_prueba.Dispose()
+                        End If
                         meter_prueba = New Autodesk.AutoCAD.Runtime.ProgressMeter()
                         meter_prueba.Start(args.AsArray(0).Value)
                         meter_prueba.SetLimit(args.AsArray(1).Value)
@@ -145,12 +149,13 @@ Public Class ARClass
                         Application.DoEvents()
                     Loop While Not Dialogo.HasExited
                 End If
-                ' The process is disposed only if it has already exited. Both paths still return
-                ' T.
+                ' The process object is disposed on both paths; disposing does not end a running
+                ' process. Both paths still return T.
                 If Dialogo.HasExited Then
                     Dialogo.Dispose()
                     GoTo salida
                 End If
+                Dialogo.Dispose()
             Else
                 MsgBox(ID.msg(1, "Error#83") + rutaDialogo + ID.msg(2, "Error#160"),
                             vbCritical + vbOKOnly,
@@ -234,6 +239,9 @@ salida:
         Try
 
 
+            If Me.TRAMA Is Nothing Then
+                Return New ResultBuffer(New TypedValue(LispDataType.Nil, False))
+            End If
             Dim sset As Object = args.AsArray()(0).Value
 
             ' This reads as (sset Is Nothing) = False, so the conversion runs only when a

@@ -143,6 +143,15 @@ Public Class StartDialogTests
         End Try
     End Sub
 
+    ' Convertir_Degradado called where Sombreados has not made the panel: nil, no error.
+    <Fact>
+    Public Sub ConvertirDegradadoSinPanelDevuelveNil()
+        Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0",
+                                     "HATCH" & vbTab & "boundary=0,0;10,0;10,10;0,10" & vbTab & "pattern=ANSI31")
+        Anfitrion.Preseleccionar(doc, Anfitrion.Entidades(doc))
+        Assert.Equal(5019, Codigo((New ARClass).Convertir_Degradado(Lisp(doc.Editor.SelectImplied().Value))))
+    End Sub
+
     <Fact>
     Public Sub CRelEnviaElPuntoDesplazadoDesdeElUltimoPunto()
         Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0")
