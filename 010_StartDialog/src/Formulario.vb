@@ -93,10 +93,10 @@ Partial Public Class Formulario
 
         origen = cts_uscs.CoordinateSystem3d.Origin
 
-        ' Replaces the UCS rather than adding to it: only the old origin is kept, the rotation is
-        ' about world Z, and any earlier rotation or tilt is lost. Matrix3d.Rotation reads the
+        ' Adds to the current UCS: the rotation is about the current UCS Z axis through its origin,
+        ' and any earlier rotation or tilt is kept. Matrix3d.Rotation reads the
         ' angle as radians.
-        ed.CurrentUserCoordinateSystem = Matrix3d.Rotation(distancia, New Vector3d(0, 0, 1), origen)
+        ed.CurrentUserCoordinateSystem = Matrix3d.Rotation(distancia, cts_uscs.CoordinateSystem3d.Zaxis, origen) * cts_uscs
 
     End Sub
 
