@@ -18,12 +18,14 @@ Public Class PrecisionesZalmeTro
         opCe.AllowNone = True
         Dim cePtoIniPOligono As PromptPointResult = editor.GetPoint(opCe)
         Dim MiPtoEntradaRelativo As Point3d
-        ' Any other status, such as Cancel, leaves the point at its default origin value.
+        ' Any other status, such as Cancel, ends the command without sending anything.
         Select Case cePtoIniPOligono.Status
             Case PromptStatus.OK
                 MiPtoEntradaRelativo = cePtoIniPOligono.Value
             Case PromptStatus.None
                 MiPtoEntradaRelativo = GetSystemVariable("LASTPOINT")
+            Case Else
+                Exit Sub
         End Select
 
         Dim MisPrecisiones As New UtilidadesNET.Precisiones
@@ -35,7 +37,7 @@ Public Class PrecisionesZalmeTro
             Dim X As Double = MiPtoEntradaRelativo.X
             Dim Y As Double = MiPtoEntradaRelativo.Y
             Dim Z As Double = MiPtoEntradaRelativo.Z
-            Dim Orden As String = X.ToString & "," & Y.ToString & "," & Z.ToString & vbLf
+            Dim Orden As String = X.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Y.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Z.ToString(System.Globalization.CultureInfo.InvariantCulture) & vbLf
             ' The string is queued and runs after this transparent command returns, so the
             ' coordinates and linefeed answer the prompt that was active when CRel was invoked.
             editor.Document.SendStringToExecute(Orden, False, False, False)
@@ -62,8 +64,10 @@ Partial Public Class RepresentarDistancia2
 
     <LispFunction("ReactorPuntoON")> Public Function CmdReactorPuntoON(ByVal args As ResultBuffer)
         Try
+            buffResult = New ResultBuffer
             ' The tooltip and mouse hook are set up only when the template load did not throw.
             If LoadBlockCajetin() Then
+                If reactorOn = True Then CmdReactorPuntoOFF(Nothing)
                 buffResult.Add(New TypedValue(GET_TRUE, 1))
                 NoSalirPorTeclado = False
                 utiles = New EvteTro.Utilidades.Mouse
@@ -143,6 +147,7 @@ Partial Public Class RepresentarDistancia2
     End Function
     <LispFunction("ReactorPuntosActive")> Public Function CmdReactorPuntosActive(ByVal args As ResultBuffer)
         Try
+            buffResult = New ResultBuffer
             If reactorOn = True Then
                 buffResult.Add(New TypedValue(GET_TRUE, 1))
             Else
@@ -164,12 +169,14 @@ Partial Public Class RepresentarDistancia2
             ' pending prompt is answered, and the window is closed.
             RemoveHandler Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument.Editor.PointMonitor, AddressOf OnPointMonito
             reactorOn = False
+            utiles.UnhookMouse()
             Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument.Editor.Document.SendStringToExecute(vbLf & "Intro" & vbLf, False, False, False)
             ' The last tracked point is kept as the user's mark before the window goes away.
             PtoMarcadoUsuario = Me.ultimopto
             If Not ElFormulario Is Nothing Then
                 ElFormulario.CloseVentana()
                 ElFormulario.Dispose()
+                ElFormulario = Nothing
             End If
         End If
     End Sub

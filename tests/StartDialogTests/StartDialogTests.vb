@@ -173,6 +173,33 @@ Public Class StartDialogTests
         Assert.Equal("12,17,4" & vbLf, Anfitrion.Ordenes(doc).Last)
     End Sub
 
+    ' The point goes to the command line with "." as decimal separator, whatever the user's culture.
+    <Fact>
+    Public Sub CRelEnviaElPuntoConPuntoDecimalEnCulturaEspanola()
+        Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0")
+        Anfitrion.Variables("LASTPOINT") = New Point3d(10.5, 20.25, 0)
+        Anfitrion.AgregarRespuesta("")
+        Dim p As New PrecisionesZalmeTro
+        Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            ConVentana(Of Formulario)(
+                Sub(f)
+                    CType(f.Controls.Find("x", True)(0), EvteTro.CasillaTexto).Text = "2"
+                    CType(f.Controls.Find("y", True)(0), EvteTro.CasillaTexto).Text = "-3"
+                    CType(f.Controls.Find("z", True)(0), EvteTro.CasillaTexto).Text = "4"
+                    CType(f.Controls.Find("Barra", True)(0), StatusStrip).Items("Aceptar").PerformClick()
+                End Sub,
+                Function()
+                    p.precision_fijo()
+                    Return Nothing
+                End Function)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+        Assert.Equal("12.5,17.25,4" & vbLf, Anfitrion.Ordenes(doc).Last)
+    End Sub
+
     <Fact>
     Public Sub CRelCanceladoNoEnviaNada()
         Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0")
@@ -207,6 +234,28 @@ Public Class StartDialogTests
             Anfitrion.AgregarRespuesta("5,5,0")
             doc.Editor.GetPoint("punto")
             Assert.Equal(New Point3d(3, 4, 0), r.ultimopto)
+        Finally
+            Registry.CurrentUser.OpenSubKey("StartDialog", True).DeleteValue("ControlTooltip", False)
+            Registry.CurrentUser.DeleteSubKeyTree("ControlDistancias", False)
+        End Try
+    End Sub
+
+    ' A second ON closes the first tooltip, and each call answers one value only.
+    <Fact>
+    Public Sub ReactorPuntoONDosVecesCierraElPrimeroYDaUnSoloValor()
+        Dibujo("LAYER" & vbTab & "name=0")
+        Registry.CurrentUser.CreateSubKey("StartDialog").SetValue("ControlTooltip", "ControlDistancias")
+        Registry.CurrentUser.CreateSubKey("ControlDistancias").SetValue("PulsaTecla", "SI")
+        Dim r As New RepresentarDistancia2
+        Try
+            r.CmdReactorPuntoON(Nothing)
+            Dim primera As ToolTipAcad = r.ElFormulario
+            Dim segunda As TypedValue() = CType(r.CmdReactorPuntoON(Nothing), ResultBuffer).AsArray
+            Assert.True(primera.IsDisposed)
+            Assert.True(r.ElFormulario.Visible)
+            Assert.Equal(New Integer() {5021}, segunda.Select(Function(v) CInt(v.TypeCode)).ToArray)
+            r.CmdReactorPuntoOFF(Nothing)
+            Assert.Equal(New Integer() {5019}, CType(r.CmdReactorPuntosActive(Nothing), ResultBuffer).AsArray.Select(Function(v) CInt(v.TypeCode)).ToArray)
         Finally
             Registry.CurrentUser.OpenSubKey("StartDialog", True).DeleteValue("ControlTooltip", False)
             Registry.CurrentUser.DeleteSubKeyTree("ControlDistancias", False)
