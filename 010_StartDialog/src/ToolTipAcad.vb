@@ -64,6 +64,9 @@ Public Class ToolTipAcad
                 End If
 
                 If Not ControlAct Is Nothing Then
+                    If Not FormTooltipAcad Is Nothing Then
+                        FormTooltipAcad.Dispose()
+                    End If
                     FormTooltipAcad = New FormTooltipAcad
                     Dim ControlTooltip As System.Windows.Forms.Control
                     ControlTooltip = ControlesUtils.BuscoControlByName(ControlAct, FormTooltipAcad)
