@@ -349,6 +349,7 @@ Partial Public Class Tramas
                             If acEnt.GetType.Name = "Hatch" Then
                                 Me._currentHatch = acEnt
                                 Me.LoadHatchProperties(False)
+                                completado = False
                             Else
                                 MsgBox("Tienes que escogerme un sombreado", MsgBoxStyle.Exclamation, "¿Qué tipo de objeto has seleccionado?")
                                 completado = True
@@ -378,7 +379,7 @@ Partial Public Class Tramas
             Dim aDoc As Document = App.DocumentManager.MdiActiveDocument
             Dim aEd As Editor = aDoc.Editor
 
-            Dim acCmdStr As String = "_TyS"
+            Dim acCmdStr As String = "_TyS "
             aEd.Document.SendStringToExecute(acCmdStr, False, False, False)
 
             SetFocus(Autodesk.AutoCAD.ApplicationServices.Application.MainWindow.Handle)
