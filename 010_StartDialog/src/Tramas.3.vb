@@ -186,6 +186,7 @@ Partial Class Tramas
             ' The popup is placed relative to this panel before it is shown modally.
             dialogs.PosicionarPopup(Me, shading, EyfduFKoI8())
             shading.ShowDialog(Me)
+            shading.Dispose()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
