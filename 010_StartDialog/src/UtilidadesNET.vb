@@ -66,10 +66,9 @@ Public Class UtilidadesNET
             Dim cs_ant As Matrix3d = ed.CurrentUserCoordinateSystem
 
             'Calculamos el vector del punto insercion de la cota, donde acaba el ultimo segmento, hasta el CoorSystem
-            Dim ptOr As Point3d = cs_ant.CoordinateSystem3d.Origin
-            ' Vector from the current UCS origin to the last point; Displacement is a pure
-            ' translation, so the temporary UCS has world-aligned axes.
-            Dim v As New Vector3d(ultimoPunto.X - ptOr.X, ultimoPunto.Y - ptOr.Y, ultimoPunto.Z - ptOr.Z)
+            ' Vector from the world origin to the last point (given in the current UCS); Displacement
+            ' is a pure translation, so the temporary UCS has world-aligned axes.
+            Dim v As Vector3d = ultimoPunto.TransformBy(cs_ant).GetAsVector()
 
             Dim mtx_rp As Matrix3d = Matrix3d.Displacement(v)
             ' The user's UCS is put back below, after the dialog closes.
@@ -85,6 +84,7 @@ Public Class UtilidadesNET
             If drf = DialogResult.OK Then
                 vf = f.VectorFinal
             End If
+            f.Dispose()
 
             'devolvemos al estado que había antes
             '*****************************************************
@@ -132,6 +132,7 @@ Public Class UtilidadesNET
                         GoTo salir
                     End If
                 Next
+                Return False
 
 salir:
             Catch ex As Autodesk.AutoCAD.Runtime.Exception
@@ -154,7 +155,7 @@ salir:
 
             p3d = ln3d.GetClosestPointTo(pto, tolerancia1)
 
-            If p3d.Point = pto Then Return True
+            If p3d.Point.IsEqualTo(pto, tolerancia1) Then Return True
             Return False
         End Function
 
@@ -287,10 +288,10 @@ salida:
         Public Function ColorToString(ByVal elcolor As Color) As String
             Dim devString As String = ""
 
-            ' Only index (ACI) colours produce text, as "R,G,B"; every other colour method returns
-            ' an empty string.
+            ' Only index (ACI) and true colours produce text, as "R,G,B"; every other colour method
+            ' returns an empty string.
             Select Case elcolor.ColorMethod
-                Case ColorMethod.ByAci 'Si el color es por índice (ACI)
+                Case ColorMethod.ByAci, ColorMethod.ByColor 'Si el color es por índice (ACI)
                     devString = elcolor.ColorValue.R & "," & elcolor.ColorValue.G & "," & elcolor.ColorValue.B
             End Select
 
@@ -329,7 +330,8 @@ salida:
                     ' Get the ObjectId of the viewportTableRecord and check to see if it is 'null'.
                     Dim vtrId As ObjectId = vt.Item("*Active")
                     If Not vtrId.IsNull Then
-                        dev = t.GetObject(vtrId, OpenMode.ForRead)
+                        dev = New ViewportTableRecord
+                        dev.CopyFrom(t.GetObject(vtrId, OpenMode.ForRead))
                     End If
 
                     t.Commit()
