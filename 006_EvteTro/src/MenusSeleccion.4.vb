@@ -52,36 +52,36 @@ Partial Public Class MenusSeleccion
 
             Select Case UCase(TipoControl)
                 Case tBXH1ULReV.msg(6, "ColorBase")
-                    ControlInsertadoEnVentana = wmmFWa3b23()
+                    ControlInsertadoEnVentana = TablaColores
                     NombreDialogo = tBXH1ULReV.msg(7, "DiálogoColoresBase")
                     LaV6vfrxVh()
                     Yic6hArSj3()
                 Case tBXH1ULReV.msg(8, "Material")
-                    ControlInsertadoEnVentana = mmSvWl8v1G()
+                    ControlInsertadoEnVentana = pnMenu
                     NombreDialogo = tBXH1ULReV.msg(9, "DiálogoSeleccionMateriales")
-                    avCxRfiZUw()
+                    IniciarMenus()
                 Case tBXH1ULReV.msg(10, "ColorMaterial")
-                    ControlInsertadoEnVentana = IPsvQjFuoY()
+                    ControlInsertadoEnVentana = pnSeleccion
                     NombreDialogo = tBXH1ULReV.msg(11, "DiálogoSeleccionColoresMaterial")
-                    Iiax61Jv7Q()
+                    CargarArchivoLIN()
                 Case tBXH1ULReV.msg(12, "EstructuraMaterial")
-                    ControlInsertadoEnVentana = TsgvlT4H5S()
+                    ControlInsertadoEnVentana = pnPropiedadesBloques
                     NombreDialogo = tBXH1ULReV.msg(13, "DiálogoSeleccionEstructurasMaterial")
                     ' When opciones is passed it needs at least one element, or this indexing
                     ' fails.
                     If opciones IsNot Nothing Then NombreDialogo += jNBH2hqhp9(0)
-                    aomx2g5efM()
+                    visor_archivos()
                 Case tBXH1ULReV.msg(14, "Iluminación")
                     NombreDialogo = tBXH1ULReV.msg(15, "DiálogoIluminaciones")
-                    ControlInsertadoEnVentana = kw01mur6Fm()
-                    Oc2xPSkHXl()
+                    ControlInsertadoEnVentana = FuentesTexto
+                    listadomapa()
                 Case "Color"
                     NombreDialogo = tBXH1ULReV.msg(16, "DiálogoColores")
-                    ControlInsertadoEnVentana = w5g1om3Yw4()
+                    ControlInsertadoEnVentana = pnPropiedades
                     H8Yx52TSpi()
                 Case "Varios"
                     NombreDialogo = tBXH1ULReV.msg(17, "DiálogoVarios")
-                    ControlInsertadoEnVentana = cVm1K0Abdh()
+                    ControlInsertadoEnVentana = MenuOpciones
                     TipoVentana = BarraSuperior.tipoForm.Normal
             End Select
 
@@ -133,7 +133,7 @@ Partial Public Class MenusSeleccion
         miopciones = (New RegWin(True)).Leo_lista_valores(CStr(mPZHctDiGM), False, False, True, False)
         If Not miopciones Is Nothing Then
             For Each si As Object In miopciones
-                IKe1jBrJLo().Items.Add(si.nombre)
+                nombres_colores.Items.Add(si.nombre)
             Next
         End If
     End Sub
@@ -141,16 +141,16 @@ Partial Public Class MenusSeleccion
     Private Sub M5m6uwpqTH(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The selected name is copied into the text first, because the lookup below reads by
         ' that text.
-        IKe1jBrJLo().Text = CStr(IKe1jBrJLo().SelectedItem)
+        nombres_colores.Text = CStr(nombres_colores.SelectedItem)
         Dim Vt As String
-        Vt = (New RegWin(True)).Leer_Valor(CStr(mPZHctDiGM), IKe1jBrJLo().Text, False, False)
+        Vt = (New RegWin(True)).Leer_Valor(CStr(mPZHctDiGM), nombres_colores.Text, False, False)
 
         ' The stored value must hold at least three comma-separated parts, or the indexing
         ' below fails.
         Dim Vecrgb As Object = Vt.Split(",")
-        te31QiWuSR().Value = Vecrgb(0)
-        oSUF3YPaR6().Value = Vecrgb(1)
-        w6BFTTjiQD().Value = Vecrgb(2)
+        trackbar_rojo.Value = Vecrgb(0)
+        trackbar_verde.Value = Vecrgb(1)
+        trackbar_azul.Value = Vecrgb(2)
 
         Kdf6zPxLpW()
     End Sub
@@ -159,16 +159,16 @@ Partial Public Class MenusSeleccion
         ' With no default value the controls keep their designer state.
         If R1gH5d80lJ Is Nothing Then Exit Sub
         If CBool(R1gH5d80lJ.StartsWith("32070")) Then
-            t1NF5MVShN().TabIndex = 2
+            TablaColores3.TabIndex = 2
             Dim vecRGB As Object = R1gH5d80lJ.Substring("1").Split(",")
-            te31QiWuSR().Value = vecRGB(0)
-            oSUF3YPaR6().Value = vecRGB(1)
-            w6BFTTjiQD().Value = vecRGB(2)
+            trackbar_rojo.Value = vecRGB(0)
+            trackbar_verde.Value = vecRGB(1)
+            trackbar_azul.Value = vecRGB(2)
             Kdf6zPxLpW()
-            t1NF5MVShN().SelectedIndex = 1
+            TablaColores3.SelectedIndex = 1
         Else
-            z391AfjVi4().Text = R1gH5d80lJ
-            t1NF5MVShN().SelectedIndex = 0
+            color_seleccionado.Text = R1gH5d80lJ
+            TablaColores3.SelectedIndex = 0
         End If
     End Sub
 
@@ -180,11 +180,11 @@ Partial Public Class MenusSeleccion
             Dim rWin As New RegWin(True)
             ' Only on the tab with this name is a value saved, and only under a name not
             ' already in the list, so existing entries are never overwritten.
-            If t1NF5MVShN().SelectedTab.Name.ToUpper = "32096" Then
-                If Not IKe1jBrJLo().Items.Contains(IKe1jBrJLo().Text) Then
+            If TablaColores3.SelectedTab.Name.ToUpper = "32096" Then
+                If Not nombres_colores.Items.Contains(nombres_colores.Text) Then
                     ' Refreshes the text from the three values before it is written.
                     Kdf6zPxLpW()
-                    rWin.Escribir_Valor(CStr(mPZHctDiGM), IKe1jBrJLo().Text, z391AfjVi4().Text, False, False, True)
+                    rWin.Escribir_Valor(CStr(mPZHctDiGM), nombres_colores.Text, color_seleccionado.Text, False, False, True)
                 End If
             End If
         End If
@@ -194,15 +194,15 @@ Partial Public Class MenusSeleccion
 
     Private Sub Bel6dcPs8d(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
-        TeY6pEMd5R(e, 24, 10, {sv8FVH4Orr().Width / 24, sv8FVH4Orr().Height / 10})
+        TeY6pEMd5R(e, 24, 10, {Colores.Width / 24, Colores.Height / 10})
     End Sub
     Private Sub GTm64VbMFe(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        TeY6pEMd5R(e, 9, 1, {BxLFgG3orJ().Width / 9, BxLFgG3orJ().Height})
+        TeY6pEMd5R(e, 9, 1, {ColoresNormales.Width / 9, ColoresNormales.Height})
 
     End Sub
 
     Private Sub HOl6wR0uYB(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        TeY6pEMd5R(e, 6, 1, {OKlFPLBSq8().Width / 6, OKlFPLBSq8().Height})
+        TeY6pEMd5R(e, 6, 1, {ColoresGrises.Width / 6, ColoresGrises.Height})
     End Sub
 
 
@@ -252,7 +252,7 @@ Partial Public Class MenusSeleccion
                             ' into 0.
                             at = at + t
                             retorno = CStr(at)
-                            z391AfjVi4().Text = CStr(at)
+                            color_seleccionado.Text = CStr(at)
                             Valoritem = True
                         End If
                     End If
@@ -266,19 +266,19 @@ Partial Public Class MenusSeleccion
         ' Dispatches on the type name of the sender's Tag; the sender must expose HexV.
         Select Case TypeName(sender.Tag)
             Case "32222"
-                qvr1IXYm18().Text = sender.HexV
+                lbl_rojo.Text = sender.HexV
             Case "32266"
-                DlA1Ld9hid().Text = sender.HexV
+                lbl_verde.Text = sender.HexV
             Case "32312"
-                C1p1pWxNYB().Text = sender.HexV
+                lbl_azul.Text = sender.HexV
         End Select
         Kdf6zPxLpW()
     End Sub
     Private Sub HxT6Z0o3lh(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        z391AfjVi4().Text = "32356"
+        color_seleccionado.Text = "32356"
     End Sub
     Private Sub NM66ymlmWo(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        z391AfjVi4().Text = "32366"
+        color_seleccionado.Text = "32366"
     End Sub
 
     ''' <summary>
@@ -287,20 +287,20 @@ Partial Public Class MenusSeleccion
     ''' </summary>
     Private Sub Kdf6zPxLpW()
         Dim zc, zb, za As Integer
-        za = Val(te31QiWuSR().Value)
-        zb = Val(oSUF3YPaR6().Value)
-        zc = Val(w6BFTTjiQD().Value)
-        qvr1IXYm18().Text = te31QiWuSR().Value
-        DlA1Ld9hid().Text = oSUF3YPaR6().Value
-        C1p1pWxNYB().Text = w6BFTTjiQD().Value
-        jFw1C6E7aq().BackColor = Color.FromArgb(za, zb, zc)
-        z391AfjVi4().Text = za & "32372" & zb & "32378" & zc
+        za = Val(trackbar_rojo.Value)
+        zb = Val(trackbar_verde.Value)
+        zc = Val(trackbar_azul.Value)
+        lbl_rojo.Text = trackbar_rojo.Value
+        lbl_verde.Text = trackbar_verde.Value
+        lbl_azul.Text = trackbar_azul.Value
+        visor_color.BackColor = Color.FromArgb(za, zb, zc)
+        color_seleccionado.Text = za & "32372" & zb & "32378" & zc
     End Sub
 #End Region
 
     Private Sub H8Yx52TSpi()
         Dim wclista As Propiedades
-        wclista = HHP13PuYC9()
+        wclista = Nombres
 
         ' Layout stays suspended until the ResumeLayout call after the rows are added.
         wclista.SuspendLayout()
@@ -321,98 +321,14 @@ Partial Public Class MenusSeleccion
         cl = Rw.Leo_lista_valores(CStr(V0THP5KJhP), False, False, False, True)
         If Not cl Is Nothing Then
             For Each sId As String In cl
-                de9xc0mRL0(sId)
+                AgregarServidor(sId)
             Next
         End If
 
-        HHP13PuYC9().ResumeLayout()
+        Nombres.ResumeLayout()
 
     End Sub
 
-#End Region
-
-#Region "Controles de cada tipo"
-    ' Under these names the code reaches the colour table's controls, the panel each TipoControl
-    ' puts into the window and the loader that fills it. The panels and the colour table are
-    ' declared, but nothing in the files creates them.
-    Private Function IKe1jBrJLo() As ComboBox
-        Return nombres_colores
-    End Function
-    Private Function te31QiWuSR() As TrackBar
-        Return trackbar_rojo
-    End Function
-    Private Function oSUF3YPaR6() As TrackBar
-        Return trackbar_verde
-    End Function
-    Private Function w6BFTTjiQD() As TrackBar
-        Return trackbar_azul
-    End Function
-    Private Function t1NF5MVShN() As TabControl
-        Return TablaColores3
-    End Function
-    Private Function z391AfjVi4() As EvteTro.CasillaTexto
-        Return color_seleccionado
-    End Function
-    Private Function sv8FVH4Orr() As PictureBox
-        Return Colores
-    End Function
-    Private Function BxLFgG3orJ() As PictureBox
-        Return ColoresNormales
-    End Function
-    Private Function OKlFPLBSq8() As PictureBox
-        Return ColoresGrises
-    End Function
-    Private Function qvr1IXYm18() As Label
-        Return lbl_rojo
-    End Function
-    Private Function DlA1Ld9hid() As Label
-        Return lbl_verde
-    End Function
-    Private Function C1p1pWxNYB() As Label
-        Return lbl_azul
-    End Function
-    Private Function jFw1C6E7aq() As PictureBox
-        Return visor_color
-    End Function
-    Private Function HHP13PuYC9() As Propiedades
-        Return Nombres
-    End Function
-    Private Function wmmFWa3b23() As Panel
-        Return TablaColores
-    End Function
-    Private Function mmSvWl8v1G() As Panel
-        Return pnMenu
-    End Function
-    Private Function IPsvQjFuoY() As Panel
-        Return pnSeleccion
-    End Function
-    Private Function TsgvlT4H5S() As Panel
-        Return pnPropiedadesBloques
-    End Function
-    Private Function kw01mur6Fm() As Panel
-        Return FuentesTexto
-    End Function
-    Private Function w5g1om3Yw4() As Panel
-        Return pnPropiedades
-    End Function
-    Private Function cVm1K0Abdh() As Panel
-        Return MenuOpciones
-    End Function
-    Private Sub avCxRfiZUw()
-        IniciarMenus()
-    End Sub
-    Private Sub Iiax61Jv7Q()
-        CargarArchivoLIN()
-    End Sub
-    Private Sub aomx2g5efM()
-        visor_archivos()
-    End Sub
-    Private Sub Oc2xPSkHXl()
-        listadomapa()
-    End Sub
-    Private Sub de9xc0mRL0(ByVal sId As String)
-        AgregarServidor(sId)
-    End Sub
 #End Region
 
 End Class
