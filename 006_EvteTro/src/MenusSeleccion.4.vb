@@ -1,22 +1,22 @@
 Partial Public Class MenusSeleccion
     Inherits System.Windows.Forms.UserControl
 
-    Dim R1gH5d80lJ As Object = Nothing
+    Dim _valor As Object = Nothing
 
-    Private mPZHctDiGM As Object = "31054"
-    Private NF3HnEOKK6 As Object = "31130"
-    Private V0THP5KJhP As Object = "31178"
+    Private _rutaColores As Object = "31054"
+    Private _rutaMenus As Object = "31130"
+    Private _rutaServidores As Object = "31178"
     Private rllHicBDc8 As Object = "31222"
-    Private Ar4HI6CpxV As Object = "31298"
+    Private _rutaFuentes As Object = "31298"
 
     Private Ek6HxZ8l7l As ListViewItem = Nothing
     Private kqLHWGsbqX As String = ""
 
-    Private eljHH39oh4 As String
-    Private jNBH2hqhp9() As String
-    Private W9cHAuSnUp As Form
+    Private _tipoControl As String
+    Private _opciones() As String
+    Private _formPadre As Form
 
-    Private tBXH1ULReV As New Idiomas
+    Private IdiomaMenus As New Idiomas
 
     Public Sub New(ByVal formPadre As Form, Optional ByVal TipoControl As String = Nothing, Optional ByVal valorDefecto As Object = Nothing, Optional ByVal opciones() As String = Nothing)
 
@@ -24,13 +24,13 @@ Partial Public Class MenusSeleccion
         InitializeComponent()
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
-        tBXH1ULReV.FuerzoClaveIdioma("31392", Nothing)
+        IdiomaMenus.FuerzoClaveIdioma("31392", Nothing)
         Me.Cursor = Cursors.WaitCursor
-        eljHH39oh4 = TipoControl
-        jNBH2hqhp9 = opciones
-        W9cHAuSnUp = formPadre
+        _tipoControl = TipoControl
+        _opciones = opciones
+        _formPadre = formPadre
 
-        R1gH5d80lJ = valorDefecto
+        _valor = valorDefecto
 
         Dim TipoVentana As BarraSuperior.tipoForm
         Dim NombreDialogo As String
@@ -51,36 +51,36 @@ Partial Public Class MenusSeleccion
             Dim Altopestas, AnchoLateral As Single
 
             Select Case UCase(TipoControl)
-                Case tBXH1ULReV.msg(6, "ColorBase")
+                Case IdiomaMenus.msg(6, "ColorBase")
                     ControlInsertadoEnVentana = TablaColores
-                    NombreDialogo = tBXH1ULReV.msg(7, "DiálogoColoresBase")
+                    NombreDialogo = IdiomaMenus.msg(7, "DiálogoColoresBase")
                     LaV6vfrxVh()
                     Yic6hArSj3()
-                Case tBXH1ULReV.msg(8, "Material")
+                Case IdiomaMenus.msg(8, "Material")
                     ControlInsertadoEnVentana = pnMenu
-                    NombreDialogo = tBXH1ULReV.msg(9, "DiálogoSeleccionMateriales")
+                    NombreDialogo = IdiomaMenus.msg(9, "DiálogoSeleccionMateriales")
                     IniciarMenus()
-                Case tBXH1ULReV.msg(10, "ColorMaterial")
+                Case IdiomaMenus.msg(10, "ColorMaterial")
                     ControlInsertadoEnVentana = pnSeleccion
-                    NombreDialogo = tBXH1ULReV.msg(11, "DiálogoSeleccionColoresMaterial")
+                    NombreDialogo = IdiomaMenus.msg(11, "DiálogoSeleccionColoresMaterial")
                     CargarArchivoLIN()
-                Case tBXH1ULReV.msg(12, "EstructuraMaterial")
+                Case IdiomaMenus.msg(12, "EstructuraMaterial")
                     ControlInsertadoEnVentana = pnPropiedadesBloques
-                    NombreDialogo = tBXH1ULReV.msg(13, "DiálogoSeleccionEstructurasMaterial")
+                    NombreDialogo = IdiomaMenus.msg(13, "DiálogoSeleccionEstructurasMaterial")
                     ' When opciones is passed it needs at least one element, or this indexing
                     ' fails.
-                    If opciones IsNot Nothing Then NombreDialogo += jNBH2hqhp9(0)
+                    If opciones IsNot Nothing Then NombreDialogo += _opciones(0)
                     visor_archivos()
-                Case tBXH1ULReV.msg(14, "Iluminación")
-                    NombreDialogo = tBXH1ULReV.msg(15, "DiálogoIluminaciones")
+                Case IdiomaMenus.msg(14, "Iluminación")
+                    NombreDialogo = IdiomaMenus.msg(15, "DiálogoIluminaciones")
                     ControlInsertadoEnVentana = FuentesTexto
                     listadomapa()
                 Case "Color"
-                    NombreDialogo = tBXH1ULReV.msg(16, "DiálogoColores")
+                    NombreDialogo = IdiomaMenus.msg(16, "DiálogoColores")
                     ControlInsertadoEnVentana = pnPropiedades
                     H8Yx52TSpi()
                 Case "Varios"
-                    NombreDialogo = tBXH1ULReV.msg(17, "DiálogoVarios")
+                    NombreDialogo = IdiomaMenus.msg(17, "DiálogoVarios")
                     ControlInsertadoEnVentana = MenuOpciones
                     TipoVentana = BarraSuperior.tipoForm.Normal
             End Select
@@ -130,7 +130,7 @@ Partial Public Class MenusSeleccion
     Private Sub LaV6vfrxVh()
         Dim miopciones As Object
         ' Each returned item must expose a nombre member, since it is read late-bound.
-        miopciones = (New RegWin(True)).Leo_lista_valores(CStr(mPZHctDiGM), False, False, True, False)
+        miopciones = (New RegWin(True)).Leo_lista_valores(CStr(_rutaColores), False, False, True, False)
         If Not miopciones Is Nothing Then
             For Each si As Object In miopciones
                 nombres_colores.Items.Add(si.nombre)
@@ -143,7 +143,7 @@ Partial Public Class MenusSeleccion
         ' that text.
         nombres_colores.Text = CStr(nombres_colores.SelectedItem)
         Dim Vt As String
-        Vt = (New RegWin(True)).Leer_Valor(CStr(mPZHctDiGM), nombres_colores.Text, False, False)
+        Vt = (New RegWin(True)).Leer_Valor(CStr(_rutaColores), nombres_colores.Text, False, False)
 
         ' The stored value must hold at least three comma-separated parts, or the indexing
         ' below fails.
@@ -157,17 +157,17 @@ Partial Public Class MenusSeleccion
 
     Private Sub Yic6hArSj3()
         ' With no default value the controls keep their designer state.
-        If R1gH5d80lJ Is Nothing Then Exit Sub
-        If CBool(R1gH5d80lJ.StartsWith("32070")) Then
+        If _valor Is Nothing Then Exit Sub
+        If CBool(_valor.StartsWith("32070")) Then
             TablaColores3.TabIndex = 2
-            Dim vecRGB As Object = R1gH5d80lJ.Substring("1").Split(",")
+            Dim vecRGB As Object = _valor.Substring("1").Split(",")
             trackbar_rojo.Value = vecRGB(0)
             trackbar_verde.Value = vecRGB(1)
             trackbar_azul.Value = vecRGB(2)
             Kdf6zPxLpW()
             TablaColores3.SelectedIndex = 1
         Else
-            color_seleccionado.Text = R1gH5d80lJ
+            color_seleccionado.Text = _valor
             TablaColores3.SelectedIndex = 0
         End If
     End Sub
@@ -176,7 +176,7 @@ Partial Public Class MenusSeleccion
     Private Sub syk6g8XV0H(ByVal e As BarraSuperior.BotonMarcado)
         If e = BarraSuperior.BotonMarcado.Ok Then
             ' DialogResult is set only for Ok; other buttons close the window without it.
-            W9cHAuSnUp.DialogResult = Windows.Forms.DialogResult.OK
+            _formPadre.DialogResult = Windows.Forms.DialogResult.OK
             Dim rWin As New RegWin(True)
             ' Only on the tab with this name is a value saved, and only under a name not
             ' already in the list, so existing entries are never overwritten.
@@ -184,7 +184,7 @@ Partial Public Class MenusSeleccion
                 If Not nombres_colores.Items.Contains(nombres_colores.Text) Then
                     ' Refreshes the text from the three values before it is written.
                     Kdf6zPxLpW()
-                    rWin.Escribir_Valor(CStr(mPZHctDiGM), nombres_colores.Text, color_seleccionado.Text, False, False, True)
+                    rWin.Escribir_Valor(CStr(_rutaColores), nombres_colores.Text, color_seleccionado.Text, False, False, True)
                 End If
             End If
         End If
@@ -307,18 +307,18 @@ Partial Public Class MenusSeleccion
         wclista.CheckBoxes = False
         ' A zero-width first column keeps that column out of sight.
         wclista.Columns.Add("", 0, HorizontalAlignment.Center)
-        wclista.Columns.Add(tBXH1ULReV.msg(1, "Número"), 30, HorizontalAlignment.Left)
-        wclista.Columns.Add(tBXH1ULReV.msg(2, "Nombre"), 200, HorizontalAlignment.Left)
-        wclista.Columns.Add(tBXH1ULReV.msg(3, "Tipo de piel"), 100, HorizontalAlignment.Left)
-        wclista.Columns.Add(tBXH1ULReV.msg(4, "Fichero .tga"), 100, HorizontalAlignment.Left)
-        wclista.Columns.Add(tBXH1ULReV.msg(5, "Embalse asociado"), 200, HorizontalAlignment.Left)
+        wclista.Columns.Add(IdiomaMenus.msg(1, "Número"), 30, HorizontalAlignment.Left)
+        wclista.Columns.Add(IdiomaMenus.msg(2, "Nombre"), 200, HorizontalAlignment.Left)
+        wclista.Columns.Add(IdiomaMenus.msg(3, "Tipo de piel"), 100, HorizontalAlignment.Left)
+        wclista.Columns.Add(IdiomaMenus.msg(4, "Fichero .tga"), 100, HorizontalAlignment.Left)
+        wclista.Columns.Add(IdiomaMenus.msg(5, "Embalse asociado"), 200, HorizontalAlignment.Left)
         ' Only the local reference is cleared; the list itself stays in the control.
         wclista = Nothing
 
 
         Dim Rw As New RegWin(True)
         Dim cl As Object
-        cl = Rw.Leo_lista_valores(CStr(V0THP5KJhP), False, False, False, True)
+        cl = Rw.Leo_lista_valores(CStr(_rutaServidores), False, False, False, True)
         If Not cl Is Nothing Then
             For Each sId As String In cl
                 AgregarServidor(sId)

@@ -10,7 +10,7 @@ Partial Public Class MenusSeleccion
         Dim Ruta As String
         Dim ArkReg As New RegWin(True)
         ' A name containing "\" produces a deeper registry path rather than a single key.
-        Ruta = V0THP5KJhP & "\" & Nombre
+        Ruta = _rutaServidores & "\" & Nombre
 
         'Se añade los items
         Valor = ArkReg.Leer_Valor(Ruta, "", False, Nothing)
@@ -44,11 +44,11 @@ Partial Public Class MenusSeleccion
         Dim Valor As String
         Dim dlg As New EvteTro.Utilidades.Dialogos
         'Implementado la petición de nuevo nombre usando un formulario 
-        Valor = dlg.NuevoNombre(tBXH1ULReV.msg(6, "Servidor SQL"), _
-                             tBXH1ULReV.msg(7, "Introduzca un nombre para el nuevo Servidor SQL"), _
-                             tBXH1ULReV.msg(8, "Puede crear una referencia a cualquier Servidor SQL (Remoto o local), " & _
+        Valor = dlg.NuevoNombre(IdiomaMenus.msg(6, "Servidor SQL"), _
+                             IdiomaMenus.msg(7, "Introduzca un nombre para el nuevo Servidor SQL"), _
+                             IdiomaMenus.msg(8, "Puede crear una referencia a cualquier Servidor SQL (Remoto o local), " & _
                              "para utilizarlo cuando utilice las diferentes opciones de Conexión con Servidores SQL"), _
-                             V0THP5KJhP, True, False)
+                             _rutaServidores, True, False)
         ' Nothing means the dialog returned no name, so nothing is added.
         If Valor IsNot Nothing Then
             AgregarServidor(Valor)
@@ -66,15 +66,15 @@ Partial Public Class MenusSeleccion
             .CheckBoxes = True
             .EliminarRegistro = True
             .CrearRegistro = True
-            .Columns.Add(tBXH1ULReV.msg(9, "Activo"), 30, HorizontalAlignment.Left)
-            .Columns.Add(tBXH1ULReV.msg(10, "Orden"), 30, HorizontalAlignment.Center)
-            .Columns.Add(tBXH1ULReV.msg(11, "Tipo"), 200, HorizontalAlignment.Left)
-            .Columns.Add(tBXH1ULReV.msg(12, "Titulo"), 180, HorizontalAlignment.Left)
-            .Columns.Add(tBXH1ULReV.msg(13, "Valor"), 180, HorizontalAlignment.Left)
+            .Columns.Add(IdiomaMenus.msg(9, "Activo"), 30, HorizontalAlignment.Left)
+            .Columns.Add(IdiomaMenus.msg(10, "Orden"), 30, HorizontalAlignment.Center)
+            .Columns.Add(IdiomaMenus.msg(11, "Tipo"), 200, HorizontalAlignment.Left)
+            .Columns.Add(IdiomaMenus.msg(12, "Titulo"), 180, HorizontalAlignment.Left)
+            .Columns.Add(IdiomaMenus.msg(13, "Valor"), 180, HorizontalAlignment.Left)
         End With
 
         Registro = New RegWin(True)
-        Lista = Registro.Leo_lista_valores(NF3HnEOKK6, False, Nothing, False, True)
+        Lista = Registro.Leo_lista_valores(_rutaMenus, False, Nothing, False, True)
         ' With no stored list the control keeps its columns and shows no rows.
         If Lista IsNot Nothing Then
             For Each Nombre In Lista
@@ -90,7 +90,7 @@ Partial Public Class MenusSeleccion
         Dim Elemento As Propiedades.CadaItem
         Dim Ruta As String
         Dim ArkReg As New RegWin(True)
-        Ruta = NF3HnEOKK6 & "\" & Nombre
+        Ruta = _rutaMenus & "\" & Nombre
 
         'Se añade los items
         Valor = ArkReg.Leer_Valor(Ruta, "", False, Nothing)
@@ -133,10 +133,10 @@ Partial Public Class MenusSeleccion
         Dim Valor As String
         Dim dlg As New EvteTro.Utilidades.Dialogos
         'Implementado la petición de nuevo nombre usando un formulario 
-        Valor = dlg.NuevoNombre(tBXH1ULReV.msg(14, "Titulo"), _
-                             tBXH1ULReV.msg(15, "Introduzca un nombre para el menú"), _
-                             tBXH1ULReV.msg(16, "Este nombre se utilizara para identificar el menú como barra superior"), _
-                             NF3HnEOKK6, True, False)
+        Valor = dlg.NuevoNombre(IdiomaMenus.msg(14, "Titulo"), _
+                             IdiomaMenus.msg(15, "Introduzca un nombre para el menú"), _
+                             IdiomaMenus.msg(16, "Este nombre se utilizara para identificar el menú como barra superior"), _
+                             _rutaMenus, True, False)
         If Valor IsNot Nothing Then
             AgregarMenu(Valor)
         End If
@@ -146,18 +146,18 @@ Partial Public Class MenusSeleccion
         Dim ListaVisual As ListView = Nothing
         Dim ModuloActivo As String = ""
         ' Any value other than "Servidores" falls through to the menu list.
-        Select Case eljHH39oh4
+        Select Case _tipoControl
             Case "Servidores"
                 ListaVisual = Nombres
-                ModuloActivo = V0THP5KJhP
+                ModuloActivo = _rutaServidores
             Case Else
                 ListaVisual = CheckCasillas
-                ModuloActivo = NF3HnEOKK6
+                ModuloActivo = _rutaMenus
         End Select
         If Boton = BarraSuperior.BotonMarcado.Ok Then
             ' DialogResult is set to OK before any write, so it stays OK even if a later write
             ' throws.
-            W9cHAuSnUp.DialogResult = System.Windows.Forms.DialogResult.OK
+            _formPadre.DialogResult = System.Windows.Forms.DialogResult.OK
             Dim ArkReg As New RegWin(True)
             ' Every subkey under ModuloActivo is deleted before the list is written back, so the
             ' list becomes the only source. An entry removed from the list is gone from the
@@ -167,7 +167,7 @@ Partial Public Class MenusSeleccion
             Dim Nombre As String
             For Each i In ListaVisual.Items
                 With ArkReg
-                    Select Case eljHH39oh4
+                    Select Case _tipoControl
                         Case "Servidores"
                             Nombre = i.Text
                             ArkReg.Creo_clave_registro(ModuloActivo & "\" & Nombre, True, False)
@@ -217,7 +217,7 @@ Partial Public Class MenusSeleccion
 
     Private Sub PulsadoBarraSuperior(ByVal Boton As BarraSuperior.BotonMarcado)
         If Boton = BarraSuperior.BotonMarcado.Ok Then
-            W9cHAuSnUp.DialogResult = System.Windows.Forms.DialogResult.OK
+            _formPadre.DialogResult = System.Windows.Forms.DialogResult.OK
         End If
         ' The window is closed for every button, but DialogResult is set only for Ok.
         _BarraSuperior.CerrarVentana(Boton, False, "")

@@ -96,7 +96,7 @@ Partial Public Class MenusSeleccion
                 End With
                 ' The tooltip is the column number followed directly by the row label, with no
                 ' space between them, as in "2" followed by the label.
-                R1gH5d80lJ = CStr(numerodivwidth) + semana(numerodivheigth - 1)
+                _valor = CStr(numerodivwidth) + semana(numerodivheigth - 1)
 
 
             Case "Months"
@@ -104,26 +104,26 @@ Partial Public Class MenusSeleccion
                 ' Row 7 gives "Year 0".
                 Select Case numerodivheigth
                     Case 1, 2, 3
-                        R1gH5d80lJ = "Quarter " + CStr(numerodivheigth)
+                        _valor = "Quarter " + CStr(numerodivheigth)
                     Case 4, 5, 6
-                        R1gH5d80lJ = "Quarter " + CStr(numerodivheigth - 3)
+                        _valor = "Quarter " + CStr(numerodivheigth - 3)
                     Case Is > 6
-                        R1gH5d80lJ = "Year " + CStr(numerodivheigth - 7)
+                        _valor = "Year " + CStr(numerodivheigth - 7)
                     Case Else
                 End Select
             Case "Years"
                 Select Case numerodivheigth
                     Case Is < 5
-                        R1gH5d80lJ = "Year " + CStr(numerodivheigth)
+                        _valor = "Year " + CStr(numerodivheigth)
                     Case 5
-                        R1gH5d80lJ = "Today"
+                        _valor = "Today"
                     Case 6
-                        R1gH5d80lJ = "This Year"
+                        _valor = "This Year"
                     Case 7
-                        R1gH5d80lJ = "Last Year"
+                        _valor = "Last Year"
                     Case 8, 9, 10
                         ' Rows 8, 9 and 10 give "Interval 0", "Interval 1" and "Interval 2".
-                        R1gH5d80lJ = "Interval " + CStr(numerodivheigth - 8)
+                        _valor = "Interval " + CStr(numerodivheigth - 8)
 
                     Case Else
 
@@ -131,30 +131,30 @@ Partial Public Class MenusSeleccion
             Case "Minutes"
                 Select Case numerodivheigth
                     Case 1, 2, 3, 4
-                        R1gH5d80lJ = "Minutes " + CStr(numerodivheigth - 1)
+                        _valor = "Minutes " + CStr(numerodivheigth - 1)
                     ' This case is only reached for rows 5 to 8, which map to "Minutes 0" to
                     ' "Minutes 3", the same texts as rows 1 to 4.
                     Case Is < 9
-                        R1gH5d80lJ = "Minutes " + CStr(numerodivheigth - 5)
+                        _valor = "Minutes " + CStr(numerodivheigth - 5)
                     Case Else
 
                 End Select
             Case "Hours"
                 Select Case numerodivheigth
                     Case 1
-                        R1gH5d80lJ = "Today"
+                        _valor = "Today"
                     Case 2
-                        R1gH5d80lJ = "Yesterday"
+                        _valor = "Yesterday"
                     Case 3
-                        R1gH5d80lJ = "This Week"
+                        _valor = "This Week"
                     Case Else
                 End Select
             Case Else
         End Select
 
-        ' Rows that no case matches leave R1gH5d80lJ unchanged, so the label keeps the previous
+        ' Rows that no case matches leave _valor unchanged, so the label keeps the previous
         ' cell's text. listadomapa also reads this field as the font to preselect.
-        Me.Lbltooltip.Text = CStr(R1gH5d80lJ)
+        Me.Lbltooltip.Text = CStr(_valor)
 
     End Sub
 
@@ -195,14 +195,14 @@ Partial Public Class MenusSeleccion
             ' Element 0 selects the mode and element 1 holds a path or client name.
             ' "Visor_Archivos_Registro" also reads element 2, so it needs at least three elements.
             ' An unknown mode changes nothing and only refreshes the list.
-            Select Case jNBH2hqhp9(0)
+            Select Case _opciones(0)
                 Case "Registro"
-                    Dim CLIENTE As String = jNBH2hqhp9(1)
+                    Dim CLIENTE As String = _opciones(1)
                     ._ARK_Path = obtenerpath & "\Registros\" & CLIENTE & "\Scripts"
                     ._ARK_Filtro = "*.vbs, *.iec"
                     strReg = "Visor_Archivos\Registro"
                 Case "Registro_SAPScrips"
-                    Dim TIPOFICHERO As String = jNBH2hqhp9(1)
+                    Dim TIPOFICHERO As String = _opciones(1)
                     ._ARK_Path = obtenerpath & "\Proyectos_KE30"
                     ._ARK_Filtro = "*.vbs, *.iec"
                     strReg = "Visor_Archivos\Registro_SAPScrips"
@@ -239,7 +239,7 @@ Partial Public Class MenusSeleccion
                     strReg = "Visor_Archivos"
                 Case "Visor_Archivos_Registro"
                     ._ARK_AddExtension = "Solo directorios"
-                    ._ARK_Path = jNBH2hqhp9(1)
+                    ._ARK_Path = _opciones(1)
                     ._ARK_Filtro = "*.csv"
                     ._ARK_ShowMenuTamaños = True
                     ' strReg stays Nothing in this mode, so this key is not replaced below.
@@ -248,18 +248,18 @@ Partial Public Class MenusSeleccion
 
                     With vn_Arbol
                         ._ARK_Origen = EvteTro.ArbolVista.ArbolVista.Origen.Archivos
-                        ._ARK_Path = jNBH2hqhp9(1)
+                        ._ARK_Path = _opciones(1)
                         ._ARK_Valor = Registro
-                        ._ARK_Titulo = jNBH2hqhp9(2)
+                        ._ARK_Titulo = _opciones(2)
                         .Refresh()
                     End With
                     Me.SplitContainer1.Panel1Collapsed = False
                 Case "Archivos registro"
-                    ._ARK_Path = jNBH2hqhp9(1)
+                    ._ARK_Path = _opciones(1)
                     ._ARK_Filtro = "*.csv"
                     strReg = "Archivos registro"
                 Case "Archivos visita tecnica"
-                    ._ARK_Path = jNBH2hqhp9(1)
+                    ._ARK_Path = _opciones(1)
                     ._ARK_Filtro = "*.csv"
                     strReg = "Archivos visita tecnica"
             End Select
@@ -279,7 +279,7 @@ Partial Public Class MenusSeleccion
         With vn_Lista
             ' Only two modes react to a node selection. In every other mode the list is left as it
             ' is.
-            If jNBH2hqhp9(0) = "Visor_Archivos_Registro" Then
+            If _opciones(0) = "Visor_Archivos_Registro" Then
                 Dim Directorio As String
                 Directorio = vn_arch.Leer_Valor("HKEY_CURRENT_USER\Software\Autoconfig\", "Instalacion", False, False)
                 ._ARK_AddPath = Directorio + "\"
@@ -288,7 +288,7 @@ Partial Public Class MenusSeleccion
                 .Refresh()
 
             Else
-                If jNBH2hqhp9(0) = "Registro_VariablesEntorno" Then
+                If _opciones(0) = "Registro_VariablesEntorno" Then
 
                     Dim path As String = treeviewnode.Name
 
@@ -316,9 +316,9 @@ Partial Public Class MenusSeleccion
             opcionesMenuSeleccionadas = vn_Lista.SelectedItems
         End If
         Me._BarraSuperior.CerrarVentana(e, False, "")
-        ' W9cHAuSnUp must be assigned before any button is pressed, because every button closes
+        ' _formPadre must be assigned before any button is pressed, because every button closes
         ' it.
-        W9cHAuSnUp.Close()
+        _formPadre.Close()
     End Sub
     Private Sub vn_lista_DobleClick(ByVal sender As Object, ByVal item As System.Windows.Forms.ListViewItem)
         Ok_ClickBoton(BarraSuperior.BotonMarcado.Ok)
@@ -327,7 +327,7 @@ Partial Public Class MenusSeleccion
 #Region "Propiedades Lista de Archivos"
     Private Sub Lista_ClickBoton(ByVal e As BarraSuperior.BotonMarcado)
         ' DialogResult is set before Ok_ClickBoton closes the form, so the caller sees OK.
-        If e = BarraSuperior.BotonMarcado.Ok Then W9cHAuSnUp.DialogResult = System.Windows.Forms.DialogResult.OK
+        If e = BarraSuperior.BotonMarcado.Ok Then _formPadre.DialogResult = System.Windows.Forms.DialogResult.OK
         Ok_ClickBoton(e)
     End Sub
 #End Region
@@ -342,7 +342,7 @@ Partial Public Class MenusSeleccion
         vm_Regwin = New RegWin(True)
         ' Registry entries are added first, so they appear above the installed families. Duplicate
         ' names are not removed.
-        Dim Fonts As Object = vm_Regwin.Leo_lista_valores(Ar4HI6CpxV, False, False, True, False)
+        Dim Fonts As Object = vm_Regwin.Leo_lista_valores(_rutaFuentes, False, False, True, False)
         Dim valores As Object
 
         If Fonts IsNot Nothing Then
@@ -361,8 +361,8 @@ Partial Public Class MenusSeleccion
         For Each familia In oFont.Families
             Comstr.Items.Add(familia.Name)
         Next
-        txtstr.Text = CType(R1gH5d80lJ, String)
-        Comstr.SelectedItem = R1gH5d80lJ
+        txtstr.Text = CType(_valor, String)
+        Comstr.SelectedItem = _valor
         ' Always returns True.
         Return True
 
@@ -390,7 +390,7 @@ Partial Public Class MenusSeleccion
                 Path_Defecto = vn_registro.Leer_Valor("Software\Gestion\Logon-Logout", "Image", False, False)
 
                 ' The lookup uses the item with its original casing, not the uppercased copy.
-                path_bmp = vn_registro.Leer_Valor(Ar4HI6CpxV, CType(Comstr.SelectedItem, String), False, False)
+                path_bmp = vn_registro.Leer_Valor(_rutaFuentes, CType(Comstr.SelectedItem, String), False, False)
 
                 If Path_Defecto IsNot Nothing And path_bmp IsNot Nothing Then
                     path_bmp = Path_Defecto & "\" & path_bmp
@@ -428,10 +428,10 @@ Partial Public Class MenusSeleccion
     Private Sub Mapa_ClickBoton(ByVal e As BarraSuperior.BotonMarcado)
         If e = BarraSuperior.BotonMarcado.Salir Then
             ' Leaving with Salir clears the text, so the caller reads an empty font name. This
-            ' handler does not close W9cHAuSnUp itself.
+            ' handler does not close _formPadre itself.
             txtstr.Text = ""
         End If
-        If e = BarraSuperior.BotonMarcado.Ok Then W9cHAuSnUp.DialogResult = System.Windows.Forms.DialogResult.OK
+        If e = BarraSuperior.BotonMarcado.Ok Then _formPadre.DialogResult = System.Windows.Forms.DialogResult.OK
         Me._BarraSuperior.CerrarVentana(e, False, "")
     End Sub
 #End Region
