@@ -54,8 +54,8 @@ Partial Public Class MenusSeleccion
                 Case IdiomaMenus.msg(6, "ColorBase")
                     ControlInsertadoEnVentana = TablaColores
                     NombreDialogo = IdiomaMenus.msg(7, "DiálogoColoresBase")
-                    LaV6vfrxVh()
-                    Yic6hArSj3()
+                    CargarNombresColores()
+                    MostrarColorInicial()
                 Case IdiomaMenus.msg(8, "Material")
                     ControlInsertadoEnVentana = pnMenu
                     NombreDialogo = IdiomaMenus.msg(9, "DiálogoSeleccionMateriales")
@@ -78,7 +78,7 @@ Partial Public Class MenusSeleccion
                 Case "Color"
                     NombreDialogo = IdiomaMenus.msg(16, "DiálogoColores")
                     ControlInsertadoEnVentana = pnPropiedades
-                    H8Yx52TSpi()
+                    IniciarServidores()
                 Case "Varios"
                     NombreDialogo = IdiomaMenus.msg(17, "DiálogoVarios")
                     ControlInsertadoEnVentana = MenuOpciones
@@ -127,7 +127,7 @@ Partial Public Class MenusSeleccion
 #Region "funciones internas"
 
 #Region "Colores"
-    Private Sub LaV6vfrxVh()
+    Private Sub CargarNombresColores()
         Dim miopciones As Object
         ' Each returned item must expose a nombre member, since it is read late-bound.
         miopciones = (New RegWin(True)).Leo_lista_valores(CStr(_rutaColores), False, False, True, False)
@@ -138,7 +138,7 @@ Partial Public Class MenusSeleccion
         End If
     End Sub
 
-    Private Sub M5m6uwpqTH(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ColorGuardadoElegido(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The selected name is copied into the text first, because the lookup below reads by
         ' that text.
         nombres_colores.Text = CStr(nombres_colores.SelectedItem)
@@ -152,10 +152,10 @@ Partial Public Class MenusSeleccion
         trackbar_verde.Value = Vecrgb(1)
         trackbar_azul.Value = Vecrgb(2)
 
-        Kdf6zPxLpW()
+        ActualizarColorRGB()
     End Sub
 
-    Private Sub Yic6hArSj3()
+    Private Sub MostrarColorInicial()
         ' With no default value the controls keep their designer state.
         If _valor Is Nothing Then Exit Sub
         If CBool(_valor.StartsWith("32070")) Then
@@ -164,7 +164,7 @@ Partial Public Class MenusSeleccion
             trackbar_rojo.Value = vecRGB(0)
             trackbar_verde.Value = vecRGB(1)
             trackbar_azul.Value = vecRGB(2)
-            Kdf6zPxLpW()
+            ActualizarColorRGB()
             TablaColores3.SelectedIndex = 1
         Else
             color_seleccionado.Text = _valor
@@ -173,7 +173,7 @@ Partial Public Class MenusSeleccion
     End Sub
 
 
-    Private Sub syk6g8XV0H(ByVal e As BarraSuperior.BotonMarcado)
+    Private Sub Colores_ClickBoton(ByVal e As BarraSuperior.BotonMarcado)
         If e = BarraSuperior.BotonMarcado.Ok Then
             ' DialogResult is set only for Ok; other buttons close the window without it.
             _formPadre.DialogResult = Windows.Forms.DialogResult.OK
@@ -183,7 +183,7 @@ Partial Public Class MenusSeleccion
             If TablaColores3.SelectedTab.Name.ToUpper = "32096" Then
                 If Not nombres_colores.Items.Contains(nombres_colores.Text) Then
                     ' Refreshes the text from the three values before it is written.
-                    Kdf6zPxLpW()
+                    ActualizarColorRGB()
                     rWin.Escribir_Valor(CStr(_rutaColores), nombres_colores.Text, color_seleccionado.Text, False, False, True)
                 End If
             End If
@@ -192,17 +192,17 @@ Partial Public Class MenusSeleccion
         Me.ParentForm.Close()
     End Sub
 
-    Private Sub Bel6dcPs8d(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Colores_Pulsado(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
-        TeY6pEMd5R(e, 24, 10, {Colores.Width / 24, Colores.Height / 10})
+        ColorDeCelda(e, 24, 10, {Colores.Width / 24, Colores.Height / 10})
     End Sub
-    Private Sub GTm64VbMFe(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        TeY6pEMd5R(e, 9, 1, {ColoresNormales.Width / 9, ColoresNormales.Height})
+    Private Sub ColoresNormales_Pulsado(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ColorDeCelda(e, 9, 1, {ColoresNormales.Width / 9, ColoresNormales.Height})
 
     End Sub
 
-    Private Sub HOl6wR0uYB(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        TeY6pEMd5R(e, 6, 1, {ColoresGrises.Width / 6, ColoresGrises.Height})
+    Private Sub ColoresGrises_Pulsado(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ColorDeCelda(e, 6, 1, {ColoresGrises.Width / 6, ColoresGrises.Height})
     End Sub
 
 
@@ -210,7 +210,7 @@ Partial Public Class MenusSeleccion
     ''' Finds which cell of a grid of o columns by v rows holds the click; w holds cell width
     ''' and height. Returns empty text when no cell matches.
     ''' </summary>
-    Private Function TeY6pEMd5R(ByVal e As System.Windows.Forms.MouseEventArgs, ByVal o As Integer, ByVal v As Integer, ByVal w() As Double) As String
+    Private Function ColorDeCelda(ByVal e As System.Windows.Forms.MouseEventArgs, ByVal o As Integer, ByVal v As Integer, ByVal w() As Double) As String
         Dim y, t, x As Integer
         Dim retorno As String = ""
         Dim ft As New RegWin(True)
@@ -262,7 +262,7 @@ Partial Public Class MenusSeleccion
         Return retorno
     End Function
 
-    Private Sub IHf6EX6c9w(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValorHexCambiado(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Dispatches on the type name of the sender's Tag; the sender must expose HexV.
         Select Case TypeName(sender.Tag)
             Case "32222"
@@ -272,7 +272,7 @@ Partial Public Class MenusSeleccion
             Case "32312"
                 lbl_azul.Text = sender.HexV
         End Select
-        Kdf6zPxLpW()
+        ActualizarColorRGB()
     End Sub
     Private Sub HxT6Z0o3lh(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         color_seleccionado.Text = "32356"
@@ -285,7 +285,7 @@ Partial Public Class MenusSeleccion
     ''' Color.FromArgb throws unless each component is 0 to 255, so the three value controls
     ''' must stay in that range.
     ''' </summary>
-    Private Sub Kdf6zPxLpW()
+    Private Sub ActualizarColorRGB()
         Dim zc, zb, za As Integer
         za = Val(trackbar_rojo.Value)
         zb = Val(trackbar_verde.Value)
@@ -298,7 +298,7 @@ Partial Public Class MenusSeleccion
     End Sub
 #End Region
 
-    Private Sub H8Yx52TSpi()
+    Private Sub IniciarServidores()
         Dim wclista As Propiedades
         wclista = Nombres
 
