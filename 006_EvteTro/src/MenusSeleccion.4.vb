@@ -37,7 +37,6 @@ Partial Public Class MenusSeleccion
         Dim spb As Object
         spb = 5
 
-        Dim Rw As New RegWin(True)
         TipoVentana = BarraSuperior.tipoForm.NormalSinParametros
         NombreDialogo = ""
 
@@ -237,14 +236,14 @@ Partial Public Class MenusSeleccion
                             Dim at As Integer
                             If o = 9 Then
                                 t = Val(j - 1)
-                                at = Val(ft.Leer_Valor(CStr(pfila), 11, False, False))
+                                at = Val(ft.Leer_Valor(pfila, 11, False, False))
                             ElseIf o = 6 Then
                                 t = Val(j - 1)
-                                at = Val(ft.Leer_Valor(CStr(pfila), 12, False, False))
+                                at = Val(ft.Leer_Valor(pfila, 12, False, False))
                             Else
                                 'Volvemos A transformar el valor recibido (0,1,2) en (pantalla 0,10,20)
                                 t = Val(j - 1) * 10
-                                at = Val(ft.Leer_Valor(CStr(pfila), CStr(i), False, False))
+                                at = Val(ft.Leer_Valor(pfila, CStr(i), False, False))
                             End If
 
                             ' With 9 or 6 columns the row key is fixed at 11 or 12 and the
@@ -299,21 +298,16 @@ Partial Public Class MenusSeleccion
 #End Region
 
     Private Sub IniciarServidores()
-        Dim wclista As Propiedades
-        wclista = Nombres
-
         ' Layout stays suspended until the ResumeLayout call after the rows are added.
-        wclista.SuspendLayout()
-        wclista.CheckBoxes = False
+        Nombres.SuspendLayout()
+        Nombres.CheckBoxes = False
         ' A zero-width first column keeps that column out of sight.
-        wclista.Columns.Add("", 0, HorizontalAlignment.Center)
-        wclista.Columns.Add(IdiomaMenus.msg(1, "Número"), 30, HorizontalAlignment.Left)
-        wclista.Columns.Add(IdiomaMenus.msg(2, "Nombre"), 200, HorizontalAlignment.Left)
-        wclista.Columns.Add(IdiomaMenus.msg(3, "Tipo de piel"), 100, HorizontalAlignment.Left)
-        wclista.Columns.Add(IdiomaMenus.msg(4, "Fichero .tga"), 100, HorizontalAlignment.Left)
-        wclista.Columns.Add(IdiomaMenus.msg(5, "Embalse asociado"), 200, HorizontalAlignment.Left)
-        ' Only the local reference is cleared; the list itself stays in the control.
-        wclista = Nothing
+        Nombres.Columns.Add("", 0, HorizontalAlignment.Center)
+        Nombres.Columns.Add(IdiomaMenus.msg(1, "Número"), 30, HorizontalAlignment.Left)
+        Nombres.Columns.Add(IdiomaMenus.msg(2, "Nombre"), 200, HorizontalAlignment.Left)
+        Nombres.Columns.Add(IdiomaMenus.msg(3, "Tipo de piel"), 100, HorizontalAlignment.Left)
+        Nombres.Columns.Add(IdiomaMenus.msg(4, "Fichero .tga"), 100, HorizontalAlignment.Left)
+        Nombres.Columns.Add(IdiomaMenus.msg(5, "Embalse asociado"), 200, HorizontalAlignment.Left)
 
 
         Dim Rw As New RegWin(True)
