@@ -244,7 +244,7 @@ Public Class ArbolVista
 
 #End Region
 
-    Private Sub ArbolVista_Disposed(p1Sender As Object, p2E As EventArgs) Handles Me.Disposed
+    Private Sub ArbolVista_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         pagArb = Nothing
         DatosRamaMarcada = Nothing
         mCargando = False
@@ -426,24 +426,24 @@ Public Class ArbolVista
     ''' This records the toggled node so that NodeMouseClick can skip the click that caused the
     ''' toggle.
     ''' </summary>
-    Private Sub ArbolVista_BeforeCollapse(p1Sender As Object, p2E As System.Windows.Forms.TreeViewCancelEventArgs) Handles Me.BeforeCollapse
+    Private Sub ArbolVista_BeforeCollapse(sender As Object, e As System.Windows.Forms.TreeViewCancelEventArgs) Handles Me.BeforeCollapse
         If mCargando Then Exit Sub
 
         If _ARK_Origen = Origen.Archivos Then
-            mLastNode = p2E.Node
+            mLastNode = e.Node
         End If
     End Sub
-    Private Sub ArbolVista_BeforeExpand(p1Sender As Object, p2E As System.Windows.Forms.TreeViewCancelEventArgs) Handles Me.BeforeExpand
+    Private Sub ArbolVista_BeforeExpand(sender As Object, e As System.Windows.Forms.TreeViewCancelEventArgs) Handles Me.BeforeExpand
         If mCargando Then Exit Sub
 
         Dim MyDir As String
         Cursor.Current = Cursors.WaitCursor
 
         If _ARK_Origen = Origen.Archivos Then
-            MyDir = p2E.Node.Name
+            MyDir = e.Node.Name
             ' The node key is the folder's full path, so it doubles as the directory to scan.
-            ChargeTree(p2E.Node, p2E.Node.Name, False)
-            mLastNode = p2E.Node
+            ChargeTree(e.Node, e.Node.Name, False)
+            mLastNode = e.Node
         End If
         Cursor.Current = Cursors.Default
     End Sub
@@ -534,7 +534,7 @@ Public Class ArbolVista
 #Region "Generación del menu contextual"
 
 
-    Private Sub ArbolVista_DragDrop(p1Sender As Object, p2E As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
+    Private Sub ArbolVista_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
 
         If Not _ARK_Drop Then Exit Sub
 
@@ -547,23 +547,23 @@ Public Class ArbolVista
         Dim tempDir As String
         Dim bd As New EvteTro.Utilidades.Dialogos
 
-        Dim TreeObj As TreeView = DirectCast(p1Sender, TreeView)
+        Dim TreeObj As TreeView = DirectCast(sender, TreeView)
         Dim elem As String
 
-        Dim loc As New Point(p2E.X, p2E.Y)
+        Dim loc As New Point(e.X, e.Y)
         ' DragEventArgs.X and Y are screen coordinates, so they must be converted before
         ' GetNodeAt.
         Dim clientPoint As Point = TreeObj.PointToClient(loc)
-        nodoActual = p1Sender.GetNodeAt(clientPoint)
+        nodoActual = sender.GetNodeAt(clientPoint)
         If nodoActual Is Nothing Then Exit Sub
 
         haEntrado = Nothing
 
-        data = bd.GestionarDatosArrastre(p2E.Data, haEntrado)
+        data = bd.GestionarDatosArrastre(e.Data, haEntrado)
 
         If Not data Is Nothing Then
 
-            Dim p As DragDropEffects = p2E.AllowedEffect
+            Dim p As DragDropEffects = e.AllowedEffect
 
             Select Case _ARK_TipoControl
                 Case TipoControl.VisorArchivos
@@ -619,7 +619,7 @@ Public Class ArbolVista
         End If
     End Sub
 
-    Private Sub ArbolVista_DragOver(p1Sender As Object, p2E As System.Windows.Forms.DragEventArgs) Handles Me.DragOver
+    Private Sub ArbolVista_DragOver(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Me.DragOver
         ' This static flag guards against re-entry. The handler accepts whatever effect the drag
         ' source offers.
         Static isRunning As Boolean
@@ -628,11 +628,11 @@ Public Class ArbolVista
                 Exit Sub
             End If
             isRunning = True
-            p2E.Effect = p2E.AllowedEffect
+            e.Effect = e.AllowedEffect
             IsDragging = True
             isRunning = False
         Catch ex As Exception
-            p2E.Effect = DragDropEffects.None
+            e.Effect = DragDropEffects.None
             isRunning = False
             Exit Try
         End Try
@@ -642,7 +642,7 @@ Public Class ArbolVista
     End Sub
 
 
-    Private Sub ArbolVista_ItemDrag(p1Sender As Object, p2E As System.Windows.Forms.ItemDragEventArgs) Handles Me.ItemDrag
+    Private Sub ArbolVista_ItemDrag(sender As Object, e As System.Windows.Forms.ItemDragEventArgs) Handles Me.ItemDrag
         If Not _ARK_Drag Then Exit Sub
 
         Dim ObjArrastrado As System.Windows.Forms.DataObject
@@ -656,12 +656,12 @@ Public Class ArbolVista
         ' at once in that case.
         AllowDrop = True
 
-        If Not p2E.Item Is Nothing Then
+        If Not e.Item Is Nothing Then
             Select Case _ARK_TipoControl
                 Case TipoControl.VisorArchivos
                     ' The node key is the full folder path, so other applications receive the drag
                     ' as a file drop list.
-                    listaDatosArrastrados.Add(p2E.Item.name)
+                    listaDatosArrastrados.Add(e.Item.name)
                 Case TipoControl.VisorSimbolos
                     Exit Select
             End Select
@@ -671,18 +671,18 @@ Public Class ArbolVista
         ObjArrastrado.SetData("8", True, listaDatosArrastrados)
         ObjArrastrado.SetFileDropList(listaDatosArrastrados)
         ' DoDragDrop blocks until the drop completes or is cancelled.
-        p1Sender.DoDragDrop(ObjArrastrado, DragDropEffects.All)
+        sender.DoDragDrop(ObjArrastrado, DragDropEffects.All)
 
     End Sub
 
 
 #End Region
 
-    Private Sub ArbolVista_MouseUp(p1Sender As Object, p2E As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Dim infoPulsado As TreeViewHitTestInfo = Me.HitTest(p2E.X, p2E.Y)
+    Private Sub ArbolVista_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+        Dim infoPulsado As TreeViewHitTestInfo = Me.HitTest(e.X, e.Y)
 
         'Generar el menu contextual
-        If Not infoPulsado Is Nothing AndAlso p2E.Button = MouseButtons.Right Then
+        If Not infoPulsado Is Nothing AndAlso e.Button = MouseButtons.Right Then
 
             'Pongo la rama sobre la que se ha pasado el raton
             SelectedNode = infoPulsado.Node
@@ -704,22 +704,22 @@ Public Class ArbolVista
         End If
     End Sub
 
-    Private Sub ArbolVista_NodeMouseClick(p1Sender As Object, p2E As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles Me.NodeMouseClick
+    Private Sub ArbolVista_NodeMouseClick(sender As Object, e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles Me.NodeMouseClick
         If CheckBoxes Then
             ' With checkboxes, clicks left of x = 20 are ignored so that ticking a box does not
             ' open the node. This is measured from the control's edge, not from the node's indent.
-            If p2E.Location.X < 20 Then Exit Sub
+            If e.Location.X < 20 Then Exit Sub
         End If
 
         ' A click on the node that was last expanded or collapsed is ignored, so toggling a branch
         ' does not raise NodoPinchado. The skipped click clears mLastNode, as does a left click
         ' that gets past this check.
-        If mLastNode Is p2E.Node Then
+        If mLastNode Is e.Node Then
             mLastNode = Nothing
             Exit Sub
         End If
-        If p2E.Button = MouseButtons.Left Then
-            LinkPagina(p2E.Node)
+        If e.Button = MouseButtons.Left Then
+            LinkPagina(e.Node)
             mLastNode = Nothing
         End If
 
@@ -753,7 +753,7 @@ Public Class ArbolVista
     End Sub
 
 
-    Private Sub ArbolVista_NodeMouseHover(p1Sender As Object, p2E As System.Windows.Forms.TreeNodeMouseHoverEventArgs) Handles Me.NodeMouseHover
+    Private Sub ArbolVista_NodeMouseHover(sender As Object, e As System.Windows.Forms.TreeNodeMouseHoverEventArgs) Handles Me.NodeMouseHover
     End Sub
 
 End Class
