@@ -5,7 +5,7 @@ Partial Class Tramas
         ' Only AutoCAD runtime exceptions are swallowed; any other exception reaches the caller.
         Try
             If e.KeyCode = Keys.Return Then
-                XsNYROZiMf()
+                ApplyControlsToHatch()
             End If
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
@@ -13,15 +13,15 @@ Partial Class Tramas
 
     Private Sub ApplyOnClick(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            XsNYROZiMf()
+            ApplyControlsToHatch()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
 
     Private Sub ChooseColorThenApply(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If ShowColorDialog(umSdj9O201()) Then
-                XsNYROZiMf()
+            If ShowColorDialog(ColorSlted) Then
+                ApplyControlsToHatch()
             End If
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
@@ -29,8 +29,8 @@ Partial Class Tramas
 
     Private Sub ChooseAlternateColor(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If ShowColorDialog(aXndQlTnmW()) Then
-                XsNYROZiMf()
+            If ShowColorDialog(LbE2Color) Then
+                ApplyControlsToHatch()
             End If
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
@@ -55,8 +55,9 @@ Partial Class Tramas
 
     Private Sub RefocusInput(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            jCpYwmr2io()
-            cR1dwtr06q().Focus()
+            ' El panel recoge el foco al pasar el cursor sobre él.
+            SetFocus(Me.Handle)
+            ChB02Alt.Focus()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
@@ -72,7 +73,7 @@ Partial Class Tramas
             reg = New EvteTro.RegWin(True)
             text = ""
             exists = False
-            values = reg.Leo_lista_valores(mdJYzi8DJ2()._ARK_Path, False, exists, True, False)
+            values = reg.Leo_lista_valores(PanelForjados._ARK_Path, False, exists, True, False)
             If values IsNot Nothing Then
                 ' Each name is appended after the same separator string, the first one included.
                 ' An empty list sets the value to an empty string, and a null list leaves it
@@ -82,8 +83,8 @@ Partial Class Tramas
                     name = CStr(CallByName(item, Resources.StringTable.Bat1YSm2Vj(12832), CallType.Get))
                     text = text & Resources.StringTable.Bat1YSm2Vj(12846) & name
                 Next
-                mdJYzi8DJ2()._ARK_Valor = text
-                mdJYzi8DJ2().refresh()
+                PanelForjados._ARK_Valor = text
+                PanelForjados.refresh()
             End If
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
@@ -91,15 +92,15 @@ Partial Class Tramas
 
     Private Sub ResetValue(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            mdJYzi8DJ2()._ARK_Valor = Resources.StringTable.Bat1YSm2Vj(12852)
-            mdJYzi8DJ2().refresh()
+            PanelForjados._ARK_Valor = Resources.StringTable.Bat1YSm2Vj(12852)
+            PanelForjados.refresh()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
 
     Private Sub ApplyScaleChange(ByVal value As Single)
         Try
-            XsNYROZiMf()
+            ApplyControlsToHatch()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
@@ -122,19 +123,19 @@ Partial Class Tramas
                 point = result.Value
                 ' CStr formats with the current culture, so the decimal separator follows the
                 ' user's regional settings.
-                mK5YVQ8TQs().Text = CStr(point.X)
-                MnedXLju7k().Text = CStr(point.Y)
+                TbA1NoMover.Text = CStr(point.X)
+                TbC4Ancho.Text = CStr(point.Y)
             End If
             ' This refresh runs even when the pick is cancelled, in which case both fields keep
             ' their old text.
-            XsNYROZiMf()
+            ApplyControlsToHatch()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
 
     Private Sub ApplyOffsetChange(ByVal value As Single)
         Try
-            XsNYROZiMf()
+            ApplyControlsToHatch()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
@@ -142,8 +143,8 @@ Partial Class Tramas
     Private Sub SyncVisibilityWithCheckBox(ByVal sender As Object, ByVal e As EventArgs)
         Try
             ' The refresh runs before the visibility change, so it sees the old visibility.
-            XsNYROZiMf()
-            NIWdZ4bBJl().Visible = RmwdP3UQlx().Checked
+            ApplyControlsToHatch()
+            clrPnl.Visible = LbB1Local.Checked
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
@@ -153,7 +154,7 @@ Partial Class Tramas
             ' The sender must be a SelColor; the cast exception is not an AutoCAD exception, so it
             ' is not caught here.
             If ShowColorDialog(CType(sender, EvteTro.SelColor)) Then
-                XsNYROZiMf()
+                ApplyControlsToHatch()
             End If
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
@@ -161,21 +162,21 @@ Partial Class Tramas
 
     Private Sub ApplyTextChange(ByVal oldValue As String, ByVal newValue As String)
         Try
-            XsNYROZiMf()
+            ApplyControlsToHatch()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
 
     Private Sub ApplyOnValueChanged(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            XsNYROZiMf()
+            ApplyControlsToHatch()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
     End Sub
 
     Private Sub RefreshPreviews(ByVal value As String)
-        thsdp3D46u().Refresh()
-        rjpdmYn6N5().Refresh()
+        btSelBlock.Refresh()
+        seleccionBlock.Refresh()
     End Sub
 
     Private Sub OpenShadingOptions(ByVal sender As Object, ByVal e As EventArgs)
@@ -184,7 +185,7 @@ Partial Class Tramas
             Dim dialogs As New EvteTro.Utilidades.Dialogos()
             shading = New OpcionesSombreado()
             ' The popup is placed relative to this panel before it is shown modally.
-            dialogs.PosicionarPopup(Me, shading, EyfduFKoI8())
+            dialogs.PosicionarPopup(Me, shading, PnlDim5)
             shading.ShowDialog(Me)
             shading.Dispose()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception

@@ -154,61 +154,6 @@ Partial Public Class Tramas
         If Not doc Is Nothing Then AddHandler doc.Editor.SelectionAdded, AddressOf OnSelectionAdded
     End Sub
 
-#Region "Controles del panel"
-    Private Function umSdj9O201() As EvteTro.SelColor
-        Return ColorSlted
-    End Function
-
-    Private Function aXndQlTnmW() As EvteTro.SelColor
-        Return LbE2Color
-    End Function
-
-    Private Function mdJYzi8DJ2() As EvteTro.PanelOpciones
-        Return PanelForjados
-    End Function
-
-    Private Function mK5YVQ8TQs() As EvteTro.CasillaTexto
-        Return TbA1NoMover
-    End Function
-
-    Private Function MnedXLju7k() As EvteTro.CasillaTexto
-        Return TbC4Ancho
-    End Function
-
-    Private Function NIWdZ4bBJl() As System.Windows.Forms.Panel
-        Return clrPnl
-    End Function
-
-    Private Function RmwdP3UQlx() As EvteTro.CtlCheckBox
-        Return LbB1Local
-    End Function
-
-    Private Function thsdp3D46u() As EvteTro.Icono
-        Return btSelBlock
-    End Function
-
-    Private Function rjpdmYn6N5() As EvteTro.Icono
-        Return seleccionBlock
-    End Function
-
-    Private Function cR1dwtr06q() As EvteTro.CasillaTexto
-        Return ChB02Alt
-    End Function
-
-    Private Function EyfduFKoI8() As EvteTro.LabelMensaje
-        Return PnlDim5
-    End Function
-
-    ' El panel recoge el foco al pasar el cursor sobre él.
-    Private Sub jCpYwmr2io()
-        SetFocus(Me.Handle)
-    End Sub
-
-    Private Sub XsNYROZiMf()
-        ApplyControlsToHatch()
-    End Sub
-#End Region
-
     ''' <summary>
     ''' Aplica los valores del panel (tipo, trama, escala, ángulo, degradado, colores y capa) a los
     ''' sombreados elegidos. No hace nada mientras los controles se cargan desde un sombreado.
