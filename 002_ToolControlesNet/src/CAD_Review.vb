@@ -27,7 +27,7 @@ Public Class CAD_Review
         Dim result As ResultBuffer
         Try
             If Not prot.ChequeoProteccion("CAD-Review", Nothing, 10) Then
-                result = New ResultBuffer(New TypedValue(5019, False))
+                result = New ResultBuffer(New TypedValue(LispDataType.Nil, False))
                 Return result
             End If
             ' Stops a timer left from an earlier run so two timers never sync views at once.
@@ -37,7 +37,7 @@ Public Class CAD_Review
             End If
             If Application.DocumentManager.Count < 2 Then
                 MsgBox("Debe de existir mas de un archivo abierto.", MsgBoxStyle.Critical, "Mensaje de CALDATO")
-                result = New ResultBuffer(New TypedValue(5019, False))
+                result = New ResultBuffer(New TypedValue(LispDataType.Nil, False))
                 Return result
             End If
 
@@ -55,10 +55,10 @@ Public Class CAD_Review
             End If
             dlg.Dispose()
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
-            result = New ResultBuffer(New TypedValue(5019, False))
+            result = New ResultBuffer(New TypedValue(LispDataType.Nil, False))
             Return result
         End Try
-        result = New ResultBuffer(New TypedValue(5021, True))
+        result = New ResultBuffer(New TypedValue(LispDataType.T_atom, True))
         Return result
     End Function
     Private Sub RelojCAD_Review_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RelojCAD_Review.Tick

@@ -24,7 +24,7 @@ Public Class CAD_Times
             If Not args Is Nothing Then
                 If RelojCAD_Times Is Nothing Then Exit Try
                 RelojCAD_Times.Enabled = False
-                Return New ResultBuffer(New TypedValue(5021, True))
+                Return New ResultBuffer(New TypedValue(LispDataType.T_atom, True))
             End If
 
             NombreUsuario = Environment.UserName
@@ -37,7 +37,7 @@ Public Class CAD_Times
             End With
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
         End Try
-        Return New ResultBuffer(New TypedValue(5021, True))
+        Return New ResultBuffer(New TypedValue(LispDataType.T_atom, True))
     End Function
     ''' <summary>
     ''' Only shows the report dialog; its result is not used.
@@ -48,17 +48,17 @@ Public Class CAD_Times
         Dim result As ResultBuffer
         Try
             If Not prot.ChequeoProteccion("CAD-Times", Nothing, 10) Then
-                result = New ResultBuffer(New TypedValue(5019, False))
+                result = New ResultBuffer(New TypedValue(LispDataType.Nil, False))
                 Return result
             End If
             Using dlg As New Form_CAD_Tiempos
                 Dim result2 As DialogResult = dlg.ShowDialog
             End Using
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
-            result = New ResultBuffer(New TypedValue(5019, False))
+            result = New ResultBuffer(New TypedValue(LispDataType.Nil, False))
             Return result
         End Try
-        Return New ResultBuffer(New TypedValue(5021, False))
+        Return New ResultBuffer(New TypedValue(LispDataType.T_atom, False))
     End Function
     Private Shared Sub RelojCAD_Times_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RelojCAD_Times.Tick
         Dim propiedad As String

@@ -17,7 +17,7 @@ Public Class CAD_Zoom
         Dim result As ResultBuffer
         Try
             If Not prot.ChequeoProteccion("CAD-Zoom", Nothing, 15) Then
-                result = New ResultBuffer(New TypedValue(5019, False))
+                result = New ResultBuffer(New TypedValue(LispDataType.Nil, False))
                 Return result
             End If
 
@@ -25,11 +25,11 @@ Public Class CAD_Zoom
             Application.ShowModelessDialog(dlg)
 
         Catch ex As Autodesk.AutoCAD.Runtime.Exception
-            result = New ResultBuffer(New TypedValue(5019, False))
+            result = New ResultBuffer(New TypedValue(LispDataType.Nil, False))
             Return result
         End Try
 
-        result = New ResultBuffer(New TypedValue(5021, True))
+        result = New ResultBuffer(New TypedValue(LispDataType.T_atom, True))
         Return result
     End Function
     ''' <summary>

@@ -187,12 +187,12 @@ Public Class Generales
                 ' When no duplicates were found, a single value is returned instead of an empty
                 ' buffer.
                 If ResB.ToString = "( )" Then
-                    Dim rbEnt1 As TypedValue = New TypedValue(5021, False)
+                    Dim rbEnt1 As TypedValue = New TypedValue(LispDataType.T_atom, False)
                     ResB.Add(rbEnt1)
                 End If
             Else
                 ' A cancelled dialog returns this value, the same one used when an error occurs.
-                Dim rbEnt As TypedValue = New TypedValue(5019, False)
+                Dim rbEnt As TypedValue = New TypedValue(LispDataType.Nil, False)
                 ResB.Add(rbEnt)
             End If
             Return ResB
@@ -200,7 +200,7 @@ Public Class Generales
             ' Any error is shown to the user and returns the same value as a cancelled dialog.
             MsgBox(CaldatoMsg.msg0 & ex.Message, MsgBoxStyle.Critical)
             Dim rbBox(0) As TypedValue
-            rbBox(0) = New TypedValue(5019, False)
+            rbBox(0) = New TypedValue(LispDataType.Nil, False)
             Return New ResultBuffer(rbBox)
         End Try
     End Function

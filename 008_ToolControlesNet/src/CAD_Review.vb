@@ -37,7 +37,7 @@ Public Class CAD_Review
             ' A failed protection check returns before the timer or the language resource is
             ' touched.
             If ControlCAD_Review.ChequeoProteccion("CAD-Review") = False Then
-                Return New ResultBuffer(New TypedValue(5019, False))
+                Return New ResultBuffer(New TypedValue(LispDataType.Nil, False))
             End If
 
             RecursoIdioma = New Idiomas
@@ -55,7 +55,7 @@ Public Class CAD_Review
             If Application.DocumentManager.Count < 2 Then
 
                     MsgBox(RecursoIdioma.msg(1, "No existen múltiples Dibujos en su sesión de DWG, por lo que no será activo esta colaboración."), MsgBoxStyle.Critical, "Herramienta")
-                    Return New ResultBuffer(New TypedValue(5019, False))
+                    Return New ResultBuffer(New TypedValue(LispDataType.Nil, False))
             End If
 
 
@@ -79,9 +79,9 @@ Public Class CAD_Review
                 Application.DocumentManager.MdiActiveDocument.SendStringToExecute("_ACADVIEW " & frmgeneral.FormatoVentanas & " ", False, True, False)
                 End If
                 frmgeneral.Dispose()
-            Return New ResultBuffer(New TypedValue(5021, True))
+            Return New ResultBuffer(New TypedValue(LispDataType.T_atom, True))
         Catch ex As Teigha.Runtime.Exception
-            Return New ResultBuffer(New TypedValue(5019, False))
+            Return New ResultBuffer(New TypedValue(LispDataType.Nil, False))
         End Try
 
     End Function

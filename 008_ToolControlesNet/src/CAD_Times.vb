@@ -42,7 +42,7 @@ Public Class CAD_Times
             End If
         Catch ex As Teigha.Runtime.Exception
         End Try
-        Return New ResultBuffer(New TypedValue(5021, True))
+        Return New ResultBuffer(New TypedValue(LispDataType.T_atom, True))
     End Function
 
    <LispFunctionAttribute("CAD-Times")> _
@@ -51,7 +51,7 @@ Public Class CAD_Times
         Dim ControlTiempos As New ProteccionPlus
         Try
             If ControlTiempos.ChequeoProteccion("CAD-Times") = False Then
-                Return New ResultBuffer(New TypedValue(5019, False))
+                Return New ResultBuffer(New TypedValue(LispDataType.Nil, False))
             End If
 
             Dim frmgeneral = New Form_CAD_Tiempos
@@ -59,10 +59,10 @@ Public Class CAD_Times
             ResultadoFormulario = frmgeneral.ShowDialog()
             frmgeneral.Dispose()
 
-            Return New ResultBuffer(New TypedValue(5021, False))
+            Return New ResultBuffer(New TypedValue(LispDataType.T_atom, False))
 
         Catch ex As Teigha.Runtime.Exception
-            Return New ResultBuffer(New TypedValue(5019, False))
+            Return New ResultBuffer(New TypedValue(LispDataType.Nil, False))
         End Try
 
     End Function
