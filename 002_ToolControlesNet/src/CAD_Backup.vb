@@ -392,8 +392,8 @@ Public Class CAD_Backup
 
                 ' SendStringToExecute only queues the save-as; it runs after this method returns,
                 ' so True means the command was queued, not that the file exists. The trailing
-                ' space and Chr(13) end the path input and the command.
-                MyDoc.SendStringToExecute("_saveas " & Menaje & " " & Chr(13), False, True, False)
+                ' space and vbCr end the path input and the command.
+                MyDoc.SendStringToExecute("_saveas " & Menaje & " " & vbCr, False, True, False)
                 Return True
             Else
                 Return False

@@ -131,8 +131,7 @@ Partial Class Lay_Ordenar
     End Sub
 
     Private Sub capas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchBox.KeyDown
-        ' 13 is the Enter key.
-        If e.KeyValue = 13 Then MostrarCoincidencia()
+        If e.KeyValue = Keys.Enter Then MostrarCoincidencia()
     End Sub
 
     Private Sub BotonesSeleccionados(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveBottomButton.Click, MoveDownButton.Click, MoveUpButton.Click, MoveTopButton.Click

@@ -169,14 +169,13 @@ Public Class AutoCAD
             keybd_event(jjj, Chars, 0, 0)
             keybd_event(jjj, Chars, KEYEVENTF_KEYUP, 0)
             If Shift = True Then
-                ' 2 is KEYEVENTF_KEYUP.
-                keybd_event(VK_SHIFT, 0, 2, 0)
+                keybd_event(VK_SHIFT, 0, KEYEVENTF_KEYUP, 0)
             End If
             If Ctrl = True Then
-                keybd_event(VK_CONTROL, 0, 2, 0)
+                keybd_event(VK_CONTROL, 0, KEYEVENTF_KEYUP, 0)
             End If
             If Alt = True Then
-                keybd_event(VK_MENU, 0, 2, 0)
+                keybd_event(VK_MENU, 0, KEYEVENTF_KEYUP, 0)
             End If
         Next I
         SetForegroundWindow(WindowToSendTo)

@@ -28,8 +28,8 @@ Public Class Iconos
 
         Try
             ' Make the name fixed length.
-            shinfo.szDisplayName = New String(Chr(0), 260)
-            shinfo.szTypeName = New String(Chr(0), 80)
+            shinfo.szDisplayName = New String(ControlChars.NullChar, 260)
+            shinfo.szTypeName = New String(ControlChars.NullChar, 80)
 
             ' Get the small icon.
             'ICONO PEQUEÑO
