@@ -173,8 +173,7 @@ Public Class Generales
                                     Dim obj As Entity = listaFinal(x)
                                     ' Each duplicate goes back to LISP as an RTENAME entry holding
                                     ' its ObjectId.
-                                    Dim rbEnt As TypedValue = New TypedValue(RTENAME, obj.ObjectId)
-                                    ResB.Add(rbEnt)
+                                    ResB.Add(New TypedValue(RTENAME, obj.ObjectId))
                                 Next
                             End If
                         Next
@@ -187,13 +186,11 @@ Public Class Generales
                 ' When no duplicates were found, a single value is returned instead of an empty
                 ' buffer.
                 If ResB.ToString = "( )" Then
-                    Dim rbEnt1 As TypedValue = New TypedValue(LispDataType.T_atom, False)
-                    ResB.Add(rbEnt1)
+                    ResB.Add(New TypedValue(LispDataType.T_atom, False))
                 End If
             Else
                 ' A cancelled dialog returns this value, the same one used when an error occurs.
-                Dim rbEnt As TypedValue = New TypedValue(LispDataType.Nil, False)
-                ResB.Add(rbEnt)
+                ResB.Add(New TypedValue(LispDataType.Nil, False))
             End If
             Return ResB
         Catch ex As Exception

@@ -372,8 +372,7 @@ Public Class UtilACAD
 
         ' True only when the open failed with Windows error 32 (sharing violation); a missing file
         ' or any other error gives False, so the caller goes on to open it.
-        Dim resp As Boolean = (ss = -1) And (codError = 32)
-        Return resp
+        Return (ss = -1) And (codError = 32)
 
     End Function
 

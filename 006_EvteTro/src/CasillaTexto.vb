@@ -315,8 +315,7 @@ Public Class CasillaTexto
             metros = pies2 * 12.0
             metros += pulgadas
 
-            Dim lastring As String = CStr(metros)
-            Return lastring
+            Return CStr(metros)
         Catch ex As Exception
             ' Text that does not parse is returned unchanged.
             Return pies

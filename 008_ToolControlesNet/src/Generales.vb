@@ -12,7 +12,7 @@ Imports Teigha.Colors
 Public Class Generales
 
 
-    Private Const cdsKw As Short = CType(5006, Short)
+    Private Const cdsKw As Short = 5006
 
     <LispFunction("Lim-Duplicados")>
     Public Function Lim_EliminarDuplicados(ByVal args As ResultBuffer) As Object
