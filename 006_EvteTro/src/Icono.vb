@@ -201,13 +201,15 @@ Public Class Icono
         End If
     End Sub
     ''' <summary>
-    ''' Cuts by length only, using baseArchivo and baseExt left by the last ObtenerArchivo; the text
-    ''' itself is not compared. With baseArchivo "D:\Ark\Sellos\" (14 chars) and baseExt ".png" (4),
-    ''' "D:\Ark\Sellos\s1.png" becomes "s1". A name shorter than both lengths together makes
-    ''' Substring throw.
+    ''' Cuts baseArchivo and baseExt left by the last ObtenerArchivo, only when the name starts
+    ''' with the one and ends with the other; otherwise the full name is returned. With baseArchivo
+    ''' "D:\Ark\Sellos\" (14 chars) and baseExt ".png" (4), "D:\Ark\Sellos\s1.png" becomes "s1".
     ''' </summary>
     Private Function QuitarBaseYExtension(ByVal datoArchivo As String) As String
         If datoArchivo Is Nothing Then Return Nothing
+        Dim baseClave = If(baseArchivo, "")
+        Dim extClave = If(baseExt, "")
+        If datoArchivo.Length < baseClave.Length + extClave.Length OrElse Not datoArchivo.StartsWith(baseClave, StringComparison.OrdinalIgnoreCase) OrElse Not datoArchivo.EndsWith(extClave, StringComparison.OrdinalIgnoreCase) Then Return datoArchivo
         Dim result = datoArchivo
         ' Len of Nothing is 0, so before any ObtenerArchivo call nothing is cut.
         Dim lon = Len(baseArchivo)
@@ -680,15 +682,9 @@ Public Class Icono
                         Exit Sub
                     End If
                     Dim clave = .FileName
-                    ' Stripped only when it starts with the base and ends with the extension of the
-                    ' last ObtenerArchivo; otherwise the full path is kept.
-                    Dim baseClave = If(baseArchivo, "")
-                    Dim extClave = If(baseExt, "")
-                    If clave.Length >= baseClave.Length + extClave.Length AndAlso clave.StartsWith(baseClave, StringComparison.OrdinalIgnoreCase) AndAlso clave.EndsWith(extClave, StringComparison.OrdinalIgnoreCase) Then
-                        Me._ARK_Valor = QuitarBaseYExtension(clave)
-                    Else
-                        Me._ARK_Valor = clave
-                    End If
+                    ' Stripped with the base and extension of the last ObtenerArchivo when the
+                    ' chosen file has them; otherwise the full path is kept.
+                    Me._ARK_Valor = QuitarBaseYExtension(clave)
                     Me.RecreateHandle()
                 End With
                 Exit Sub
