@@ -152,10 +152,11 @@ Public Class StartDialogTests
         Assert.Equal(5019, Codigo((New ARClass).Convertir_Degradado(Lisp(doc.Editor.SelectImplied().Value))))
     End Sub
 
-    <Fact>
-    Public Sub CRelEnviaElPuntoDesplazadoDesdeElUltimoPunto()
+    ' Runs CRel from the given LASTPOINT, types the offset 2,-3,4 and presses Aceptar; gives the
+    ' command line that was sent.
+    Private Shared Function CRelDesplazado(ByVal ultimo As Point3d) As String
         Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0")
-        Anfitrion.Variables("LASTPOINT") = New Point3d(10, 20, 0)
+        Anfitrion.Variables("LASTPOINT") = ultimo
         Anfitrion.AgregarRespuesta("")
         Dim p As New PrecisionesZalmeTro
         ConVentana(Of Formulario)(
@@ -170,34 +171,24 @@ Public Class StartDialogTests
                 p.precision_fijo()
                 Return Nothing
             End Function)
-        Assert.Equal("12,17,4" & vbLf, Anfitrion.Ordenes(doc).Last)
+        Return Anfitrion.Ordenes(doc).Last
+    End Function
+
+    <Fact>
+    Public Sub CRelEnviaElPuntoDesplazadoDesdeElUltimoPunto()
+        Assert.Equal("12,17,4" & vbLf, CRelDesplazado(New Point3d(10, 20, 0)))
     End Sub
 
     ' The point goes to the command line with "." as decimal separator, whatever the user's culture.
     <Fact>
     Public Sub CRelEnviaElPuntoConPuntoDecimalEnCulturaEspanola()
-        Dim doc As Document = Dibujo("LAYER" & vbTab & "name=0")
-        Anfitrion.Variables("LASTPOINT") = New Point3d(10.5, 20.25, 0)
-        Anfitrion.AgregarRespuesta("")
-        Dim p As New PrecisionesZalmeTro
         Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
         Try
-            ConVentana(Of Formulario)(
-                Sub(f)
-                    CType(f.Controls.Find("x", True)(0), EvteTro.CasillaTexto).Text = "2"
-                    CType(f.Controls.Find("y", True)(0), EvteTro.CasillaTexto).Text = "-3"
-                    CType(f.Controls.Find("z", True)(0), EvteTro.CasillaTexto).Text = "4"
-                    CType(f.Controls.Find("Barra", True)(0), StatusStrip).Items("Aceptar").PerformClick()
-                End Sub,
-                Function()
-                    p.precision_fijo()
-                    Return Nothing
-                End Function)
+            Assert.Equal("12.5,17.25,4" & vbLf, CRelDesplazado(New Point3d(10.5, 20.25, 0)))
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = cultura
         End Try
-        Assert.Equal("12.5,17.25,4" & vbLf, Anfitrion.Ordenes(doc).Last)
     End Sub
 
     <Fact>
