@@ -291,7 +291,7 @@ salida:
             ' Only index (ACI) and true colours produce text, as "R,G,B"; every other colour method
             ' returns an empty string.
             Select Case elcolor.ColorMethod
-                Case ColorMethod.ByAci, ColorMethod.ByColor 'Si el color es por índice (ACI)
+                Case ColorMethod.ByAci, ColorMethod.ByColor 'Si el color es por índice (ACI) o color verdadero
                     devString = elcolor.ColorValue.R & "," & elcolor.ColorValue.G & "," & elcolor.ColorValue.B
             End Select
 
