@@ -382,8 +382,8 @@ Public Class CAD_Backup
 
             Menaje = Menaje.Replace("<", "")
 
-            Autodesk.AutoCAD.ApplicationServices.Application.SetSystemVariable("cmddia", 5)  ' esto para forzar que el dialgo del sistem define como inline (tranquilidad para evitar dialg)
-            Autodesk.AutoCAD.ApplicationServices.Application.SetSystemVariable("cmdactive", 0)
+            Autodesk.AutoCAD.ApplicationServices.Application.SetSystemVariable("cmddia", 0)  ' esto para forzar que el dialgo del sistem define como inline (tranquilidad para evitar dialg)
+            Autodesk.AutoCAD.ApplicationServices.Application.SetSystemVariable("cmdecho", 0)
 
             ' The copy is sent only to an idle editor. Returning False keeps the counter, so the
             ' next tick tries again.

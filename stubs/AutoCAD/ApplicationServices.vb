@@ -126,7 +126,12 @@ Namespace Autodesk.AutoCAD.ApplicationServices
             Return valor
         End Function
 
+        ''' <summary>As the host: CMDACTIVE can only be read, and CMDDIA takes only 0 or 1; else it throws.</summary>
         Public Shared Sub SetSystemVariable(name As String, value As Object)
+            If name.Equals("CMDACTIVE", StringComparison.OrdinalIgnoreCase) OrElse
+               (name.Equals("CMDDIA", StringComparison.OrdinalIgnoreCase) AndAlso CInt(value) <> 0 AndAlso CInt(value) <> 1) Then
+                Throw New Runtime.Exception("eInvalidInput")
+            End If
             AutoCADStandIn.Anfitrion.Variables(name) = value
         End Sub
 
