@@ -428,13 +428,14 @@ Public Class TraduceGoogle
                 ' This acts as a one-pass check, not a loop: every branch leaves the Sub. The
                 ' reply is taken as complete only once it holds both markers and
                 ' contadorOriginales, the number of the last key. Until then the timer is armed
-                ' for 10 s and the Tick handler calls NtVigilo again.
+                ' (10 s the first time; each tick lengthens it) and the Tick handler calls NtVigilo
+                ' again.
                 While Not (CuerpoTraducido.innerText.ToString.ToUpper.Contains(Me.cad_inicio_termino) And CuerpoTraducido.innerText.ToString.ToUpper.Contains(Me.contadorOriginales) And CuerpoTraducido.innerText.ToString.ToUpper.Contains(Me.cad_inicio_termino_parte))
                     If Me.cancelarAhora Then
                         Me.PararEjecucion()
                         Exit Sub
                     End If
-                    Me.RelojEspera.Interval = 10000
+                    If Me.RelojEspera.Interval < 10000 Then Me.RelojEspera.Interval = 10000
                     Me.RelojEspera.Enabled = True
                     ' This keeps the form responsive while the page keeps loading.
                     Application.DoEvents()
@@ -585,8 +586,8 @@ Public Class TraduceGoogle
                 Exit Sub
             End If
             ' Each tick adds 10 s to the interval, and an interval above 30 s ends the run with
-            ' ErrorTraduccion. NtVigilo sets the interval back to 10 s whenever it re-arms the
-            ' timer.
+            ' ErrorTraduccion. NtVigilo raises a shorter interval to 10 s when it re-arms the
+            ' timer and keeps a longer one.
             Me.RelojEspera.Interval = Me.RelojEspera.Interval + 10000
 
             If Me.RelojEspera.Interval > 30000 Then
