@@ -466,7 +466,7 @@ Public Class TraduceGoogle
                         End If
                         If dato.Trim <> "" Then
                             nt_ini = dato.IndexOf(Me.cad_inicio_termino)
-                            nt_fin = dato.IndexOf(Me.cad_inicio_termino_parte)
+                            nt_fin = dato.IndexOf(Me.cad_inicio_termino_parte, nt_ini + 1)
 
                             If nt_ini > -1 And nt_fin > -1 Then
                                 ' The length nt_fin - nt_ini + 1 takes the text from the start
