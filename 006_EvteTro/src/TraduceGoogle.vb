@@ -183,8 +183,8 @@ Public Class TraduceGoogle
             ' This count is the number of the last key, which NtVigilo then looks for in the
             ' reply.
             Me.contadorOriginales = Me.Traducciones.Count
-            ' Only the source language is put in the address.
-            Me.elTraductor.Navigate("http://translate.google.com/?sl=" & nt_IdiomaGoogle2 & "&tl=")
+            ' The address names the source and the target language.
+            Me.elTraductor.Navigate("http://translate.google.com/?sl=" & nt_IdiomaGoogle1 & "&tl=" & nt_IdiomaGoogle2)
             Return True
         Catch ex As Exception
             Debug.Print(ex.Message)
