@@ -181,4 +181,21 @@ Public Class AccionesTests
             Assert.EndsWith(" - Path (Planos)", CStr(k.GetValue("VALOR_SALVADO")))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' UtilACAD.GetVersionACAD lee el código de la cabecera del dibujo: AC1015 es el formato 2000 y
+    ''' AC1014 el de la versión 14.
+    ''' </summary>
+    <Fact>
+    Public Sub LaCabeceraDelDibujoDaSuVersion()
+        Dim archivo As String = IO.Path.GetTempFileName()
+        Try
+            IO.File.WriteAllText(archivo, "AC1015" & New String(ChrW(0), 20))
+            Assert.Equal("2000", New UtilACAD().GetVersionACAD(archivo))
+            IO.File.WriteAllText(archivo, "AC1014" & New String(ChrW(0), 20))
+            Assert.Equal("VERSION_14", New UtilACAD().GetVersionACAD(archivo))
+        Finally
+            IO.File.Delete(archivo)
+        End Try
+    End Sub
 End Class
