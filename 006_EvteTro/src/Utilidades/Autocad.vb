@@ -273,10 +273,11 @@ Public Class AutoCAD
                 End Try
                 If Not Documento Is Nothing Then
                     Dim layerAutoCAD As Object = Nothing
-                    Dim Conta As Boolean = True
-                    ' Retries until Layers gives an object, because the freshly opened document
-                    ' may not yet answer.
-                    While Conta
+                    Dim Conta As Integer = 0
+                    ' Retries up to 50 times, 100 ms apart, until Layers gives an object, because the
+                    ' freshly opened document may not yet answer; if it never does, Nothing is returned.
+                    While Conta < 50
+                        Conta = Conta + 1
                         Try
                             layerAutoCAD = Documento.Layers
                         Catch exp As Exception
@@ -285,6 +286,7 @@ Public Class AutoCAD
                         If layerAutoCAD IsNot Nothing Then
                             Exit While
                         End If
+                        System.Threading.Thread.Sleep(100)
                     End While
                     For i = 0 To layerAutoCAD.Count - 1
                         Dim nombre As String
