@@ -228,9 +228,9 @@ Partial Public Class Top_Exportar
             Dim dato2 As String = regGeneral.Leer_Valor(m_dirSelec & "\" & Nombre, "VALOR_A_EXPORTAR", False, False)
             Dim cad = Columnas.Items.Add("", CStr(m_cont))
 
-            ' A stored value that is not a key of ValoresExportar raises KeyNotFoundException
-            ' here.
-            dato2 = ValoresExportar(dato2)
+            ' A stored value that is not a key of ValoresExportar (text that Escribir_Dir_Ficheros
+            ' stored as is) is shown as it is.
+            If ValoresExportar.ContainsKey(dato2) Then dato2 = ValoresExportar(dato2)
 
             With cad.SubItems
                 Dim k As Propiedades.CadaItem.CadaSubItem = .Add(dato1, Propiedades.CadaItem.CadaSubItem.TipoItem.Texto, Propiedades.CadaItem.CadaSubItem.Origen.Registro, Nothing, False, Nothing, Nothing)

@@ -147,6 +147,14 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
+    Public Sub TopExportarMuestraTalCualUnValorQueNoEstaEnLaLista()
+        Escribo("RESPALDO.DIRECTORIO.NUEVO", "Cota", "P\Z")
+        Escribo("Exportar\Elemento_1", "ETIQUETA", "X", "VALOR_A_EXPORTAR", "P\Z")
+        Escribo("Exportar\Elemento_2", "ETIQUETA", "Y", "VALOR_A_EXPORTAR", "Altura libre")
+        Assert.Equal({"X|Cota", "Y|Altura libre"}, Filas(Abro(Of Top_Exportar)().Columnas))
+    End Sub
+
+    <Fact>
     Public Sub EstContabilizarEditaLaListaDePesos()
         Escribo("Informes\Configuraciones\PreCalculo\Contabilizar", "A1", "Hormigon", "B2", "Acero")
         Dim frm = Abro(Of Est_Contabilizar)()
