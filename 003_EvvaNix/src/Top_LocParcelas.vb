@@ -81,11 +81,11 @@ Public Class Top_LocParcelas
         'Utiliza el archivo seleccionado para rellenar los datos
         'Borramos el contenido de la lista:
         ParcelsListBox.Items.Clear()
-        ' The list is already cleared, so an empty path or a missing file leaves it empty.
+        ' The list is already cleared: an empty or invalid path or a missing file leaves it empty.
         If FilePathTextBox.Text = "" Then Exit Sub
 
+        If Not My.Computer.FileSystem.FileExists(FilePathTextBox.Text) Then Exit Sub
         Dim archivo As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(FilePathTextBox.Text)
-        If Not archivo.Exists Then Exit Sub
 
         FileOpen(12, archivo.FullName, OpenMode.Input)
 

@@ -86,6 +86,16 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
+    Public Sub TopLocParcelasDejaLaListaVaciaConUnaRutaNoValida()
+        Dim frm = Abro(Of Top_LocParcelas)()
+        frm.ParcelsListBox.Items.Add("P-1")
+        ' A blank is not a path (under Windows, a quote mark neither).
+        frm.FilePathTextBox.Text = " "
+        Espero()
+        Assert.Empty(frm.ParcelsListBox.Items)
+    End Sub
+
+    <Fact>
     Public Sub LayOrdenarPoneDelanteLasCapasDeLaPlantillaYGuardaElOrden()
         Escribo("LAY_O", "MUROS", "CAPA,+7", "COTAS", "ANOTACION,3", "EJES", "CAPA,Z")
         Escribo("GENERAL_LAY_O", "1", "EJES", "2", "MUROS", "3", "COTAS", "4", "SIN_TIPO")
