@@ -199,10 +199,10 @@ Partial Public Class Top_Exportar
         PanelPosicionManual.Visible = FormaPosicion._ARK_Valor.Contains("SOLO_COORDENADAS")
         PanelBloque.Enabled = Remarcar._ARK_Valor.Contains("Directorio\CLAVE\SUB_CLAVE\ATRIBUTO")
 
-        ' This runs on every option change and on Shown. While this option is marked, any text in
-        ' BloqueRemarcar, including a chosen file, becomes "2".
+        ' This runs on every option change and on Shown. While this option is marked, an empty
+        ' BloqueRemarcar becomes "2"; a chosen file stays.
         If Remarcar._ARK_Valor.Contains("Directorio\CLAVE\SUB_CLAVE\ATRIBUTO") Then
-            BloqueRemarcar.Text = "2"
+            If BloqueRemarcar.Text = "" Then BloqueRemarcar.Text = "2"
             PanelBloque.Enabled = True
         End If
 

@@ -165,6 +165,16 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
+    Public Sub TopExportarConservaElArchivoDeBloqueAlCambiarUnaOpcion()
+        Dim frm = Abro(Of Top_Exportar)()
+        frm.Remarcar._ARK_Valor = "Directorio\CLAVE\SUB_CLAVE\ATRIBUTO"
+        frm.BloqueRemarcar.Text = Archivo
+        Disparo(frm.Remarcar, "OpcionMarcada", frm.Remarcar._ARK_Valor)
+        Assert.True(frm.PanelBloque.Enabled)
+        Assert.Equal(Archivo, frm.BloqueRemarcar.Text)
+    End Sub
+
+    <Fact>
     Public Sub EstContabilizarEditaLaListaDePesos()
         Escribo("Informes\Configuraciones\PreCalculo\Contabilizar", "A1", "Hormigon", "B2", "Acero")
         Dim frm = Abro(Of Est_Contabilizar)()
