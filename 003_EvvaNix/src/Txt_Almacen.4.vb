@@ -18,7 +18,7 @@ Partial Public Class Txt_Almacen
                             Dim Fila As CadaItem = oContenido.Items(i)
                             Fila.Checked = IIf(o.ClickedItem.Name = "LVMenuSeleccionar", False, True)
                         Else
-                            oContenido.setitemchecked(i, IIf(o.ClickedItem.Name = "LVMenuDeseleccionarTodo", False, True))
+                            oContenido.setitemchecked(i, IIf(o.ClickedItem.Name = "LVMenuDeseleccionar", False, True))
                         End If
                     Next
 
