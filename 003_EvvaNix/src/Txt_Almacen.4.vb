@@ -15,7 +15,7 @@ Partial Public Class Txt_Almacen
 
                     For i As Integer = 0 To oContenido.Items.count - 1
                         If (TypeOf (oContenido) Is EvteTro.Propiedades) Then
-                            Dim Fila As CadaItem = oContenido.Items(i)
+                            Dim Fila As CadaItem = oContenido.Items.Item(i)
                             Fila.Checked = IIf(o.ClickedItem.Name = "LVMenuSeleccionar", False, True)
                         Else
                             oContenido.setitemchecked(i, IIf(o.ClickedItem.Name = "LVMenuDeseleccionar", False, True))
@@ -26,7 +26,7 @@ Partial Public Class Txt_Almacen
 
                     For i As Integer = 0 To oContenido.Items.count - 1
                         If (TypeOf (oContenido) Is EvteTro.Propiedades) Then
-                            Dim Fila As CadaItem = oContenido.Items(i)
+                            Dim Fila As CadaItem = oContenido.Items.Item(i)
                             Fila.Checked = Not Fila.Checked
                         Else
                             'marcar todos los que estan marcados como desmarcado 
