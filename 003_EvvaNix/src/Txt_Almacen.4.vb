@@ -16,7 +16,7 @@ Partial Public Class Txt_Almacen
                     For i As Integer = 0 To oContenido.Items.count - 1
                         If (TypeOf (oContenido) Is EvteTro.Propiedades) Then
                             Dim Fila As CadaItem = oContenido.Items.Item(i)
-                            Fila.Checked = IIf(o.ClickedItem.Name = "LVMenuSeleccionar", False, True)
+                            Fila.Checked = IIf(o.ClickedItem.Name = "LVMenuSeleccionar", True, False)
                         Else
                             oContenido.setitemchecked(i, IIf(o.ClickedItem.Name = "LVMenuDeseleccionar", False, True))
                         End If
