@@ -60,7 +60,7 @@ Partial Public Class Txt_Almacen
                     If (TypeOf (oContenido) Is EvteTro.Propiedades) Then
                         For Each Fila As CadaItem In oContenido.Items
                             If (Fila.Checked) Then
-                                Fila.SubItems(0).Text = IIf(o.ClickedItem.Name = "LVMenuMinuscula", Fila.Text.ToUpper, Fila.Text.ToLower)
+                                Fila.SubItems(0).Text = IIf(o.ClickedItem.Name = "LVMenuMinuscula", Fila.Text.ToLower, Fila.Text.ToUpper)
                             End If
                         Next
                     Else
@@ -68,7 +68,7 @@ Partial Public Class Txt_Almacen
                         For i As Integer = 0 To d.Items.Count - 1
                             If (d.CheckedItems.Contains(d.Items(i))) Then
                                 Dim descr As String = d.Items(i)
-                                descr = IIf(o.ClickedItem.Name = "LVMenuMinuscula", descr.ToUpper, descr.ToLower)
+                                descr = IIf(o.ClickedItem.Name = "LVMenuMinuscula", descr.ToLower, descr.ToUpper)
                                 d.Items(i) = descr
                             End If
                         Next

@@ -47,4 +47,14 @@ Public Class TxtAlmacenTests
         Assert.Equal({marcado, marcado}, {frm.pro_Lista.GetItemChecked(0), frm.pro_Lista.GetItemChecked(1)})
         Assert.Equal(marcado, editor.Checked)
     End Sub
+
+    <Theory>
+    <InlineData("LVMenuMinuscula", "abc def")>
+    <InlineData("LVMenuMayusculasPrimeraLetra", "ABC DEF")>
+    Public Sub CambiaLasMayusculasDeLosMarcados(ByVal opcion As String, ByVal esperado As String)
+        Elijo(frm.pro_Lista, opcion)
+        Elijo(frm.PropertyEditor, opcion)
+        Assert.Equal({esperado, "xyz"}, frm.pro_Lista.Items.Cast(Of String)().ToArray())
+        Assert.Equal(esperado, editor.SubItems(0).Text)
+    End Sub
 End Class
