@@ -48,7 +48,7 @@ Partial Public Class Txt_Almacen
                         Dim d As CheckedListBox = oContenido
                         For i As Integer = 0 To d.Items.Count - 1
                             If (d.CheckedItems.Contains(d.Items(i))) Then
-                                Dim descr As String = d.Items(i).Texto
+                                Dim descr As String = d.Items(i)
                                 descr = descr.Substring(0, 1).ToUpper & descr.Substring(1)
                                 d.Items(i) = descr
                             End If

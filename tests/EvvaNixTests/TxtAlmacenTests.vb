@@ -51,6 +51,7 @@ Public Class TxtAlmacenTests
     <Theory>
     <InlineData("LVMenuMinuscula", "abc def")>
     <InlineData("LVMenuMayusculasPrimeraLetra", "ABC DEF")>
+    <InlineData("LVMenuMayuscula", "Abc Def")>
     Public Sub CambiaLasMayusculasDeLosMarcados(ByVal opcion As String, ByVal esperado As String)
         Elijo(frm.pro_Lista, opcion)
         Elijo(frm.PropertyEditor, opcion)
