@@ -97,7 +97,7 @@ Partial Public Class Txt_Almacen
                         Dim oBuilder As OleDbCommandBuilder = New OleDbCommandBuilder(_dataAdapter)
                         _dataAdapter.AcceptChangesDuringFill = True
                         For Each Fila As CadaItem In PropertyEditor.Items
-                            If (Fila.Checked) Then LoadItemData(Fila)
+                            If (Fila.Checked) Then LoadItemData(Fila, False)
                         Next
                         Cursor.Current = Cursors.Default
 
@@ -111,7 +111,7 @@ Partial Public Class Txt_Almacen
     End Sub
 
 
-    Private Sub LoadItemData(ByVal e As CadaItem)
+    Private Sub LoadItemData(ByVal e As CadaItem, Optional ByVal recargar As Boolean = True)
 
         Try
             With e
@@ -128,7 +128,7 @@ Partial Public Class Txt_Almacen
                 Dim dTablaAlmacen As New DataSet
                 dGe.Fill(dTablaAlmacen, "tAlmacen")
                 dGe.Dispose()
-                ReloadData()
+                If recargar Then ReloadData()
                 .Text = cRef
             End With
         Catch ex As Exception
