@@ -403,7 +403,7 @@ Partial Public Class Txt_Almacen
         pro_ClonarEstructura.Navigate(pro_TxtDestino.Text)
     End Sub
 
-    Private Sub OnDocumentNavigated(sender As Object, e As WebBrowserNavigatedEventArgs) Handles pro_ClonarEstructura.Navigated
+    Private Sub OnDocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles pro_ClonarEstructura.DocumentCompleted
         Cursor.Current = Cursors.Default
 
         Try
