@@ -244,7 +244,7 @@ Partial Public Class Top_Exportar
             End With
 
             'Activamos los que esten guardados
-            If texto_existe.Contains(CStr(m_cont)) Then
+            If (texto_existe & ",").ToUpper.Contains("," & Nombre.ToUpper & ",") Then
                 cad.Checked = True
             End If
 

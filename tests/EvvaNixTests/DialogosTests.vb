@@ -165,6 +165,20 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
+    Public Sub TopExportarConDiezColumnasVuelveAMarcarSoloLaMarcada()
+        For n As Integer = 1 To 10
+            Escribo("Exportar\Elemento_" & n, "ETIQUETA", "E" & n, "VALOR_A_EXPORTAR", "P\Z")
+        Next
+        Dim frm = Abro(Of Top_Exportar)()
+        Dim ultima = frm.Columnas.Items.Cast(Of EvteTro.Propiedades.CadaItem)().Last()
+        ultima.Checked = True
+        Pulso(frm, True)
+
+        Dim marcadas = Abro(Of Top_Exportar)().Columnas.Items.Cast(Of EvteTro.Propiedades.CadaItem)().Where(Function(f) f.Checked)
+        Assert.Equal({ultima.SubItems(0).Text}, marcadas.Select(Function(f) f.SubItems(0).Text).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub TopExportarConservaElArchivoDeBloqueAlCambiarUnaOpcion()
         Dim frm = Abro(Of Top_Exportar)()
         frm.Remarcar._ARK_Valor = "Directorio\CLAVE\SUB_CLAVE\ATRIBUTO"
